@@ -1,0 +1,25 @@
+Public Class frmLogin
+    ''' <summary>
+    ''' Returns the password text whether OK or Cancel closed the dialog.
+    ''' </summary>
+    Public Function avvia(ByVal nome As String) As String
+        UsernameTextBox.Text = nome
+        PasswordTextBox.Text = ""
+        ShowDialog()
+        Return PasswordTextBox.Text
+    End Function
+
+    Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub frmLogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Load runs inside ShowDialog, so this replaces the name that avvia set.
+        UsernameTextBox.Text = My.User.CurrentPrincipal.Identity.Name
+        PasswordTextBox.Focus()
+    End Sub
+End Class
