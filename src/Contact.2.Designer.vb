@@ -184,7 +184,7 @@ Partial Public Class Contact
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableStato = CType(MyBase.Tables("Stato"),StatoDataTable)
         If (initTable = true) Then
             If (Not (Me.tableStato) Is Nothing) Then
