@@ -1,0 +1,158 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RSDataSetMagazzinoTableAdapters
+    
+    <System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.ComponentModel.ToolboxItem(true),  _
+     System.ComponentModel.DataObjectAttribute(true),  _
+     System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class MG_Rs_An_DistintaTableAdapter
+        Inherits System.ComponentModel.Component
+        
+        Private WithEvents _adapter As System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Private ReadOnly Property Adapter() As System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Friend Property Connection() As System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        Protected ReadOnly Property CommandCollection() As System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Private Sub InitAdapter()
+            Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As System.Data.Common.DataTableMapping = New System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Rs_An_Distinta"
+            tableMapping.ColumnMappings.Add("id", "id")
+            tableMapping.ColumnMappings.Add("codice", "codice")
+            tableMapping.ColumnMappings.Add("descrizione", "descrizione")
+            tableMapping.ColumnMappings.Add("flg_nuovo", "flg_nuovo")
+            tableMapping.ColumnMappings.Add("dta_ins", "dta_ins")
+            tableMapping.ColumnMappings.Add("dta_mod", "dta_mod")
+            tableMapping.ColumnMappings.Add("user_ins", "user_ins")
+            tableMapping.ColumnMappings.Add("user_mod", "user_mod")
+            tableMapping.ColumnMappings.Add("prezzo_acq", "prezzo_acq")
+            tableMapping.ColumnMappings.Add("prezzo_vendita", "prezzo_vendita")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        Private Sub InitConnection()
+            Me._connection = New System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.GalriDor.My.MySettings.Default.CnnContact
+        End Sub
+        
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New System.Data.SqlClient.SqlCommand(1) {}
+            Me._commandCollection(0) = New System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT id, codice, descrizione, flg_nuovo, dta_ins, dta_mod, user_ins, user_mod, prezzo_acq, " & _
+                "prezzo_vendita FROM Rs_An_Distinta"
+            Me._commandCollection(0).CommandType = System.Data.CommandType.Text
+            Me._commandCollection(1) = New System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT descrizione FROM Rs_An_Distinta WHERE (codice = @codice)"
+            Me._commandCollection(1).CommandType = System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New System.Data.SqlClient.SqlParameter("@codice", System.Data.SqlDbType.NVarChar, 50, "codice"))
+        End Sub
+        
+        Public Overloads Overridable Function Fill(ByVal dataTable As RSDataSetMagazzino.Rs_An_DistintaDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        Public Overloads Overridable Function GetDescrizioneByCodice(ByVal codice As String) As Object
+            Dim command As System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
+            If (codice Is Nothing) Then
+                command.Parameters(0).Value = System.DBNull.Value
+            Else
+                command.Parameters(0).Value = CType(codice,String)
+            End If
+            Dim previousConnectionState As System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And System.Data.ConnectionState.Open) _
+                        <> System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Object
+            Try
+                returnValue = command.ExecuteScalar
+            Finally
+                If (previousConnectionState = System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            If ((returnValue Is Nothing) _
+                        OrElse (returnValue.GetType Is GetType(System.DBNull))) Then
+                Return Nothing
+            Else
+                Return returnValue
+            End If
+        End Function
+    End Class
+    
+End Namespace
