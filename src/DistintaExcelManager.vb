@@ -241,4 +241,169 @@ Partial Public Class DistintaExcelManager
         Return id
     End Function
 
+    ''' <summary>
+    ''' Sheet 0: row 0 is the header, then one order per row. Columns 0-12 are the .ETI fields
+    ''' (3 = codice_articolo), 13 is GruppoLibretto and from 14 one column per component type, header =
+    ''' description and cell = code, as KitLibrettiRS in Access.
+    ''' </summary>
+    Private Const colCodice As Integer = 3
+    Private Const colGruppo As Integer = 13
+
+    ''' <summary>
+    ''' The text of the header (index 0) and of each data row that names a GruppoLibretto, one cell
+    ''' per column up to the header's last.
+    ''' </summary>
+    Private Function righeKit() As List(Of String())
+        Dim righe As New List(Of String())
+        Dim n As Integer = Math.Max(If(sheet.GetRow(0)?.LastCellNum, 0), colGruppo + 1)
+        For i As Integer = 0 To sheet.LastRowNum
+            Dim v(n - 1) As String
+            For c As Integer = 0 To n - 1
+                v(c) = ProduzioneManager.testoCella(sheet.GetRow(i), c)
+            Next
+            If i = 0 Or v(colGruppo) <> "" Then righe.Add(v)
+        Next
+        Return righe
+    End Function
+
+    ''' <summary>
+    ''' As DistintaManager.importAnagraficaArticoli: every code of GruppoLibretto and of the component
+    ''' columns not yet in Rs_An_Distinta is added, with the column header as description.
+    ''' </summary>
+    Public Sub importAnagraficaArticoli(trn As SqlTransaction)
+        Dim adAN_Distinta As New RSDataSet.Rs_An_DistintaDataTable
+        Dim taDist As New GalriDor.RSDataSetTableAdapters.Rs_An_DistintaTableAdapter
+        Try
+            TableAdapterHelper.SetTransaction(taDist, trn)
+            Dim cmdUpdate = trn.Connection.CreateCommand
+            cmdUpdate.Transaction = trn
+            cmdUpdate.CommandText = "Update Rs_An_Distinta set flg_nuovo=@flgNuovo"
+            cmdUpdate.Parameters.Add(New SqlParameter("flgNuovo", SqlDbType.Bit))
+            cmdUpdate.Parameters("flgNuovo").Value = False
+            cmdUpdate.ExecuteNonQuery()
+
+            Dim righe = righeKit()
+            For idColonna As Integer = colGruppo To righe(0).Length - 1
+                Dim k As Integer = idColonna
+                For Each codice In righe.Skip(1).Select(Function(v) v(k)).Where(Function(x) x <> "").Distinct()
+                    If 0 = taDist.FillByPK(adAN_Distinta, codice) Then
+                        taDist.Insert(ContatoreManager.getNext("An_Distinta"), codice, righe(0)(idColonna), True, Now, Nothing, frmMain.MioUtente.CurrentUserName, Nothing, 0, 0)
+                    End If
+                Next
+            Next
+
+            'escludi stampa distinte di lavoro commessa
+            cmdUpdate.CommandText = "update RS_AN_Distinta set flg_EscludiStampa=1  " & _
+            "WHERE (Codice like '91477%' or Codice like '91478%' or Codice like '91353%' " & _
+            "or Codice like '91309%' or Codice like '91137%' or Codice like '92849%' or Codice like '97477%' or Codice like '97478%') " & _
+            " AND flg_EscludiStampa=0"
+            cmdUpdate.ExecuteNonQuery()
+            cmdUpdate.CommandText = "update RS_AN_Distinta set flg_EscludiStampa=2 where Codice in ('914774927','914774932','914775522','914774983','911370387','911370388','911370389','913093792')"
+            cmdUpdate.ExecuteNonQuery()
+        Catch ex As Exception
+            _log.Error("Errore creazione anagrafica articoli distinta", ex)
+            Throw
+        Finally
+            taDist.Dispose()
+            adAN_Distinta.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' As DistintaManager.importAnagraficaDistinte: one bill per GruppoLibretto, its children rebuilt
+    ''' from the group's first row (history copy first for a known bill), plus the bag node.
+    ''' </summary>
+    Public Sub importAnagraficaDistinte(trn As SqlTransaction, dataOra As Date)
+        Dim ad As New RSDataSet.Rs_DistintaDataTable
+        Dim taDist As New GalriDor.RSDataSetTableAdapters.Rs_DistintaTableAdapter
+        Try
+            TableAdapterHelper.SetTransaction(taDist, trn)
+            Dim cmdUpdate = trn.Connection.CreateCommand
+            cmdUpdate.Transaction = trn
+            cmdUpdate.CommandText = "Update RS_Distinta set flg_nuovo=@flgNuovo,flg_modifica=@flgModifica"
+            cmdUpdate.Parameters.Add(New SqlParameter("@flgNuovo", SqlDbType.Bit))
+            cmdUpdate.Parameters.Add(New SqlParameter("@flgModifica", SqlDbType.Bit))
+            cmdUpdate.Parameters("@flgNuovo").Value = False
+            cmdUpdate.Parameters("@flgModifica").Value = False
+            cmdUpdate.ExecuteNonQuery()
+
+            ' La prima riga di ogni gruppo, in ordine di gruppo.
+            For Each riga In righeKit().Skip(1).GroupBy(Function(v) v(colGruppo)).Select(Function(g) g.First()).OrderBy(Function(v) v(colGruppo))
+                Dim gruppo As String = riga(colGruppo)
+                Dim nr As RSDataSet.Rs_DistintaRow = Nothing
+                Dim idNodo As Integer
+                If taDist.FillByPK(ad, gruppo) > 0 Then
+                    nr = ad.Rows(0)
+                    storicizzaNodi(nr.id_nodo_fk, dataOra, trn)
+                    eliminaNodi(nr.id_nodo_fk, trn)
+                    idNodo = nr.id_nodo_fk
+                Else
+                    idNodo = creaNodo(-1, gruppo, 1, trn)
+                    taDist.Insert(ContatoreManager.getNext("distinta"), gruppo, gruppo, idNodo, True, False, Now, Nothing, frmMain.MioUtente.CurrentUserName, Nothing, 0, 0, False)
+                End If
+
+                'Creo un figlio per ogni componente della prima riga del gruppo
+                For idColonna As Integer = colGruppo + 1 To riga.Length - 1
+                    If riga(idColonna) <> "" Then creaNodo(idNodo, riga(idColonna), 1, trn)
+                Next
+                'Aggiungo un figlio per sigillo
+                creaNodoBusta(idNodo, "760690719", 1, trn)
+
+                If nr IsNot Nothing Then
+                    nr.flg_modifica = verificaNodi(nr.id_nodo_fk, dataOra, trn)
+                    taDist.Update(nr)
+                End If
+            Next
+        Catch ex As Exception
+            _log.Error("Errore crea anagrafiche distinte:", ex)
+            Throw
+        Finally
+            taDist.Dispose()
+            ad.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' As DistintaManager.importArticoloDistinta: links each codice_articolo to its GruppoLibretto; a
+    ''' changed group is copied to history before it is updated.
+    ''' </summary>
+    Public Sub importArticoloDistinta(trn As SqlTransaction, dataOra As Date)
+        Dim ad As New RSDataSet.Rs_Articolo_DistintaDataTable
+        Dim taArt As New GalriDor.RSDataSetTableAdapters.Rs_Articolo_DistintaTableAdapter
+        Try
+            TableAdapterHelper.SetTransaction(taArt, trn)
+            Dim cmdUpdate = trn.Connection.CreateCommand
+            cmdUpdate.Transaction = trn
+            cmdUpdate.CommandText = "Update Rs_Articolo_Distinta SET flg_nuovo=@flgNuovo,flg_modifica=@flgModifica"
+            cmdUpdate.Parameters.Add(New SqlParameter("@flgNuovo", SqlDbType.Bit))
+            cmdUpdate.Parameters.Add(New SqlParameter("@flgModifica", SqlDbType.Bit))
+            cmdUpdate.Parameters("@flgNuovo").Value = False
+            cmdUpdate.Parameters("@flgModifica").Value = False
+            cmdUpdate.ExecuteNonQuery()
+
+            For Each v In righeKit().Skip(1).Where(Function(x) x(colCodice) <> "")
+                If 0 = taArt.FillByPK(ad, v(colCodice)) Then
+                    taArt.Insert(ContatoreManager.getNext("articolo_distinta"), v(colCodice), 0, v(colGruppo), True, False, Now, Nothing, frmMain.MioUtente.CurrentUserName, Nothing)
+                Else
+                    Dim ar As RSDataSet.Rs_Articolo_DistintaRow = ad.Rows(0)
+                    If ar.codice_libretto <> v(colGruppo) Then
+                        'storicizzo il modello distinta prima di aggiornarlo
+                        storicizzaDistinta(v(colCodice), dataOra, trn)
+                        ar.codice_libretto = v(colGruppo)
+                        ar.dta_mod = dataOra
+                        ar.user_mod = frmMain.MioUtente.CurrentUserName
+                        ar.flg_modifica = True
+                        taArt.Update(ar)
+                    End If
+                End If
+            Next
+        Catch ex As Exception
+            _log.Error("Errore creazione associazione articolo-distinta: ", ex)
+            Throw
+        Finally
+            ad.Dispose()
+            taArt.Dispose()
+        End Try
+    End Sub
+
 End Class

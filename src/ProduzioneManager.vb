@@ -2,6 +2,7 @@ Imports log4net
 Imports GalriDor.RSDataSet
 Imports System.Data.SqlClient
 Imports System.IO
+Imports NPOI.SS.UserModel
 
 ''' <summary>
 ''' Reads the supplier's fixed-width files into staging tables, merges production orders into the
@@ -81,6 +82,49 @@ Public Class ProduzioneManager
     End Function
 
     ''' <summary>
+    ''' Same fields as the .ETI reader, from the first sheet of an .xls: row 0 is the header, then one
+    ''' order per row with field i in column i, cut to the .ETI width. Rows with an empty first cell
+    ''' and num_ordine "9999999" are dropped. filename is getXLSFileName of the name, which is what
+    ''' the dialog checks for a file already imported.
+    ''' </summary>
+    Public Function loadProduzioneTMPDataTableXLS(ByVal file As String) As Rs_TMP_Produzione_IxrolixDataTable
+        Dim fi As FileInfo = My.Computer.FileSystem.GetFileInfo(file)
+        Dim foglio As ISheet
+        Using fs As New FileStream(file, FileMode.Open, FileAccess.Read)
+            foglio = New NPOI.HSSF.UserModel.HSSFWorkbook(fs).GetSheetAt(0)
+        End Using
+
+        loadProduzioneTMPDataTableXLS = New Rs_TMP_Produzione_IxrolixDataTable()
+        For n As Integer = 1 To foglio.LastRowNum
+            If testoCella(foglio.GetRow(n), 0) = "" Then Continue For
+            Dim r As System.Data.DataRow = loadProduzioneTMPDataTableXLS.NewRow()
+            For i As Integer = 0 To indiciFile.Length - 1
+                r.Item(i) = Mid(testoCella(foglio.GetRow(n), i), 1, indiciFile(i) - If(i > 0, indiciFile(i - 1), 1))
+            Next
+
+            r.Item("filename") = getXLSFileName(fi.Name)
+            r.Item("data_file") = fi.LastWriteTime
+            r.Item("dimensione_file") = fi.Length
+            r.Item("data_ins") = Now
+
+            If r.Item("num_ordine").ToString <> "9999999" Then
+                loadProduzioneTMPDataTableXLS.Rows.Add(r)
+            End If
+        Next
+    End Function
+
+    ''' <summary>
+    ''' The cell's text as Excel shows it, trimmed; a date cell gives yyyyMMdd like the .ETI dates. A
+    ''' missing row or cell gives "".
+    ''' </summary>
+    Public Shared Function testoCella(ByVal riga As IRow, ByVal col As Integer) As String
+        Dim c As ICell = If(riga Is Nothing, Nothing, riga.GetCell(col))
+        If c Is Nothing Then Return ""
+        If c.CellType = CellType.Numeric AndAlso DateUtil.IsCellDateFormatted(c) Then Return Format(c.DateCellValue, "yyyyMMdd")
+        Return Trim(New DataFormatter().FormatCellValue(c))
+    End Function
+
+    ''' <summary>
     ''' Prefixes the name with the current date as year, two-digit month and two-digit day, so month
     ''' 3, day 5 gives "...0305_name".
     ''' </summary>
@@ -107,7 +151,7 @@ Public Class ProduzioneManager
         Dim newOrdini As New Collection
 
         Dim dtProd As Rs_Produzione_IxrolixDataTable
-        dtProd = dp.DataSet.Rs_Produzione_Ixrolix
+        dtProd = CType(dp.DataSet, RSDataSet).Rs_Produzione_Ixrolix
 
         For Each o As Rs_TMP_Produzione_IxrolixRow In ds.Rows
 
@@ -119,10 +163,10 @@ Public Class ProduzioneManager
                 ' not cleared. It is set back to True after the loop.
                 dp.Rs_Produzione_IxrolixTableAdapter1.ClearBeforeFill = False
 
-                Dim z As Integer = dp.Rs_Produzione_IxrolixTableAdapter1.FillByNumOrdine(dp.DataSet.Rs_Produzione_Ixrolix, o.num_ordine)
+                Dim z As Integer = dp.Rs_Produzione_IxrolixTableAdapter1.FillByNumOrdine(CType(dp.DataSet, RSDataSet).Rs_Produzione_Ixrolix, o.num_ordine)
                 If z > 0 Then
                     ord = dtProd.FindBynum_ordine(o.num_ordine)
-                    dp.Rs_TMP_Produzione_IxrolixTableAdapter1.FillByNumOrdine(dp.DataSet.Rs_TMP_Produzione_Ixrolix, o.num_ordine)
+                    dp.Rs_TMP_Produzione_IxrolixTableAdapter1.FillByNumOrdine(CType(dp.DataSet, RSDataSet).Rs_TMP_Produzione_Ixrolix, o.num_ordine)
 
                 End If
             End If
@@ -446,7 +490,7 @@ Public Class ProduzioneManager
             TableAdapterHelper.SetTransaction(prodAdp, trans)
 
             Dim odp As RSDataSet.Rs_Ordine_ProduzioneDataTable
-            odp = dp.DataSet.Rs_Ordine_Produzione
+            odp = CType(dp.DataSet, RSDataSet).Rs_Ordine_Produzione
             Dim odr As Rs_Ordine_ProduzioneRow = odp.NewRow()
             odr.data_ins = Now
             odr.user_ins = frmMain.MioUtente.CurrentUserName
@@ -460,7 +504,7 @@ Public Class ProduzioneManager
             odr.ConfKit = 0
 
             Dim prod As RSDataSet.Rs_Produzione_IxrolixDataTable
-            prod = dp.DataSet.Rs_Produzione_Ixrolix
+            prod = CType(dp.DataSet, RSDataSet).Rs_Produzione_Ixrolix
 
             odp.Rows.Add(odr)
 

@@ -1,0 +1,63 @@
+Imports Janus.Windows.UI.CommandBars
+Imports Janus.Windows.ExplorerBar
+
+Public Class frmMain
+    Public MioUtente As New UtenteContact
+    Private cv As CurrentView
+    Private caricamentoViste As Boolean
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim l As New Log()
+        If Not MioUtente.controlloAccesso() Then
+            Me.Close()
+            Exit Sub
+        End If
+        frmSplashContact.Show()
+        frmSplashContact.Update()
+        Call New GalriDor.Menu(ExplorerBar1, ImageList1).Load()
+        cv = New CurrentView(Me, GetType(ContentViewControl).Assembly.Location, VisualStyleManager)
+        frmSplashContact.Close()
+    End Sub
+
+    Private Sub ExplorerBar1_ItemClick(ByVal sender As Object, ByVal e As ItemEventArgs) Handles ExplorerBar1.ItemClick
+        If TypeOf e.Item Is MainExplorerBarItem Then
+            cv.LoadObjectView(CType(e.Item, MainExplorerBarItem))
+        End If
+    End Sub
+
+    ' Elenca i layout della vista corrente; la scelta di uno lo rende corrente.
+    Public Sub caricaLayoutGrid()
+        caricamentoViste = True
+        lstViste.Items.Clear()
+        Dim viste() As FolderView = cv.GetDefinedViews()
+        If Not viste Is Nothing Then
+            For Each fv As FolderView In viste
+                lstViste.Items.Add(fv)
+                If fv.Selected Then lstViste.SelectedItem = fv
+            Next
+        End If
+        caricamentoViste = False
+    End Sub
+
+    Private Sub lstViste_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstViste.SelectedIndexChanged
+        If Not caricamentoViste AndAlso Not lstViste.SelectedItem Is Nothing Then
+            cv.setView(CType(lstViste.SelectedItem, FolderView))
+        End If
+    End Sub
+
+    Private Sub commandManager_CommandClick(ByVal sender As Object, ByVal e As CommandEventArgs) Handles commandManager.CommandClick
+        Select Case e.Command.Key
+            Case "cmdBackup"
+                BackupDialog.ShowDialog(Me)
+            Case "cmdConnessione"
+                Dim cnn As String = New ConnectionBuilder().getStrCnn(Me)
+                If Not String.IsNullOrEmpty(cnn) Then My.Settings.CnnContact = cnn
+            Case "cmdUtente"
+                MioUtente.Show()
+            Case "cmdInfo"
+                frmSplashContact.ShowDialog(Me)
+            Case "cmdEsci"
+                Me.Close()
+        End Select
+    End Sub
+End Class
