@@ -12,5 +12,5 @@ set +e
 rc=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/galridor-tests.txt |
   awk '{t+=$1; e+=$2; f+=$3; s+=$4} END {print t-e-f-s " passed, " f+e " failed, " s " skipped"}'
-pkill -f "GalriDor.Tests/bin/Debug/SqlServer.exe" || true
+pkill -f "$(pwd)/tests/GalriDor.Tests/bin/Debug/SqlServer.exe" || true
 exit $rc
