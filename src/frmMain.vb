@@ -55,7 +55,12 @@ Public Class frmMain
             Case "cmdUtente"
                 MioUtente.Show()
             Case "cmdInfo"
-                frmSplashContact.ShowDialog(Me)
+                frmSplashContact.Show(Me)
+                Dim t As New Timer With {.Interval = 3000, .Enabled = True}
+                AddHandler t.Tick, Sub()
+                                       t.Dispose()
+                                       frmSplashContact.Close()
+                                   End Sub
             Case "cmdEsci"
                 Me.Close()
         End Select
