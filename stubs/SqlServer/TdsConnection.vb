@@ -364,7 +364,8 @@ Namespace SqlServerStandIn
                 Dim decl = ""
                 Try : decl = If(rd.GetDataTypeName(i), "") : Catch : End Try
                 cols(i) = TypeOf_(decl, rows.Select(Function(r) r(ii)))
-                cols(i).Name = rd.GetName(i)
+                ' SQLite names a column read through a parenthesized join "name:N"; SQL Server gives the plain name
+                cols(i).Name = Regex.Replace(rd.GetName(i), ":\d+$", "")
                 If cols(i).Size > 0 AndAlso (cols(i).K = "S"c OrElse cols(i).K = "Y"c) Then
                     Dim mx = rows.Select(Function(r) If(TypeOf r(ii) Is String, CStr(r(ii)).Length * 2, If(TypeOf r(ii) Is Byte(), CType(r(ii), Byte()).Length, 0))).DefaultIfEmpty(0).Max()
                     If mx > cols(i).Size Then cols(i).Size = If(mx <= 8000, 8000, -1)

@@ -13,6 +13,7 @@ Namespace Janus.Windows.GridEX
         Private ReadOnly _split As New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Horizontal}
         Friend ReadOnly View As DataGridView = NewView()
         Private ReadOnly _childView As DataGridView = NewView()
+        Private ReadOnly _moreViews As New List(Of DataGridView)
         Private _dataSource As Object
         Private _dataMember As String = ""
         Private _root As GridEXTable
@@ -43,7 +44,16 @@ Namespace Janus.Windows.GridEX
             _split.Panel2.Controls.Add(_childView)
             _split.Panel2Collapsed = True
             Controls.Add(_split)
-            For Each v As DataGridView In {View, _childView}
+            Hook(View)
+            Hook(_childView)
+            AddHandler View.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then OnDoubleClick(e)
+            AddHandler View.CurrentCellChanged, Sub(s, e) ShowChildRows()
+            AddHandler View.UserDeletingRow, AddressOf View_UserDeletingRow
+            AddHandler View.UserDeletedRow, Sub(s, e) RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+            UpdateFlags()
+        End Sub
+
+        Private Sub Hook(v As DataGridView)
                 AddHandler v.CellFormatting, AddressOf View_CellFormatting
                 AddHandler v.CellBeginEdit, AddressOf View_CellBeginEdit
                 AddHandler v.CellPainting, AddressOf View_CellPainting
@@ -52,19 +62,49 @@ Namespace Janus.Windows.GridEX
                 AddHandler v.CellEndEdit, AddressOf View_CellEndEdit
                 AddHandler v.DataError, Sub(s, e) e.ThrowException = False
                 AddHandler v.Sorted, Sub(s, e) InvalidateAll()
-            Next
-            AddHandler View.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then OnDoubleClick(e)
-            AddHandler View.CurrentCellChanged, Sub(s, e) ShowChildRows()
-            AddHandler View.UserDeletingRow, AddressOf View_UserDeletingRow
-            AddHandler View.UserDeletedRow, Sub(s, e) RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
-            UpdateFlags()
         End Sub
 
+        ''' <summary>The view that shows child table i: the first fills the lower pane, the others sit below it.</summary>
+        Private Function ChildView(i As Integer) As DataGridView
+            If i = 0 Then Return _childView
+            While _moreViews.Count < i
+                Dim v As DataGridView = NewView()
+                v.Dock = DockStyle.Bottom
+                v.Height = Math.Max(60, _split.Panel2.Height \ 2)
+                v.ReadOnly = View.ReadOnly
+                Hook(v)
+                _moreViews.Add(v)
+                _split.Panel2.Controls.Add(v)
+            End While
+            Return _moreViews(i - 1)
+        End Function
+
         Private Shared Function NewView() As DataGridView
-            Return New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect,
+            Return New GridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect,
                 .MultiSelect = False, .RowHeadersVisible = False, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
                 .BackgroundColor = SystemColors.Window, .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2}
         End Function
+
+        ''' <summary>Mono's DataGridView removes the selected rows on Delete without raising UserDeletingRow: this view raises it and keeps cancelled rows.</summary>
+        Private Class GridView
+            Inherits DataGridView
+
+            Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+                If e.KeyData <> Keys.Delete OrElse Not AllowUserToDeleteRows OrElse IsCurrentCellInEditMode Then
+                    MyBase.OnKeyDown(e)
+                    Return
+                End If
+                e.Handled = True
+                For Each r As DataGridViewRow In SelectedRows.Cast(Of DataGridViewRow)().Where(Function(x) Not x.IsNewRow).OrderByDescending(Function(x) x.Index).ToList()
+                    Dim a As New DataGridViewRowCancelEventArgs(r)
+                    OnUserDeletingRow(a)
+                    If a.Cancel Then Continue For
+                    Dim cm As CurrencyManager = If(DataSource Is Nothing, Nothing, TryCast(BindingContext(DataSource, DataMember), CurrencyManager))
+                    If cm IsNot Nothing Then cm.RemoveAt(r.Index) Else Rows.RemoveAt(r.Index)
+                    OnUserDeletedRow(New DataGridViewRowEventArgs(r))
+                Next
+            End Sub
+        End Class
 
 #Region "Properties"
         Public Property AllowAddNew As InheritableBoolean
@@ -102,6 +142,7 @@ Namespace Janus.Windows.GridEX
             View.AllowUserToDeleteRows = _allowDelete = InheritableBoolean.True
             View.ReadOnly = _allowEdit = InheritableBoolean.False
             _childView.ReadOnly = View.ReadOnly
+            _moreViews.ForEach(Sub(v) v.ReadOnly = View.ReadOnly)
         End Sub
 
         Public Property AutoEdit As Boolean
@@ -292,8 +333,8 @@ Namespace Janus.Windows.GridEX
                 AddHandler _bs.DataMemberChanged, AddressOf Source_Changed
             End If
             View.DataSource = Nothing
-            View.DataMember = _dataMember
             View.DataSource = _dataSource
+            View.DataMember = _dataMember ' after DataSource: Mono's grid drops a member set before its source
             HookList()
             EnsureStructure(False)
             If DropDownOwner IsNot Nothing AndAlso DropDownOwner._root IsNot Nothing Then DropDownOwner.BuildViewColumns(DropDownOwner._root)
@@ -383,7 +424,8 @@ Namespace Janus.Windows.GridEX
             Dim sig As String = If(f Is Nothing, Nothing, String.Join("|", f.Select(Function(p) p.Key)) & "#" & If(sch Is Nothing, "", sch.TableName))
             If Not force AndAlso _root IsNot Nothing AndAlso sig = _sig Then Return
             _sig = sig
-            Dim lay As XElement = If(force, Nothing, If(_root IsNot Nothing, SaveState(), _layoutXml))
+            ' A structure built from the layout alone (nothing bound yet) has no child tables: the layout still tells them.
+            Dim lay As XElement = If(force, Nothing, If(_root IsNot Nothing AndAlso (_root.Schema IsNot Nothing OrElse _layoutXml Is Nothing), SaveState(), _layoutXml))
             Dim rootXml As XElement = If(lay Is Nothing, Nothing, lay.Element("RootTable"))
             If f Is Nothing AndAlso (rootXml Is Nothing OrElse rootXml.Element("Columns") Is Nothing) Then
                 _root = Nothing
@@ -394,15 +436,20 @@ Namespace Janus.Windows.GridEX
             _root = BuildTable(sch, If(f, New List(Of KeyValuePair(Of String, Type))), rootXml, If(sch Is Nothing, _dataMember, sch.TableName))
             _root.View = View
             BuildViewColumns(_root)
-            If _hierarchical AndAlso _root.ChildTables.Count > 0 Then
-                _root.ChildTables(0).View = _childView
-                BuildViewColumns(_root.ChildTables(0))
-            End If
+            For i As Integer = 0 To If(_hierarchical, _root.ChildTables.Count - 1, -1)
+                _root.ChildTables(i).View = ChildView(i)
+                BuildViewColumns(_root.ChildTables(i))
+            Next
+            For i As Integer = 0 To _moreViews.Count - 1
+                _moreViews(i).Visible = _hierarchical AndAlso i + 1 < _root.ChildTables.Count
+            Next
             _split.Panel2Collapsed = Not (_hierarchical AndAlso _root.ChildTables.Count > 0)
             If lay IsNot Nothing AndAlso lay.Element("Sort") IsNot Nothing Then SetSort(CStr(lay.Element("Sort")))
             ApplyFilter(_root)
             ShowChildRows()
         End Sub
+
+        Private ReadOnly _building As New HashSet(Of DataTable)
 
         Private Function BuildTable(sch As DataTable, f As List(Of KeyValuePair(Of String, Type)), x As XElement, caption As String) As GridEXTable
             Dim t As New GridEXTable With {.Schema = sch, .Caption = caption, .Key = caption}
@@ -427,15 +474,18 @@ Namespace Janus.Windows.GridEX
                 c.DataTypeCode = Type.GetTypeCode(u)
             Next
             t.Grid = Me
-            If _hierarchical AndAlso sch IsNot Nothing Then
+            If _hierarchical AndAlso sch IsNot Nothing AndAlso _building.Add(sch) Then
                 For Each rel As DataRelation In sch.ChildRelations
+                    If _building.Contains(rel.ChildTable) Then Continue For ' a relation back to a table above would nest without end
                     Dim cx As XElement = If(x Is Nothing, Nothing, x.Elements("ChildTables").Elements("Table").FirstOrDefault(Function(e) CStr(e.Attribute("Key")) = rel.RelationName))
+                    If cx Is Nothing AndAlso x IsNot Nothing AndAlso x.Element("ChildTables") IsNot Nothing Then Continue For ' a layout that lists its child tables shows only those
                     Dim cf = rel.ChildTable.Columns.Cast(Of DataColumn).Select(Function(dc) New KeyValuePair(Of String, Type)(dc.ColumnName, dc.DataType)).ToList()
                     Dim ct As GridEXTable = BuildTable(rel.ChildTable, cf, cx, rel.ChildTable.TableName)
                     ct.Key = rel.RelationName
                     ct.DataMember = rel.RelationName
                     t.ChildTables.Add(ct)
                 Next
+                _building.Remove(sch)
             End If
             If x IsNot Nothing Then LayoutXml.ReadTableSettings(t, x)
             Return t
@@ -509,12 +559,13 @@ Namespace Janus.Windows.GridEX
 
         Private Sub ShowChildRows()
             If _root Is Nothing OrElse Not _hierarchical OrElse _root.ChildTables.Count = 0 Then Return
-            Dim ct As GridEXTable = _root.ChildTables(0)
             Dim drv As DataRowView = If(View.CurrentRow Is Nothing, Nothing, TryCast(View.CurrentRow.DataBoundItem, DataRowView))
-            Dim dv As DataView = Nothing
-            If drv IsNot Nothing AndAlso drv.Row.Table.ChildRelations.Contains(ct.DataMember) Then dv = drv.CreateChildView(ct.DataMember)
-            _childView.DataSource = dv
-            ApplyFilter(ct)
+            For Each ct As GridEXTable In _root.ChildTables.Where(Function(c) c.View IsNot Nothing)
+                Dim dv As DataView = Nothing
+                If drv IsNot Nothing AndAlso drv.Row.Table.ChildRelations.Contains(ct.DataMember) Then dv = drv.CreateChildView(ct.DataMember)
+                ct.View.DataSource = dv
+                ApplyFilter(ct)
+            Next
         End Sub
 
         ''' <summary>Applies the table's filter condition to the rows shown.</summary>
@@ -573,6 +624,7 @@ Namespace Janus.Windows.GridEX
         Friend Sub BuildViewColumns(t As GridEXTable)
             Dim dgv As DataGridView = t.View
             If dgv Is Nothing Then Return
+            dgv.CurrentCell = Nothing
             dgv.Columns.Clear()
             For Each col As GridEXColumn In t.Columns.OrderBy(Function(c) If(c.StoredPosition >= 0, c.StoredPosition, t.Columns.IndexOf(c))).ToList()
                 Dim dc As DataGridViewColumn
@@ -634,7 +686,7 @@ Namespace Janus.Windows.GridEX
         Private Function TableOf(sender As Object) As GridEXTable
             If _root Is Nothing Then Return Nothing
             If sender Is View Then Return _root
-            Return If(_root.ChildTables.Count > 0, _root.ChildTables(0), Nothing)
+            Return _root.ChildTables.FirstOrDefault(Function(c) c.View Is sender)
         End Function
 
         Private Shared Function ColumnOf(t As GridEXTable, index As Integer) As GridEXColumn
