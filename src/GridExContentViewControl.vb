@@ -67,6 +67,8 @@ Public Class GridExContentViewControl
                 newLayout()
             Case cmdEliminaLayout.Key
                 delView()
+            Case cmdLoadLayout.Key
+                LoadSettings()
             Case Else
                 ' Unhandled keys return False so the click handler can report an unknown command.
                 Return False

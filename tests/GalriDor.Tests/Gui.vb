@@ -18,7 +18,8 @@ Public Class Gui
                                           Dim timer As New Timer With {.Interval = 100}
                                           AddHandler timer.Tick, AddressOf Answer
                                           timer.Start()
-                                          AddHandler host.Load, Sub() ready.Set()
+                                          Dim h = host.Handle
+                                          AddHandler host.Shown, Sub() ready.Set()
                                           Application.Run(host)
                                       End Sub)
         t.IsBackground = True
