@@ -45,8 +45,10 @@ Public Class ProduzioneImportFileDialog
             End If
 
             'Inserisco le distinte e le lavorazioni
-            Dim dme As New DistintaExcelManager(Me.txtFile.Text)
-            dme.importDistinte()
+            If Me.fileXLS Then
+                Dim dme As New DistintaExcelManager(Me.txtFile.Text)
+                dme.importDistinte()
+            End If
 
             'Se ci sono produzioni modificate visualizzo a video l'elenco
             Dim rods As New RSDataSetTableAdapters.Rs_Ordine_ProduzioneModTableAdapter

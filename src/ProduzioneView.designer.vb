@@ -39,6 +39,8 @@ Partial Class ProduzioneView
         '
         GridEX_DesignTimeLayout.LayoutString = resources.GetString("GridEX_DesignTimeLayout.LayoutString")
         Me.GridEX.DesignTimeLayout = GridEX_DesignTimeLayout
+        Me.GridEX.AllowDelete = Janus.Windows.GridEX.InheritableBoolean.[True]
+        Me.GridEX.Hierarchical = True
         Me.GridEX.SelectionMode = Janus.Windows.GridEX.SelectionMode.MultipleSelection
         Me.GridEX.Size = New System.Drawing.Size(812, 414)
         '

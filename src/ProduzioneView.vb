@@ -95,7 +95,7 @@ Public Class ProduzioneView
     End Sub
 
     Public Overrides Function UpdateChanges() As Boolean
-        For Each oRow As DataRow In CType(DataProvider.DataSet, RSDataSet).Rs_TMP_Produzione_Ixrolix.Rows
+        For Each oRow As DataRow In CType(DataProvider.DataSet, RSDataSet).Rs_Produzione_Ixrolix.Rows
             ' Rows flagged by GridEX_DeletingRecord are deleted here, before DataProvider.Update
             ' writes the changes.
             If oRow("flgCanc") = True Then

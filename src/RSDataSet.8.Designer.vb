@@ -142,6 +142,7 @@ Partial Public Class RSDataSet
             MyBase.Columns.Add(Me.columnstato)
             Me.columnid_ordine_produzione_rs = New Global.System.Data.DataColumn("id_ordine_produzione_rs", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid_ordine_produzione_rs)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("flgCanc", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element) With {.DefaultValue = false})
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnnum_ordine}, true))
             Me.columnnum_ordine.AllowDBNull = false
             Me.columnnum_ordine.Unique = true

@@ -31,6 +31,7 @@ Partial Class frmMain
         Me.cmdFile = New Janus.Windows.UI.CommandBars.UICommand("cmdFile")
         Me.cmdBackup = New Janus.Windows.UI.CommandBars.UICommand("cmdBackup")
         Me.cmdConnessione = New Janus.Windows.UI.CommandBars.UICommand("cmdConnessione")
+        Me.cmdPrevisione = New Janus.Windows.UI.CommandBars.UICommand("cmdPrevisione")
         Me.cmdEsci = New Janus.Windows.UI.CommandBars.UICommand("cmdEsci")
         Me.cmdUtente = New Janus.Windows.UI.CommandBars.UICommand("cmdUtente")
         Me.cmdInfo = New Janus.Windows.UI.CommandBars.UICommand("cmdInfo")
@@ -54,7 +55,7 @@ Partial Class frmMain
         '
         'cmdFile
         '
-        Me.cmdFile.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdBackup, Me.cmdConnessione, Me.cmdEsci})
+        Me.cmdFile.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdBackup, Me.cmdConnessione, Me.cmdPrevisione, Me.cmdEsci})
         Me.cmdFile.CommandType = Janus.Windows.UI.CommandBars.CommandType.Menu
         Me.cmdFile.Key = "cmdFile"
         Me.cmdFile.Name = "cmdFile"
@@ -65,6 +66,9 @@ Partial Class frmMain
         Me.cmdConnessione.Key = "cmdConnessione"
         Me.cmdConnessione.Name = "cmdConnessione"
         Me.cmdConnessione.Text = "Connessione"
+        Me.cmdPrevisione.Key = "cmdPrevisione"
+        Me.cmdPrevisione.Name = "cmdPrevisione"
+        Me.cmdPrevisione.Text = "Import previsione produzione"
         Me.cmdEsci.Key = "cmdEsci"
         Me.cmdEsci.Name = "cmdEsci"
         Me.cmdEsci.Text = "Esci"
@@ -87,7 +91,7 @@ Partial Class frmMain
         'commandManager
         '
         Me.commandManager.CommandBars.AddRange(New Janus.Windows.UI.CommandBars.UICommandBar() {Me.UiCommandBar1})
-        Me.commandManager.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdFile, Me.cmdBackup, Me.cmdConnessione, Me.cmdEsci, Me.cmdUtente, Me.cmdInfo})
+        Me.commandManager.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdFile, Me.cmdBackup, Me.cmdConnessione, Me.cmdPrevisione, Me.cmdEsci, Me.cmdUtente, Me.cmdInfo})
         Me.commandManager.ContainerControl = Me
         Me.commandManager.Id = New System.Guid("8e6f0c52-3f0b-4a57-9d1e-5b7c2a4e9f10")
         Me.commandManager.TopRebar = Me.TopRebar1
@@ -172,6 +176,7 @@ Partial Class frmMain
     Friend WithEvents cmdFile As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdBackup As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdConnessione As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdPrevisione As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdEsci As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdUtente As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdInfo As Janus.Windows.UI.CommandBars.UICommand

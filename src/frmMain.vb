@@ -52,6 +52,10 @@ Public Class frmMain
             Case "cmdConnessione"
                 Dim cnn As String = New ConnectionBuilder().getStrCnn(Me)
                 If Not String.IsNullOrEmpty(cnn) Then My.Settings.CnnContact = cnn
+            Case "cmdPrevisione"
+                Dim dlg As New ProduzioneImportFileDialog()
+                dlg.importFile()
+                If dlg.DialogResult = DialogResult.OK Then Call New ProduzioneManager(Nothing).importFilePrevisione(dlg.file)
             Case "cmdUtente"
                 MioUtente.Show()
             Case "cmdInfo"

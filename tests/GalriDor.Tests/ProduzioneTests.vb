@@ -1,0 +1,240 @@
+Imports System.IO
+Imports GalriDor
+
+' The supplier orders view (ProduzioneView), its import dialog and the forecast import of the main window.
+Public Class ProduzioneTests
+    Private Shared ReadOnly dir As String = Path.GetTempPath()
+    Private ReadOnly k As String = Guid.NewGuid().ToString("N").Substring(0, 5).ToUpper()
+
+    Public Sub New()
+        StandIn.Start()
+        Gui.ClearAnswers()
+    End Sub
+
+    Private Shared Iterator Function Tutti(c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In Tutti(x)
+                Yield y
+            Next
+        Next
+    End Function
+
+    Private Shared Iterator Function Voci(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        For Each i As ToolStripItem In items
+            Yield i
+            If TypeOf i Is ToolStripDropDownItem Then
+                For Each j In Voci(CType(i, ToolStripDropDownItem).DropDownItems)
+                    Yield j
+                Next
+            End If
+        Next
+    End Function
+
+    ' Clicks the command with that text, a bar button before a menu item.
+    Private Shared Sub Comando(f As Form, testo As String)
+        Dim bars = Tutti(f).OfType(Of ToolStrip)().ToList()
+        bars.SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).Concat(bars.SelectMany(Function(t) Voci(t.Items))).First(Function(i) i.Text = testo).PerformClick()
+    End Sub
+
+    ' The main window (the default instance, which the views call) with the menu's "Ordini fornitore" (SQL "PT") open.
+    Private Shared Function Vista(ByRef f As frmMain) As ProduzioneView
+        f = GalriDor.My.MyProject.Forms.frmMain
+        f.Show()
+        Application.DoEvents()
+        Tutti(f).OfType(Of Button)().First(Function(b) b.Text = "Ordini fornitore").PerformClick()
+        Application.DoEvents()
+        Return Tutti(f).OfType(Of ProduzioneView)().First()
+    End Function
+
+    ' Answers the next file picker with the given path.
+    Private Shared Sub ScegliFile(file As String)
+        Gui.OnShown(Function(frm)
+                        If TypeOf frm Is ProduzioneImportFileDialog Then Return False
+                        Dim cb = Tutti(frm).OfType(Of ComboBox)().FirstOrDefault(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
+                        Dim ok = Tutti(frm).OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = "Open")
+                        If cb Is Nothing OrElse ok Is Nothing Then Return False
+                        cb.Text = file
+                        frm.BeginInvoke(New MethodInvoker(AddressOf ok.PerformClick))
+                        Return True
+                    End Function)
+    End Sub
+
+    ' Answers the import dialog: picks the file with "..." (btFile) or the Excel "..." (btExcel), then OK.
+    Private Shared Sub Importa(file As String, xls As Boolean)
+        Gui.OnShown(Function(frm)
+                        Dim d = TryCast(frm, ProduzioneImportFileDialog)
+                        If d Is Nothing OrElse d.txtFile.Text <> "" Then Return False
+                        ScegliFile(file)
+                        Dim bt As Button = If(xls, d.btExcel, d.btFile)
+                        d.BeginInvoke(New MethodInvoker(AddressOf bt.PerformClick))
+                        Return True
+                    End Function)
+        Gui.OnShown(Function(frm)
+                        Dim d = TryCast(frm, ProduzioneImportFileDialog)
+                        If d Is Nothing OrElse d.txtFile.Text = "" Then
+                            If d Is Nothing OrElse Not Gui.Messages.Any(Function(m) m.Contains("importato")) Then Return False
+                            d.BeginInvoke(New MethodInvoker(AddressOf d.Cancel_Button.PerformClick))
+                            Return True
+                        End If
+                        d.BeginInvoke(New MethodInvoker(AddressOf d.OK_Button.PerformClick))
+                        Return True
+                    End Function)
+    End Sub
+
+    ' One fixed-width .ETI line: order, article, line, pieces, block flag; then the 9999999 trailer.
+    Private Shared Function Eti(nome As String, ParamArray righe As String()) As String
+        Dim p = Path.Combine(dir, nome)
+        File.WriteAllText(p, String.Join(vbCrLf, righe) & vbCrLf & "9999999" & New String("0"c, 67) & vbCrLf)
+        Return p
+    End Function
+
+    Private Shared Function Riga(num As String, art As String, linea As String, qta As Integer, blocco As String) As String
+        Return num & "20240110" & "1" & art.PadRight(6) & "20240201".PadRight(17) & "01" & linea & qta.ToString("000000") & "Kit".PadRight(9) & "8001234567890" & "A" & blocco & "A"
+    End Function
+
+    Private Shared Function Q(sql As String, ParamArray p As Object()) As String
+        Return CStr(StandIn.Scalar(sql, p))
+    End Function
+
+    <Fact>
+    Public Sub AnEtiFileIsImportedThenAChangedOneSetsTheStates()
+        Dim a = "A" & k & "1", b = "A" & k & "2"
+        Dim f1 = Eti("P" & k & "1.ETI", Riga(a, "KA" & k.Substring(0, 4), "35", 100, " "), Riga(b, "KB" & k.Substring(0, 4), "12", 50, " "))
+        Dim f2 = Eti("P" & k & "2.ETI", Riga(a, "KA" & k.Substring(0, 4), "35", 120, " "), Riga(b, "KB" & k.Substring(0, 4), "12", 50, "B"))
+        Dim f As frmMain = Nothing
+        Gui.Run(Sub()
+                    Dim v = Vista(f)
+                    Importa(f1, False)
+                    Comando(f, "Nuovo")
+                    Assert.Equal("1|1|0|100", Q("SELECT CAST(stato AS nvarchar) + '|' + CAST(flag_nuovo AS nvarchar) + '|' + CAST(stato_produzione AS nvarchar) + '|' + CAST(qta AS nvarchar) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+                    Importa(f2, False)
+                    Comando(f, "Nuovo")
+                    f.Close()
+                End Sub)
+        Assert.Equal("2", Q("SELECT stato FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("120", Q("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("3", Q("SELECT stato FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", b))
+        Assert.Equal("2", Q("SELECT COUNT(*) FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal(2, Gui.Messages.Where(Function(m) m = "Nessuna produzione con distinta modificata").Count)
+    End Sub
+
+    <Fact>
+    Public Sub AFileAlreadyImportedIsRefused()
+        Dim a = "R" & k & "1"
+        Dim f1 = Eti("R" & k & ".ETI", Riga(a, "KR" & k.Substring(0, 4), "12", 10, " "))
+        Dim f As frmMain = Nothing
+        Gui.Run(Sub()
+                    Vista(f)
+                    Importa(f1, False)
+                    Comando(f, "Nuovo")
+                    Importa(f1, False)
+                    Comando(f, "Nuovo")
+                    f.Close()
+                End Sub)
+        Assert.Contains("Attenzione il file è gia stato importato!", Gui.Messages)
+        Assert.Equal("1", Q("SELECT COUNT(*) FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+    End Sub
+
+    <Fact>
+    Public Sub AnXlsFileImportsOrdersAndBillsOfMaterials()
+        Dim a = "X" & k & "1", art = "X" & k, lib1 = "L" & k
+        Dim p = Path.Combine(dir, "X" & k & ".XLS")
+        Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook()
+        Dim sh = wb.CreateSheet("F")
+        Dim righe = {"num;data;sc;art;inizio;stab;linea;qta;des;ean;ver;blocco;stato;GruppoLibretto;Busta;Vite",
+                     a & ";20241201;1;" & art & ";20241215;01;35;30;Kit;8001234567890;A;;A;" & lib1 & ";B" & k & ";V" & k}
+        For i = 0 To righe.Length - 1
+            Dim r = sh.CreateRow(i), v = righe(i).Split(";"c)
+            For c = 0 To v.Length - 1
+                If v(c) <> "" Then r.CreateCell(c).SetCellValue(v(c))
+            Next
+        Next
+        Using fs As New FileStream(p, FileMode.Create)
+            wb.Write(fs)
+        End Using
+        Dim f As frmMain = Nothing
+        Gui.Run(Sub()
+                    Vista(f)
+                    Importa(p, True)
+                    Comando(f, "Nuovo")
+                    f.Close()
+                End Sub)
+        Assert.Equal(ProduzioneManager.getXLSFileName("X" & k & ".XLS"), Q("SELECT filename FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("30", Q("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal(lib1, Q("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo=@p0", art))
+        Assert.Equal("B" & k & ",V" & k, Q("SELECT MIN(N.id_articolo) + ',' + MAX(N.id_articolo) FROM Rs_Distinta D JOIN Rs_Nodi_Distinta N ON N.id_padre_fk=D.id_nodo_fk JOIN Rs_An_Distinta A ON A.codice=N.id_articolo WHERE D.codice=@p0 AND N.id<>N.id_padre_fk", lib1))
+    End Sub
+
+    <Fact>
+    Public Sub TheMainWindowImportsAForecastFile()
+        Dim nome = "F" & k & ".TXT"
+        Dim w = {1, 7, 8, 10, 15, 25, 8, 2, 8, 9, 2, 8, 9, 2, 9, 9, 8, 1, 9, 15, 8, 9, 2, 50}
+        Dim v = {"D", "F" & k & "1", "20261201", "utente", "KIT001", "Kit uno", "FOR001", "51", "20261221", "000120000", "PZ", "00000000", "000100000", "PZ", "000100000", "000000000", "00000000", "A", "001200000", "BOL1", "20261130", "000020000", "01", "nota"}
+        File.WriteAllText(Path.Combine(dir, nome), String.Concat(v.Select(Function(s, i) s.PadRight(w(i)))) & "AX" & vbCrLf)
+        Gui.OnShown(Function(frm)
+                        Dim d = TryCast(frm, ProduzioneImportFileDialog)
+                        If d Is Nothing OrElse Not d.importPrevisione Then Return False
+                        d.txtFile.Text = Path.Combine(dir, nome)
+                        d.dtpFile.Value = Today.AddDays(-3)
+                        d.BeginInvoke(New MethodInvoker(AddressOf d.OK_Button.PerformClick))
+                        Return True
+                    End Function)
+        Gui.Run(Sub()
+                    Dim f = GalriDor.My.MyProject.Forms.frmMain
+                    f.Show()
+                    Application.DoEvents()
+                    Comando(f, "Import previsione produzione")
+                    f.Close()
+                End Sub)
+        Assert.Contains("Inserite 1 righe di previsione produzione", Gui.Messages)
+        Assert.Equal("120|100|51|", Q("SELECT CAST(qta_previsionale_uma93 AS nvarchar) + '|' + CAST(qta_da_consegnare_uma93 AS nvarchar) + '|' + CAST(settimana_prev AS nvarchar) + '|' + COALESCE(CAST(data_consegna AS nvarchar), '') FROM Rs_Previsione_Produzione_Ixrolix WHERE file_name=@p0", nome))
+        Assert.Equal("1", Q("SELECT COUNT(*) FROM Rs_TMP_Previsione_Produzione WHERE file_name=@p0", nome))
+    End Sub
+
+    <Fact>
+    Public Sub ProduzioneCreatesAnOrderThenRefusesTheRow()
+        Dim a = "O" & k & "1"
+        StandIn.Scalar("INSERT INTO Rs_Produzione_Ixrolix (num_ordine, codice_articolo, linea_produzione, qta, stato, stato_produzione, data_ins) VALUES (@p0, 'ART', '35', 5, 1, 0, GETDATE())", a)
+        Dim prima = CInt(Q("SELECT Contatore FROM Contatori WHERE Tipo='ordine_produzione'"))
+        Dim f As frmMain = Nothing
+        Gui.Run(Sub()
+                    Dim v = Vista(f)
+                    Dim g = Tutti(v.GridEX).OfType(Of DataGridView)().First(Function(x) x.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "stato_produzione"))
+                    Dim seleziona = Sub()
+                                        g.ClearSelection()
+                                        g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = a).Selected = True
+                                    End Sub
+                    seleziona()
+                    Comando(f, "Produzione")
+                    seleziona()
+                    Comando(f, "Produzione")
+                    f.Close()
+                End Sub)
+        Dim id = Q("SELECT id_ordine_produzione_rs FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a)
+        Assert.Equal(prima + 1, CInt(id))
+        Assert.Equal("1|1", Q("SELECT CAST(stato AS nvarchar) + '|' + CAST(ConAccessori AS nvarchar) FROM Rs_Ordine_Produzione WHERE id=@p0", CInt(id)))
+        Assert.EndsWith("/" & Now.Year, Q("SELECT Numeratore FROM Rs_Ordine_Produzione WHERE id=@p0", CInt(id)))
+        Assert.Equal("1", Q("SELECT stato_produzione FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Contains("Attenzione il codice " & a & " non è da produrre", Gui.Messages)
+        Assert.Equal(prima + 1, CInt(Q("SELECT Contatore FROM Contatori WHERE Tipo='ordine_produzione'")))
+    End Sub
+    <Fact>
+    Public Sub ADeletedRowIsRemovedBySalva()
+        Dim a = "D" & k & "1"
+        StandIn.Scalar("INSERT INTO Rs_Produzione_Ixrolix (num_ordine, qta, stato, stato_produzione, data_ins) VALUES (@p0, 5, 1, 0, GETDATE())", a)
+        Dim f As frmMain = Nothing
+        Gui.Run(Sub()
+                    Dim v = Vista(f)
+                    Dim g = Tutti(v.GridEX).OfType(Of DataGridView)().First(Function(x) x.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "stato_produzione"))
+                    Dim r = g.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(0).Value) = a)
+                    g.CurrentCell = r.Cells(0)
+                    ' What the Delete key does in the grid: the view's DeletingRecord only flags the row.
+                    GetType(DataGridView).GetMethod("OnUserDeletingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewRowCancelEventArgs(r)})
+                    Assert.Equal("1", Q("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+                    Comando(f, "Salva")
+                    f.Close()
+                End Sub)
+        Assert.Equal("0", Q("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+    End Sub
+End Class
