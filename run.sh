@@ -7,6 +7,11 @@ cd "$(dirname "$0")"
 ROOT=$(pwd)
 [ -f src/bin/Debug/GalriDor.exe ] || dotnet build GalriDor.sln -nologo -v q
 mkdir -p data
+# Printing and print preview need a printer under Mono: a CUPS PDF printer (prints land in ~/PDF).
+if command -v cupsd >/dev/null; then
+  pgrep -x cupsd >/dev/null || cupsd
+  lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; } 2>/dev/null || true
+fi
 mono stubs/SqlServer/bin/Debug/SqlServer.exe --port 14330 --db "$ROOT/data/contact.db" \
   --init "$ROOT/src/Database/schema.sql" --init "$ROOT/src/Database/seed.sql" --user "$(id -un)" > data/sqlserver.log 2>&1 &
 SERVER=$!
