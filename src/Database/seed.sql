@@ -86,3 +86,10 @@ INSERT INTO dbo.CausaleMagazzino (ID, Codice, Descrizione, TipoMovimento, UserIn
 GO
 INSERT INTO dbo.CausaleMagazzino (ID, Codice, Descrizione, TipoMovimento, UserIns, DtaIns) VALUES (NEWID(), 'CM0003', 'Scarico per ordine di produzione', 'SCARICO', 'setup', GETDATE());
 GO
+-- Box-label symbols (SpedizioneDialog): one Webdings character each; Codice NULL offers them for every kit
+INSERT INTO dbo.Desvar (ID, Chiave, Sequenza, Descrizione, Tag, Codice, UserIns, DtaIns) VALUES (NEWID(), 'SIMBOLO', 1, 'n', 'n', NULL, 'setup', GETDATE());
+GO
+INSERT INTO dbo.Desvar (ID, Chiave, Sequenza, Descrizione, Tag, Codice, UserIns, DtaIns) VALUES (NEWID(), 'SIMBOLO', 2, 'l', 'l', NULL, 'setup', GETDATE());
+GO
+INSERT INTO dbo.Desvar (ID, Chiave, Sequenza, Descrizione, Tag, Codice, UserIns, DtaIns) VALUES (NEWID(), 'SIMBOLO', 3, 'u', 'u', NULL, 'setup', GETDATE());
+GO
