@@ -100,6 +100,14 @@ Public Class CurrentView
         Return myView.GetDefinedViews()
     End Function
 
+    ''' <summary>The grid of the current view, for the main window's field chooser; Nothing for other views.</summary>
+    Public ReadOnly Property griglia() As Janus.Windows.GridEX.GridEX
+        Get
+            If TypeOf myView Is GridExContentViewControl Then Return CType(myView, GridExContentViewControl).currentGrid
+            Return Nothing
+        End Get
+    End Property
+
     Public Sub setView(ByVal view As FolderView)
         myView.setView(view)
     End Sub

@@ -12,7 +12,7 @@ Public Class GridExContentViewControl
 
     Dim vs As Janus.Windows.Common.VisualStyleManager
     Private layouts As New Collection
-    Protected currentGrid As Janus.Windows.GridEX.GridEX
+    Protected Friend currentGrid As Janus.Windows.GridEX.GridEX
     Dim sFormName As String
 
     Public Overrides ReadOnly Property cmdManager() As Janus.Windows.UI.CommandBars.UICommandManager

@@ -23,6 +23,7 @@ Public Class MovimentoMagDataForm
 
     Public Sub edit(ByVal idDoc As Long)
         DocumentoTableAdapter.FillByID(RSDataSetMagazzino.Documento, idDoc)
+        MovimentoTableAdapter.FillByDocumento(RSDataSetMagazzino.Movimento, idDoc)
         Me.ShowDialog()
     End Sub
     Private Sub MovimentoMagDataForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

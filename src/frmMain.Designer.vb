@@ -35,6 +35,7 @@ Partial Class frmMain
         Me.cmdEsci = New Janus.Windows.UI.CommandBars.UICommand("cmdEsci")
         Me.cmdUtente = New Janus.Windows.UI.CommandBars.UICommand("cmdUtente")
         Me.cmdInfo = New Janus.Windows.UI.CommandBars.UICommand("cmdInfo")
+        Me.cmdCampi = New Janus.Windows.UI.CommandBars.UICommand("cmdCampi")
         Me.UiPanelManager1 = New Janus.Windows.UI.Dock.UIPanelManager(Me.components)
         Me.uiPanelMenu = New Janus.Windows.UI.Dock.UIPanel()
         Me.uiPanelMenuContainer = New Janus.Windows.UI.Dock.UIPanelInnerContainer()
@@ -78,11 +79,14 @@ Partial Class frmMain
         Me.cmdInfo.Key = "cmdInfo"
         Me.cmdInfo.Name = "cmdInfo"
         Me.cmdInfo.Text = "Informazioni"
+        Me.cmdCampi.Key = "cmdCampi"
+        Me.cmdCampi.Name = "cmdCampi"
+        Me.cmdCampi.Text = "Campi"
         '
         'UiCommandBar1
         '
         Me.UiCommandBar1.CommandManager = Me.commandManager
-        Me.UiCommandBar1.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdFile, Me.cmdUtente, Me.cmdInfo})
+        Me.UiCommandBar1.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdFile, Me.cmdUtente, Me.cmdCampi, Me.cmdInfo})
         Me.UiCommandBar1.Key = "MainMenu"
         Me.UiCommandBar1.Name = "UiCommandBar1"
         Me.UiCommandBar1.RowIndex = 0
@@ -91,7 +95,7 @@ Partial Class frmMain
         'commandManager
         '
         Me.commandManager.CommandBars.AddRange(New Janus.Windows.UI.CommandBars.UICommandBar() {Me.UiCommandBar1})
-        Me.commandManager.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdFile, Me.cmdBackup, Me.cmdConnessione, Me.cmdPrevisione, Me.cmdEsci, Me.cmdUtente, Me.cmdInfo})
+        Me.commandManager.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdFile, Me.cmdBackup, Me.cmdConnessione, Me.cmdPrevisione, Me.cmdEsci, Me.cmdUtente, Me.cmdCampi, Me.cmdInfo})
         Me.commandManager.ContainerControl = Me
         Me.commandManager.Id = New System.Guid("8e6f0c52-3f0b-4a57-9d1e-5b7c2a4e9f10")
         Me.commandManager.TopRebar = Me.TopRebar1
@@ -180,6 +184,7 @@ Partial Class frmMain
     Friend WithEvents cmdEsci As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdUtente As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdInfo As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdCampi As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents UiPanelManager1 As Janus.Windows.UI.Dock.UIPanelManager
     Friend WithEvents uiPanelMenu As Janus.Windows.UI.Dock.UIPanel
     Friend WithEvents uiPanelMenuContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer

@@ -21,7 +21,16 @@ Public Class frmMain
 
     Private Sub ExplorerBar1_ItemClick(ByVal sender As Object, ByVal e As ItemEventArgs) Handles ExplorerBar1.ItemClick
         If TypeOf e.Item Is MainExplorerBarItem Then
-            cv.LoadObjectView(CType(e.Item, MainExplorerBarItem))
+            Dim bbi As MainExplorerBarItem = CType(e.Item, MainExplorerBarItem)
+            ' Il campo StartFilter del pulsante ("x,Campo,TypeCode;...") chiede il filtro iniziale prima di aprire la vista.
+            Using cn As New SqlClient.SqlConnection(My.Settings.CnnContact), cmd As New SqlClient.SqlCommand("SELECT StartFilter FROM dbo.MenuButtons WHERE ButtonName = @ButtonName AND ObjectName = @ObjectName", cn)
+                cmd.Parameters.AddWithValue("@ButtonName", bbi.Text)
+                cmd.Parameters.AddWithValue("@ObjectName", bbi.ObjectName)
+                cn.Open()
+                Dim sf As String = fendalia.common.DbUtil.noNull(cmd.ExecuteScalar(), "")
+                If sf <> "" Then Call New frmStartFilter().avvia(sf)
+            End Using
+            cv.LoadObjectView(bbi)
         End If
     End Sub
 
@@ -58,6 +67,8 @@ Public Class frmMain
                 If dlg.DialogResult = DialogResult.OK Then Call New ProduzioneManager(Nothing).importFilePrevisione(dlg.file)
             Case "cmdUtente"
                 MioUtente.Show()
+            Case "cmdCampi"
+                If Not cv.griglia Is Nothing Then frmShowFields.ShowDialog(cv.griglia, Me)
             Case "cmdInfo"
                 frmSplashContact.Show(Me)
                 Dim t As New Timer With {.Interval = 3000, .Enabled = True}

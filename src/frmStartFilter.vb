@@ -34,6 +34,7 @@ Public Class frmStartFilter
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Me.StartFilter1.creaSQL()
+        Me.Close()
     End Sub
 
 End Class

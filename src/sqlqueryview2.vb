@@ -42,6 +42,16 @@ Public Class SQLQueryView2
         End If
     End Function
 
+    ' On the Magazzino view the current document opens in the warehouse form; other views open FormName.
+    Public Overrides Sub Edit()
+        If Me.tableName = "Magazzino" Then
+            Call New MovimentoMagDataForm().edit(BindingSource1.Current("ID"))
+            DataProvider.Fill()
+        Else
+            MyBase.Edit()
+        End If
+    End Sub
+
     Private Sub GridEX_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridEX.DoubleClick
         Edit()
     End Sub

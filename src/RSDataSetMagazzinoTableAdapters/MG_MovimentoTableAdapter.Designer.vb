@@ -199,8 +199,25 @@ Namespace RSDataSetMagazzinoTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+            Me._commandCollection = New System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT Magazzino, DataMovimento, TipoMovimento, CausaleMovimento, TipoDocumento, DataDocumento, " & _
+                "NumeroDocumento, CodiceArticolo, DescrizioneArticolo, UM, PXC, Qta, Prezzo, Sconto1, Sconto2, Sconto3, " & _
+                "Valore, Lotto, Ubicazione, Posizione, UserIns, DtaIns, UserMod, Documento, DtaMod, ID FROM Movimento " & _
+                "WHERE (Documento = @Documento)"
+            Me._commandCollection(0).CommandType = System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New System.Data.SqlClient.SqlParameter("@Documento", System.Data.SqlDbType.BigInt, 0, "Documento"))
         End Sub
+        
+        Public Overloads Overridable Function FillByDocumento(ByVal dataTable As RSDataSetMagazzino.MovimentoDataTable, ByVal Documento As Long) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(Documento,Long)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
         
         Public Overloads Overridable Function Update(ByVal dataTable As RSDataSetMagazzino.MovimentoDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
