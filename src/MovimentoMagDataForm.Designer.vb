@@ -307,8 +307,8 @@ Partial Class MovimentoMagDataForm
         '
         'dsMovimenti
         '
-        Me.dsMovimenti.DataMember = "FK_Movimento_Documento"
         Me.dsMovimenti.DataSource = Me.dsTestata
+        Me.dsMovimenti.DataMember = "FK_Movimento_Documento"
         '
         'DocumentoTableAdapter
         '

@@ -66,7 +66,8 @@ Public Class MovimentoMagDataForm
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If MsgBox("Attenzione confermi le modifiche?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            ' The header is saved before the lines.
+            ' The header is saved before the lines; the values the fields wrote to it are committed first.
+            Me.dsTestata.EndEdit()
             DocumentoTableAdapter.Update(RSDataSetMagazzino.Documento)
 
             Dim dr As RSDataSetMagazzino.DocumentoRow = Me.dsTestata.Current.row

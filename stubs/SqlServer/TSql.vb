@@ -30,7 +30,8 @@ Namespace SqlServerStandIn
     Public Module TSql
         Private ReadOnly Stops As String() = {"WHERE", "GROUP", "ORDER", "HAVING", "UNION", "ON", "INNER", "LEFT", "RIGHT", "FULL", "CROSS", "JOIN", "OUTER", "SET", "LIMIT", "WITH", "EXCEPT", "INTERSECT", "FROM"}
         Private ReadOnly TextTypes As String() = {"char", "varchar", "nchar", "nvarchar", "text", "ntext", "uniqueidentifier", "xml", "sysname"}
-        Public Const NowSql As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
+        ' Whole seconds: a datetime goes to the client in 1/300 s and comes back (e.g. in an update's WHERE) as the same text only then.
+        Public Const NowSql As String = "strftime('%Y-%m-%d %H:%M:%S.000','now','localtime')"
 
         Public Function Tokenize(s As String) As List(Of Tok)
             Dim r As New List(Of Tok), i = 0, n = s.Length

@@ -14,6 +14,7 @@ Namespace Janus.Windows.GridEX
         Friend ReadOnly View As DataGridView = NewView()
         Private ReadOnly _childView As DataGridView = NewView()
         Private ReadOnly _moreViews As New List(Of DataGridView)
+        Private ReadOnly _newRow As New Button With {.Text = "+ nuova riga", .Dock = DockStyle.Bottom, .Height = 22, .FlatStyle = FlatStyle.Flat, .Visible = False, .TabStop = False}
         Private _dataSource As Object
         Private _dataMember As String = ""
         Private _root As GridEXTable
@@ -21,7 +22,7 @@ Namespace Janus.Windows.GridEX
         Private _layoutXml As XElement
         Private _initializing As Boolean
         Private _list As IBindingList
-        Private _bs As BindingSource
+        Private _bs, _parentBs As BindingSource
         Private _edited As Boolean
         Private _deleting As GridEXRow
         Private _hierarchical As Boolean
@@ -41,6 +42,9 @@ Namespace Janus.Windows.GridEX
         Public Sub New()
             Layouts = New GridEXLayoutCollection(Me)
             _split.Panel1.Controls.Add(View)
+            _split.Panel1.Controls.Add(_newRow)
+            AddHandler _newRow.Click, Sub(s, e) AddNewRow()
+            CType(View, GridView).AddRow = AddressOf AddNewRow
             _split.Panel2.Controls.Add(_childView)
             _split.Panel2Collapsed = True
             Controls.Add(_split)
@@ -85,9 +89,17 @@ Namespace Janus.Windows.GridEX
                 .BackgroundColor = SystemColors.Window, .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2}
         End Function
 
-        ''' <summary>Mono's DataGridView removes the selected rows on Delete without raising UserDeletingRow: this view raises it and keeps cancelled rows.</summary>
+        ''' <summary>Mono's DataGridView removes the selected rows on Delete without raising UserDeletingRow: this view raises it and keeps cancelled rows.
+        ''' Insert, or Down on the last row, adds a row through AddRow.</summary>
         Private Class GridView
             Inherits DataGridView
+            Friend AddRow As Func(Of Boolean)
+
+            Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+                If AddRow IsNot Nothing AndAlso (keyData = Keys.Insert OrElse keyData = Keys.Down AndAlso Not TypeOf EditingControl Is ComboBox AndAlso
+                   (CurrentCell Is Nothing OrElse CurrentCell.RowIndex = Rows.Count - 1)) AndAlso AddRow() Then Return True
+                Return MyBase.ProcessCmdKey(msg, keyData)
+            End Function
 
             Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
                 If e.KeyData <> Keys.Delete OrElse Not AllowUserToDeleteRows OrElse IsCurrentCellInEditMode Then
@@ -138,7 +150,7 @@ Namespace Janus.Windows.GridEX
         End Property
 
         Private Sub UpdateFlags()
-            View.AllowUserToAddRows = _allowAddNew = InheritableBoolean.True
+            _newRow.Visible = _allowAddNew = InheritableBoolean.True ' Mono's own new-row loses cells and throws: AddNewRow adds rows instead
             View.AllowUserToDeleteRows = _allowDelete = InheritableBoolean.True
             View.ReadOnly = _allowEdit = InheritableBoolean.False
             _childView.ReadOnly = View.ReadOnly
@@ -327,11 +339,14 @@ Namespace Janus.Windows.GridEX
                 RemoveHandler _bs.DataSourceChanged, AddressOf Source_Changed
                 RemoveHandler _bs.DataMemberChanged, AddressOf Source_Changed
             End If
+            If _parentBs IsNot Nothing Then RemoveHandler _parentBs.ListChanged, AddressOf Parent_ListChanged
             _bs = TryCast(_dataSource, BindingSource)
+            _parentBs = If(_bs Is Nothing, Nothing, TryCast(_bs.DataSource, BindingSource))
             If _bs IsNot Nothing Then
                 AddHandler _bs.DataSourceChanged, AddressOf Source_Changed
                 AddHandler _bs.DataMemberChanged, AddressOf Source_Changed
             End If
+            If _parentBs IsNot Nothing Then AddHandler _parentBs.ListChanged, AddressOf Parent_ListChanged
             View.DataSource = Nothing
             View.DataSource = _dataSource
             View.DataMember = _dataMember ' after DataSource: Mono's grid drops a member set before its source
@@ -361,6 +376,15 @@ Namespace Janus.Windows.GridEX
             If _list IsNot Nothing Then AddHandler _list.ListChanged, AddressOf List_Changed
         End Sub
 
+        ''' <summary>Mono's BindingSource on a relation of a parent BindingSource that was empty keeps an empty list when the parent
+        ''' gets rows (and ignores its member set again to the same name): setting the member anew binds it to the relation.</summary>
+        Private Sub Parent_ListChanged(sender As Object, e As EventArgs)
+            If _bs Is Nothing OrElse _bs.DataMember = "" OrElse TypeOf _bs.List Is DataView OrElse _parentBs.Current Is Nothing Then Return
+            Dim m As String = _bs.DataMember
+            _bs.DataMember = ""
+            _bs.DataMember = m
+        End Sub
+
         Private Sub Source_Changed(sender As Object, e As EventArgs)
             EnsureStructure(False)
         End Sub
@@ -371,7 +395,19 @@ Namespace Janus.Windows.GridEX
                 EnsureStructure(False)
                 ShowChildRows()
             End If
+            ' Mono's DataView tells of a new row committed by one more ItemAdded, after which the view shows a row too many.
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf SyncRows))
             InvalidateAll()
+        End Sub
+
+        Private Sub SyncRows()
+            Dim cm As CurrencyManager = Manager()
+            If cm Is Nothing OrElse View.Rows.Count = cm.Count Then Return
+            Dim cell As Point = View.CurrentCellAddress
+            Dim scroll As Integer = View.HorizontalScrollingOffset
+            Refetch()
+            If cell.X >= 0 AndAlso cell.Y >= 0 AndAlso cell.Y < View.Rows.Count Then View.CurrentCell = View.Rows(cell.Y).Cells(cell.X)
+            View.HorizontalScrollingOffset = scroll
         End Sub
 
         Private Sub InvalidateAll()
@@ -526,6 +562,36 @@ Namespace Janus.Windows.GridEX
             View.EndEdit()
             Dim cm As CurrencyManager = Manager()
             If cm IsNot Nothing AndAlso cm.Count > 0 Then cm.EndCurrentEdit()
+        End Sub
+
+        ''' <summary>Commits the current row, adds one to the bound list and puts the current cell on it, so typing edits it.</summary>
+        Friend Function AddNewRow() As Boolean
+            Dim cm As CurrencyManager = Manager()
+            If cm Is Nothing OrElse _root Is Nothing OrElse _allowAddNew <> InheritableBoolean.True OrElse View.ReadOnly Then Return False
+            UpdateData()
+            Dim n As Integer = cm.Count
+            Try
+                If _bs IsNot Nothing Then _bs.AddNew() Else cm.AddNew()
+            Catch ex As ArgumentException When cm.Count > n
+                ' Mono's BindingSource adds a second time the row that an AddingNew handler already added to the list
+            End Try
+            If cm.Count <= n Then Return False
+            cm.Position = cm.Count - 1
+            Dim c As DataGridViewColumn = View.Columns.Cast(Of DataGridViewColumn).Where(Function(x) x.Visible AndAlso Not x.ReadOnly).OrderBy(Function(x) x.DisplayIndex).FirstOrDefault()
+            If c IsNot Nothing AndAlso cm.Position < View.Rows.Count Then View.CurrentCell = View.Rows(cm.Position).Cells(c.Index)
+            View.Focus()
+            Return True
+        End Function
+
+        ''' <summary>Leaving the grid commits the row being edited (a new row goes into the list).</summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            If _allowAddNew = InheritableBoolean.True Then
+                Try
+                    UpdateData()
+                Catch ex As Exception
+                End Try
+            End If
+            MyBase.OnLeave(e)
         End Sub
 
         Public Function GetRow() As GridEXRow
