@@ -143,6 +143,7 @@ Partial Class frmMain
         '
         'uiPanelView
         '
+        Me.uiPanelView.CaptionVisible = Janus.Windows.UI.InheritableBoolean.[False]
         Me.uiPanelView.InnerContainer = Me.uiPanelViewContainer
         Me.uiPanelView.Name = "uiPanelView"
         Me.uiPanelView.Text = "View"
