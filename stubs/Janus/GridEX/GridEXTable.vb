@@ -379,6 +379,8 @@ Namespace Janus.Windows.GridEX
                 If dr IsNot Nothing Then
                     If dr.Table.Columns.Contains(Column.DataMember) Then
                         If dr.RowState = DataRowState.Deleted Then Return dr(Column.DataMember, DataRowVersion.Original)
+                        ' A cell of a row still being added has no value yet.
+                        If dr.RowState = DataRowState.Detached AndAlso IsDBNull(dr(Column.DataMember)) Then Return Nothing
                         Return dr(Column.DataMember)
                     End If
                 Else
