@@ -35,18 +35,14 @@ Public Class DistintaTests
         Return CStr(StandIn.Scalar("SELECT group_concat(id_articolo || ':' || seq, ' ') FROM (SELECT N.id_articolo, N.seq FROM Rs_Nodi_Distinta N JOIN Rs_Distinta D ON D.id_nodo_fk = N.id_padre_fk WHERE D.codice = @p0 ORDER BY N.seq)", gruppo))
     End Function
 
-    Private Function Flag(sql As String, codice As String) As String
-        Return CStr(StandIn.Scalar(sql, codice))
-    End Function
-
     <Fact>
     Public Sub AnImportGivesTheBillsTheirNodesAndTheArticleLinks()
         Importa({"A1" & k, "Kit", "GA" & k, "L" & k, "P" & k}, {"A2" & k, "Kit", "GA" & k, "L" & k, "P" & k}, {"A3" & k, "Kit", "GB" & k, "L" & k, ""})
         Assert.Equal("GA" & k & ":0 L" & k & ":10 P" & k & ":20 760690719:30", Nodi("GA" & k))
         Assert.Equal("GB" & k & ":0 L" & k & ":10 760690719:20", Nodi("GB" & k))
-        Assert.Equal("True", Flag("SELECT flg_nuovo FROM Rs_Distinta WHERE codice = @p0", "GA" & k))
-        Assert.Equal("GA" & k, Flag("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo = @p0", "A2" & k))
-        Assert.Equal("Penna", Flag("SELECT descrizione FROM Rs_An_Distinta WHERE codice = @p0", "P" & k))
+        Assert.Equal("True", StandIn.Testo("SELECT flg_nuovo FROM Rs_Distinta WHERE codice = @p0", "GA" & k))
+        Assert.Equal("GA" & k, StandIn.Testo("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo = @p0", "A2" & k))
+        Assert.Equal("Penna", StandIn.Testo("SELECT descrizione FROM Rs_An_Distinta WHERE codice = @p0", "P" & k))
     End Sub
 
     <Fact>
@@ -54,13 +50,13 @@ Public Class DistintaTests
         Importa({"A1" & k, "Kit", "GA" & k, "L" & k, "P" & k}, {"A3" & k, "Kit", "GB" & k, "L" & k, ""})
         Importa({"A1" & k, "Kit", "GA" & k, "L" & k, "Q" & k}, {"A3" & k, "Kit", "GC" & k, "L" & k, ""})
         Assert.Equal("GA" & k & ":0 L" & k & ":10 Q" & k & ":20 760690719:30", Nodi("GA" & k))
-        Assert.Equal("True", Flag("SELECT flg_modifica FROM Rs_Distinta WHERE codice = @p0", "GA" & k))
-        Assert.Equal("False", Flag("SELECT flg_modifica FROM Rs_Distinta WHERE codice = @p0", "GB" & k))
+        Assert.Equal("True", StandIn.Testo("SELECT flg_modifica FROM Rs_Distinta WHERE codice = @p0", "GA" & k))
+        Assert.Equal("False", StandIn.Testo("SELECT flg_modifica FROM Rs_Distinta WHERE codice = @p0", "GB" & k))
         Assert.Equal("GA" & k & ":0 L" & k & ":10 P" & k & ":20 760690719:30", CStr(StandIn.Scalar(
             "SELECT group_concat(id_articolo || ':' || seq, ' ') FROM (SELECT S.id_articolo, S.seq FROM Rs_Nodi_Distinta_Storico S JOIN Rs_Distinta D ON D.id_nodo_fk = S.id_padre_fk WHERE D.codice = @p0 ORDER BY S.seq)", "GA" & k)))
         ' The article moved to another group: its old link is kept in the history.
-        Assert.Equal("GC" & k, Flag("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo = @p0", "A3" & k))
-        Assert.Equal("GB" & k, Flag("SELECT codice_libretto FROM Rs_Articolo_Distinta_Storico WHERE codice_articolo = @p0", "A3" & k))
+        Assert.Equal("GC" & k, StandIn.Testo("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo = @p0", "A3" & k))
+        Assert.Equal("GB" & k, StandIn.Testo("SELECT codice_libretto FROM Rs_Articolo_Distinta_Storico WHERE codice_articolo = @p0", "A3" & k))
     End Sub
 
     ' Opens the view as the menu does (SQL "OB" or another) and returns the codes it shows.
@@ -123,6 +119,6 @@ Public Class DistintaTests
         Assert.Equal(3.5, valore)
         Assert.Equal(CStr(3.5 + 2 * 0.04), prezzo)
         Assert.True(resta)
-        Assert.Equal("True", Flag("SELECT flgCanc FROM Rs_Distinta WHERE codice = @p0", "GA" & k))
+        Assert.Equal("True", StandIn.Testo("SELECT flgCanc FROM Rs_Distinta WHERE codice = @p0", "GA" & k))
     End Sub
 End Class

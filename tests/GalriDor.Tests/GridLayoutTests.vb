@@ -24,45 +24,17 @@ Public Class GridLayoutTests
         StandIn.Scalar("DELETE FROM MenuGroups WHERE ID = @p0", gruppo)
     End Sub
 
-    ' Starts frmMain (its default instance, which the views call) and opens the view from its menu.
+    ' Opens the view from frmMain's menu; frmMain is the default instance, which the views call.
     Private Function Apri() As frmMain
         Dim f As frmMain = Nothing
-        ' A first Gui.Run right after the UI thread starts can run on the calling thread; the views reach
-        ' frmMain's default instance, which is per thread, so one call goes before it.
-        Gui.Run(Sub() Application.DoEvents())
-        Gui.Run(Sub()
-                    f = GalriDor.My.MyProject.Forms.frmMain
-                    f.Show()
-                    Application.DoEvents()
-                End Sub)
-        Riapri(f)
+        Gui.ApriVista(Of GridExView2)(voce)
+        Gui.Run(Sub() f = GalriDor.My.MyProject.Forms.frmMain)
         Return f
     End Function
-
-    Private Sub Riapri(ByVal f As frmMain)
-        Gui.Run(Sub()
-                    f.ExplorerBar1.Controls.OfType(Of Button)().Single(Function(b) b.Text = voce).PerformClick()
-                    Application.DoEvents()
-                End Sub)
-    End Sub
 
     Private Shared Function Griglia(ByVal f As frmMain) As Janus.Windows.GridEX.GridEX
         Return f.uiPanelViewContainer.Controls.OfType(Of GridExView2)().Single().GridEX
     End Function
-
-    ' Clicks a command of the main window's bar, e.g. "Impostazioni", "Salva".
-    Private Shared Sub Comando(ByVal f As frmMain, ByVal ParamArray testi() As String)
-        Gui.Run(Sub()
-                    Dim items As ToolStripItemCollection = f.UiCommandBar1.Items
-                    Dim it As ToolStripItem = Nothing
-                    For Each t In testi
-                        it = items.Cast(Of ToolStripItem)().First(Function(x) x.Text = t)
-                        If TypeOf it Is ToolStripDropDownItem Then items = CType(it, ToolStripDropDownItem).DropDownItems
-                    Next
-                    it.PerformClick()
-                    Application.DoEvents()
-                End Sub)
-    End Sub
 
     Private Shared Function Visibile(ByVal f As frmMain, ByVal colonna As String) As Boolean
         Dim v As Boolean
@@ -75,15 +47,8 @@ Public Class GridLayoutTests
     End Sub
 
     Private Function LayoutDi(ByVal utente As String) As String
-        Return CStr(StandIn.Scalar("SELECT Layout FROM Layout WHERE Form = @p0 AND Utente = @p1 AND layout_key = 'Default'", voce, utente))
+        Return StandIn.Testo("SELECT Layout FROM Layout WHERE Form = @p0 AND Utente = @p1 AND layout_key = 'Default'", voce, utente)
     End Function
-
-    Private Shared Sub Chiudi(ByVal f As frmMain)
-        Gui.Run(Sub()
-                    f.Close()
-                    f.Dispose()
-                End Sub)
-    End Sub
 
     <Fact>
     Public Sub ASavedLayoutComesBackWhenTheViewReopens()
@@ -91,14 +56,14 @@ Public Class GridLayoutTests
         Try
             Assert.True(Visibile(f, "Tag"))
             Nascondi(f, "Tag", True)
-            Comando(f, "Impostazioni", "Salva")
+            Gui.Comando("Impostazioni", "Salva")
             Assert.Contains("Tag", LayoutDi(Environment.UserName))
             Nascondi(f, "Tag", False)
-            Riapri(f)
+            Gui.ApriVista(Of GridExView2)(voce)
             Assert.False(Visibile(f, "Tag"))
             Assert.True(Visibile(f, "Descrizione"))
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 
@@ -107,19 +72,19 @@ Public Class GridLayoutTests
         Dim f = Apri()
         Try
             Nascondi(f, "Sequenza", True)
-            Comando(f, "Impostazioni", "Salva")
+            Gui.Comando("Impostazioni", "Salva")
             Dim altro = LayoutDi(Environment.UserName)
             StandIn.Scalar("INSERT INTO Layout (ID, Utente, UserIns, DtaIns, Form, NomeObj, Layout, layout_key) VALUES (@p0, 'altro', 'altro', GETDATE(), @p1, 'GridEX', @p2, 'Default')",
                            Guid.NewGuid(), voce, altro)
             Nascondi(f, "Sequenza", False)
             Nascondi(f, "Tag", True)
-            Comando(f, "Impostazioni", "Salva")
+            Gui.Comando("Impostazioni", "Salva")
             Assert.Equal(altro, LayoutDi("altro"))
-            Riapri(f)
+            Gui.ApriVista(Of GridExView2)(voce)
             Assert.True(Visibile(f, "Sequenza"))
             Assert.False(Visibile(f, "Tag"))
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 
@@ -128,13 +93,13 @@ Public Class GridLayoutTests
         Dim f = Apri()
         Try
             Nascondi(f, "Descrizione", True)
-            Comando(f, "Impostazioni", "Salva")
+            Gui.Comando("Impostazioni", "Salva")
             StandIn.Scalar("UPDATE Layout SET Utente = 'Default' WHERE Form = @p0 AND Utente = @p1", voce, Environment.UserName)
             Nascondi(f, "Descrizione", False)
-            Riapri(f)
+            Gui.ApriVista(Of GridExView2)(voce)
             Assert.False(Visibile(f, "Descrizione"))
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 
@@ -151,24 +116,24 @@ Public Class GridLayoutTests
                                 d.OK_Button.PerformClick()
                                 Return True
                             End Function)
-                Comando(f, "Impostazioni", "Salva con nome")
+                Gui.Comando("Impostazioni", "Salva con nome")
             Next
             Nascondi(f, "Tag", True)
-            Comando(f, "Impostazioni", "Salva")
+            Gui.Comando("Impostazioni", "Salva")
             Dim elenco = Function() f.lstViste.Items.Cast(Of FolderView)().Select(Function(v) v.ViewName).ToArray()
             Gui.Run(Sub()
                         Assert.Equal({"Vista conTag", "Vista senzaTag"}, elenco())
                         f.lstViste.SelectedIndex = 0
                     End Sub)
             Assert.True(Visibile(f, "Tag"))
-            Comando(f, "Impostazioni", "Elimina layout")
+            Gui.Comando("Impostazioni", "Elimina layout")
             Gui.Run(Sub() Assert.Equal({"Vista senzaTag"}, elenco()))
             Assert.False(Visibile(f, "Tag"))
-            Comando(f, "Impostazioni", "Carica layout da Db")
+            Gui.Comando("Impostazioni", "Carica layout da Db")
             Gui.Run(Sub() Assert.Equal({"Vista conTag", "Vista senzaTag"}, elenco()))
             Assert.Empty(Gui.Messages)
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 
@@ -186,7 +151,7 @@ Public Class GridLayoutTests
                             d.btnChiudi.PerformClick()
                             Return True
                         End Function)
-            Comando(f, "Formattazione", "Formatta Condizioni")
+            Gui.Comando("Formattazione", "Formatta Condizioni")
             Gui.Run(Sub()
                         Dim g = Griglia(f)
                         Dim dgv = g.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First(Function(d) d.Columns.Contains("Descrizione"))
@@ -198,7 +163,7 @@ Public Class GridLayoutTests
                         Assert.Equal({False, True, False}, {grassetto(0), grassetto(1), grassetto(2)})
                     End Sub)
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 End Class

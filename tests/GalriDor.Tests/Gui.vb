@@ -44,6 +44,43 @@ Public Class Gui
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 
+    ' Shows frmMain's default instance (the one the views call) and clicks its menu item; returns the view it opened.
+    Public Shared Function ApriVista(Of T As Control)(ByVal voce As String) As T
+        Dim v As T = Nothing
+        Run(Sub()
+                Dim f = GalriDor.My.MyProject.Forms.frmMain
+                f.Show()
+                Application.DoEvents()
+                f.ExplorerBar1.Controls.OfType(Of Button)().First(Function(b) b.Text = voce).PerformClick()
+                Application.DoEvents()
+                v = f.uiPanelViewContainer.Controls.OfType(Of T)().Single()
+            End Sub)
+        Return v
+    End Function
+
+    ' Clicks the main window's command found by its captions in the bar, e.g. "Impostazioni", "Salva".
+    Public Shared Sub Comando(ByVal ParamArray testi() As String)
+        Run(Sub()
+                Dim items As ToolStripItemCollection = GalriDor.My.MyProject.Forms.frmMain.UiCommandBar1.Items
+                Dim it As ToolStripItem = Nothing
+                For Each t In testi
+                    it = items.Cast(Of ToolStripItem)().First(Function(x) x.Text = t)
+                    If TypeOf it Is ToolStripDropDownItem Then items = CType(it, ToolStripDropDownItem).DropDownItems
+                Next
+                it.PerformClick()
+                Application.DoEvents()
+            End Sub)
+    End Sub
+
+    ' Closes the windows a test opened: the main window, reports and dialogs.
+    Public Shared Sub Chiudi()
+        Run(Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot host).ToList()
+                    f.Close()
+                Next
+            End Sub)
+    End Sub
+
     ' The next open form for which the handler returns True is answered by it.
     Public Shared Sub OnShown(ByVal handler As Func(Of Form, Boolean))
         SyncLock answers

@@ -31,22 +31,6 @@ Public Class OrdiniProduzioneTests
         Return id
     End Function
 
-    ' frmMain with the menu button clicked; the view it opened.
-    Private Shared Function ApriVista(ByRef f As frmMain) As OrdineProduzioneView
-        Dim main As frmMain = Nothing, v As OrdineProduzioneView = Nothing
-        Gui.Run(Sub() Application.DoEvents())
-        Gui.Run(Sub()
-                    main = GalriDor.My.MyProject.Forms.frmMain
-                    main.Show()
-                    Application.DoEvents()
-                    main.ExplorerBar1.Controls.OfType(Of Button)().First(Function(b) b.Text = "Ordini di produzione").PerformClick()
-                    Application.DoEvents()
-                    v = main.uiPanelViewContainer.Controls.OfType(Of OrdineProduzioneView)().Single()
-                End Sub)
-        f = main
-        Return v
-    End Function
-
     Private Shared Function Vista(v As OrdineProduzioneView) As DataGridView
         Return CType(GetType(Janus.Windows.GridEX.GridEX).GetField("View", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(v.GridEX), DataGridView)
     End Function
@@ -63,26 +47,11 @@ Public Class OrdiniProduzioneTests
         Throw New Exception("order " & id & " not in the grid")
     End Function
 
-    Private Shared Sub Chiudi(f As frmMain)
-        Gui.Run(Sub()
-                    For Each p In Application.OpenForms.OfType(Of frmProduzione)().ToList()
-                        p.Close()
-                    Next
-                    f.Close()
-                    f.Dispose()
-                End Sub)
-    End Sub
-
-    Private Shared Function Valore(sql As String, ParamArray p() As Object) As String
-        Return Convert.ToString(StandIn.Scalar(sql, p))
-    End Function
-
     <Fact>
     Public Sub TickingStampaInTheGridWritesItAtOnce()
         Dim num As String = Nothing
         Dim id = NuovoOrdine(1, "12", 10, num)
-        Dim f As frmMain = Nothing
-        Dim v = ApriVista(f)
+        Dim v = Gui.ApriVista(Of OrdineProduzioneView)("Ordini di produzione")
         Try
             Gui.Run(Sub()
                         Dim r = Seleziona(v, id)
@@ -91,10 +60,10 @@ Public Class OrdiniProduzioneTests
                         GetType(Janus.Windows.GridEX.GridEX).GetMethod("View_CellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v.GridEX,
                             {dgv, New DataGridViewCellMouseEventArgs(c, r, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
                     End Sub)
-            Assert.Equal("1", Valore("SELECT StampaCartacea FROM Rs_Ordine_Produzione WHERE id = @p0", id))
-            Assert.Equal("0", Valore("SELECT ConfMan FROM Rs_Ordine_Produzione WHERE id = @p0", id))
+            Assert.Equal("1", StandIn.Testo("SELECT StampaCartacea FROM Rs_Ordine_Produzione WHERE id = @p0", id))
+            Assert.Equal("0", StandIn.Testo("SELECT ConfMan FROM Rs_Ordine_Produzione WHERE id = @p0", id))
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 
@@ -103,32 +72,27 @@ Public Class OrdiniProduzioneTests
         Dim n12 As String = Nothing, n35 As String = Nothing
         Dim id12 = NuovoOrdine(3, "12", 10, n12), id35 = NuovoOrdine(3, "35", 5, n35)
         Dim bolla = CInt(StandIn.Scalar("SELECT Contatore FROM Contatori WHERE Tipo = 'BOLLA_RS'")) + 1
-        Dim f As frmMain = Nothing
-        ApriVista(f)
+        Gui.ApriVista(Of OrdineProduzioneView)("Ordini di produzione")
         Dim righe As DataTable = Nothing
         Try
             ' Not only line 35; then Yes to numbering the orders.
             Gui.MessageAnswers.Enqueue("No")
             Gui.MessageAnswers.Enqueue("Yes")
-            Gui.Run(Sub()
-                        f.UiCommandBar1.Items.Cast(Of ToolStripItem)().First(Function(x) x.Text = "Crea DDT").PerformClick()
-                        Application.DoEvents()
-                        righe = Application.OpenForms.OfType(Of frmProduzione)().Single().myReport.DataSource.Tables(0)
-                    End Sub)
+            Gui.Comando("Crea DDT")
+            Gui.Run(Sub() righe = Application.OpenForms.OfType(Of frmProduzione)().Single().myReport.DataSource.Tables(0))
             Assert.Contains("Si vuole impostare il numero DDT " & bolla & " agli ordini con stato 'DA CONSEGNARE' " & vbCrLf & "e segnarli come 'CONSEGNATI' ?", Gui.Messages)
             Assert.Contains(righe.Rows.Cast(Of DataRow), Function(r) CStr(r("descrizione")) = "RIF.KIT. K" & id12 & " - DIST. " & id12 & "/2024")
             Assert.Contains(righe.Rows.Cast(Of DataRow), Function(r) CStr(r("descrizione")) = "Dado" AndAlso CInt(r("qtaSacchetto")) = 30)
-            Assert.Equal(bolla & " 4 4", Valore("SELECT O.Bolla || ' ' || O.stato || ' ' || P.stato_produzione FROM Rs_Ordine_Produzione O JOIN Rs_Produzione_Ixrolix P ON P.id_ordine_produzione_rs = O.id WHERE O.id = @p0", id12))
-            Assert.Equal(" 3 3", Valore("SELECT COALESCE(O.Bolla, '') || ' ' || O.stato || ' ' || P.stato_produzione FROM Rs_Ordine_Produzione O JOIN Rs_Produzione_Ixrolix P ON P.id_ordine_produzione_rs = O.id WHERE O.id = @p0", id35))
+            Assert.Equal(bolla & " 4 4", StandIn.Testo("SELECT O.Bolla || ' ' || O.stato || ' ' || P.stato_produzione FROM Rs_Ordine_Produzione O JOIN Rs_Produzione_Ixrolix P ON P.id_ordine_produzione_rs = O.id WHERE O.id = @p0", id12))
+            Assert.Equal(" 3 3", StandIn.Testo("SELECT COALESCE(O.Bolla, '') || ' ' || O.stato || ' ' || P.stato_produzione FROM Rs_Ordine_Produzione O JOIN Rs_Produzione_Ixrolix P ON P.id_ordine_produzione_rs = O.id WHERE O.id = @p0", id35))
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 
     ' Opens the order form with a double click on the order's row; act answers it.
     Private Shared Sub Edita(id As Integer, act As Func(Of OrdineDataForm, Boolean))
-        Dim f As frmMain = Nothing
-        Dim v = ApriVista(f)
+        Dim v = Gui.ApriVista(Of OrdineProduzioneView)("Ordini di produzione")
         Gui.OnShown(Function(frm) TypeOf frm Is OrdineDataForm AndAlso act(CType(frm, OrdineDataForm)))
         Try
             Gui.Run(Sub()
@@ -136,7 +100,7 @@ Public Class OrdiniProduzioneTests
                         GetType(OrdineProduzioneView).GetMethod("GridEX_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v, {v.GridEX, EventArgs.Empty})
                     End Sub)
         Finally
-            Chiudi(f)
+            Gui.Chiudi()
         End Try
     End Sub
 
@@ -151,9 +115,9 @@ Public Class OrdiniProduzioneTests
                       frm.btnConferma.PerformClick()
                       Return True
                   End Function)
-        Assert.Equal("3 3", Valore("SELECT O.stato || ' ' || P.stato_produzione FROM Rs_Ordine_Produzione O JOIN Rs_Produzione_Ixrolix P ON P.id_ordine_produzione_rs = O.id WHERE O.id = @p0", id))
-        Assert.Equal("CM0003 MG000", Valore("SELECT CausaleDocumento || ' ' || Magazzino FROM Documento WHERE NumeroRiferimento = @p0", "ORD_PROD_" & id))
-        Assert.Equal("D" & id & ":-10 V" & id & ":-10", Valore("SELECT group_concat(CodiceArticolo || ':' || Qta, ' ') FROM (SELECT M.CodiceArticolo, M.Qta FROM Movimento M JOIN Documento D ON D.ID = M.Documento WHERE D.NumeroRiferimento = @p0 ORDER BY M.CodiceArticolo)", "ORD_PROD_" & id))
+        Assert.Equal("3 3", StandIn.Testo("SELECT O.stato || ' ' || P.stato_produzione FROM Rs_Ordine_Produzione O JOIN Rs_Produzione_Ixrolix P ON P.id_ordine_produzione_rs = O.id WHERE O.id = @p0", id))
+        Assert.Equal("CM0003 MG000", StandIn.Testo("SELECT CausaleDocumento || ' ' || Magazzino FROM Documento WHERE NumeroRiferimento = @p0", "ORD_PROD_" & id))
+        Assert.Equal("D" & id & ":-10 V" & id & ":-10", StandIn.Testo("SELECT group_concat(CodiceArticolo || ':' || Qta, ' ') FROM (SELECT M.CodiceArticolo, M.Qta FROM Movimento M JOIN Documento D ON D.ID = M.Documento WHERE D.NumeroRiferimento = @p0 ORDER BY M.CodiceArticolo)", "ORD_PROD_" & id))
     End Sub
 
     <Fact>
@@ -179,6 +143,6 @@ Public Class OrdiniProduzioneTests
         Assert.Equal({"4 3", "4 3", "2 3"}, righe.Rows.Cast(Of DataRow).Select(Function(r) r("TotCassetto") & " " & r("TotScatole")).ToArray())
         Dim simbolo = CStr(righe.Rows(0)("Simbolo"))
         Assert.NotEqual("", simbolo)
-        Assert.Equal(simbolo & " K" & id, Valore("SELECT simbolo || ' ' || codice_articolo FROM Rs_Ordine_Produzione_stampa WHERE id_ordine_produzione_dk = @p0", id))
+        Assert.Equal(simbolo & " K" & id, StandIn.Testo("SELECT simbolo || ' ' || codice_articolo FROM Rs_Ordine_Produzione_stampa WHERE id_ordine_produzione_dk = @p0", id))
     End Sub
 End Class

@@ -20,33 +20,6 @@ Public Class ProduzioneTests
         Next
     End Function
 
-    Private Shared Iterator Function Voci(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        For Each i As ToolStripItem In items
-            Yield i
-            If TypeOf i Is ToolStripDropDownItem Then
-                For Each j In Voci(CType(i, ToolStripDropDownItem).DropDownItems)
-                    Yield j
-                Next
-            End If
-        Next
-    End Function
-
-    ' Clicks the command with that text, a bar button before a menu item.
-    Private Shared Sub Comando(f As Form, testo As String)
-        Dim bars = Tutti(f).OfType(Of ToolStrip)().ToList()
-        bars.SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).Concat(bars.SelectMany(Function(t) Voci(t.Items))).First(Function(i) i.Text = testo).PerformClick()
-    End Sub
-
-    ' The main window (the default instance, which the views call) with the menu's "Ordini fornitore" (SQL "PT") open.
-    Private Shared Function Vista(ByRef f As frmMain) As ProduzioneView
-        f = GalriDor.My.MyProject.Forms.frmMain
-        f.Show()
-        Application.DoEvents()
-        Tutti(f).OfType(Of Button)().First(Function(b) b.Text = "Ordini fornitore").PerformClick()
-        Application.DoEvents()
-        Return Tutti(f).OfType(Of ProduzioneView)().First()
-    End Function
-
     ' Answers the next file picker with the given path.
     Private Shared Sub ScegliFile(file As String)
         Gui.OnShown(Function(frm)
@@ -93,29 +66,24 @@ Public Class ProduzioneTests
         Return num & "20240110" & "1" & art.PadRight(6) & "20240201".PadRight(17) & "01" & linea & qta.ToString("000000") & "Kit".PadRight(9) & "8001234567890" & "A" & blocco & "A"
     End Function
 
-    Private Shared Function Q(sql As String, ParamArray p As Object()) As String
-        Return CStr(StandIn.Scalar(sql, p))
-    End Function
-
     <Fact>
     Public Sub AnEtiFileIsImportedThenAChangedOneSetsTheStates()
         Dim a = "A" & k & "1", b = "A" & k & "2"
         Dim f1 = Eti("P" & k & "1.ETI", Riga(a, "KA" & k.Substring(0, 4), "35", 100, " "), Riga(b, "KB" & k.Substring(0, 4), "12", 50, " "))
         Dim f2 = Eti("P" & k & "2.ETI", Riga(a, "KA" & k.Substring(0, 4), "35", 120, " "), Riga(b, "KB" & k.Substring(0, 4), "12", 50, "B"))
-        Dim f As frmMain = Nothing
         Gui.Run(Sub()
-                    Dim v = Vista(f)
+                    Dim v = Gui.ApriVista(Of ProduzioneView)("Ordini fornitore")
                     Importa(f1, False)
-                    Comando(f, "Nuovo")
-                    Assert.Equal("1|1|0|100", Q("SELECT CAST(stato AS nvarchar) + '|' + CAST(flag_nuovo AS nvarchar) + '|' + CAST(stato_produzione AS nvarchar) + '|' + CAST(qta AS nvarchar) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+                    Gui.Comando("Nuovo")
+                    Assert.Equal("1|1|0|100", StandIn.Testo("SELECT CAST(stato AS nvarchar) + '|' + CAST(flag_nuovo AS nvarchar) + '|' + CAST(stato_produzione AS nvarchar) + '|' + CAST(qta AS nvarchar) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
                     Importa(f2, False)
-                    Comando(f, "Nuovo")
-                    f.Close()
+                    Gui.Comando("Nuovo")
+                    Gui.Chiudi()
                 End Sub)
-        Assert.Equal("2", Q("SELECT stato FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
-        Assert.Equal("120", Q("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
-        Assert.Equal("3", Q("SELECT stato FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", b))
-        Assert.Equal("2", Q("SELECT COUNT(*) FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("2", StandIn.Testo("SELECT stato FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("120", StandIn.Testo("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("3", StandIn.Testo("SELECT stato FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", b))
+        Assert.Equal("2", StandIn.Testo("SELECT COUNT(*) FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
         Assert.Equal(2, Gui.Messages.Where(Function(m) m = "Nessuna produzione con distinta modificata").Count)
     End Sub
 
@@ -123,17 +91,16 @@ Public Class ProduzioneTests
     Public Sub AFileAlreadyImportedIsRefused()
         Dim a = "R" & k & "1"
         Dim f1 = Eti("R" & k & ".ETI", Riga(a, "KR" & k.Substring(0, 4), "12", 10, " "))
-        Dim f As frmMain = Nothing
         Gui.Run(Sub()
-                    Vista(f)
+                    Gui.ApriVista(Of ProduzioneView)("Ordini fornitore")
                     Importa(f1, False)
-                    Comando(f, "Nuovo")
+                    Gui.Comando("Nuovo")
                     Importa(f1, False)
-                    Comando(f, "Nuovo")
-                    f.Close()
+                    Gui.Comando("Nuovo")
+                    Gui.Chiudi()
                 End Sub)
         Assert.Contains("Attenzione il file è gia stato importato!", Gui.Messages)
-        Assert.Equal("1", Q("SELECT COUNT(*) FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("1", StandIn.Testo("SELECT COUNT(*) FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
     End Sub
 
     <Fact>
@@ -153,17 +120,16 @@ Public Class ProduzioneTests
         Using fs As New FileStream(p, FileMode.Create)
             wb.Write(fs)
         End Using
-        Dim f As frmMain = Nothing
         Gui.Run(Sub()
-                    Vista(f)
+                    Gui.ApriVista(Of ProduzioneView)("Ordini fornitore")
                     Importa(p, True)
-                    Comando(f, "Nuovo")
-                    f.Close()
+                    Gui.Comando("Nuovo")
+                    Gui.Chiudi()
                 End Sub)
-        Assert.Equal(ProduzioneManager.getXLSFileName("X" & k & ".XLS"), Q("SELECT filename FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
-        Assert.Equal("30", Q("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
-        Assert.Equal(lib1, Q("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo=@p0", art))
-        Assert.Equal("B" & k & ",V" & k, Q("SELECT MIN(N.id_articolo) + ',' + MAX(N.id_articolo) FROM Rs_Distinta D JOIN Rs_Nodi_Distinta N ON N.id_padre_fk=D.id_nodo_fk JOIN Rs_An_Distinta A ON A.codice=N.id_articolo WHERE D.codice=@p0 AND N.id<>N.id_padre_fk", lib1))
+        Assert.Equal(ProduzioneManager.getXLSFileName("X" & k & ".XLS"), StandIn.Testo("SELECT filename FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("30", StandIn.Testo("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal(lib1, StandIn.Testo("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo=@p0", art))
+        Assert.Equal("B" & k & ",V" & k, StandIn.Testo("SELECT MIN(N.id_articolo) + ',' + MAX(N.id_articolo) FROM Rs_Distinta D JOIN Rs_Nodi_Distinta N ON N.id_padre_fk=D.id_nodo_fk JOIN Rs_An_Distinta A ON A.codice=N.id_articolo WHERE D.codice=@p0 AND N.id<>N.id_padre_fk", lib1))
     End Sub
 
     <Fact>
@@ -180,61 +146,55 @@ Public Class ProduzioneTests
                         d.BeginInvoke(New MethodInvoker(AddressOf d.OK_Button.PerformClick))
                         Return True
                     End Function)
-        Gui.Run(Sub()
-                    Dim f = GalriDor.My.MyProject.Forms.frmMain
-                    f.Show()
-                    Application.DoEvents()
-                    Comando(f, "Import previsione produzione")
-                    f.Close()
-                End Sub)
+        Gui.Run(Sub() GalriDor.My.MyProject.Forms.frmMain.Show())
+        Gui.Comando("File", "Import previsione produzione")
+        Gui.Chiudi()
         Assert.Contains("Inserite 1 righe di previsione produzione", Gui.Messages)
-        Assert.Equal("120|100|51|", Q("SELECT CAST(qta_previsionale_uma93 AS nvarchar) + '|' + CAST(qta_da_consegnare_uma93 AS nvarchar) + '|' + CAST(settimana_prev AS nvarchar) + '|' + COALESCE(CAST(data_consegna AS nvarchar), '') FROM Rs_Previsione_Produzione_Ixrolix WHERE file_name=@p0", nome))
-        Assert.Equal("1", Q("SELECT COUNT(*) FROM Rs_TMP_Previsione_Produzione WHERE file_name=@p0", nome))
+        Assert.Equal("120|100|51|", StandIn.Testo("SELECT CAST(qta_previsionale_uma93 AS nvarchar) + '|' + CAST(qta_da_consegnare_uma93 AS nvarchar) + '|' + CAST(settimana_prev AS nvarchar) + '|' + COALESCE(CAST(data_consegna AS nvarchar), '') FROM Rs_Previsione_Produzione_Ixrolix WHERE file_name=@p0", nome))
+        Assert.Equal("1", StandIn.Testo("SELECT COUNT(*) FROM Rs_TMP_Previsione_Produzione WHERE file_name=@p0", nome))
     End Sub
 
     <Fact>
     Public Sub ProduzioneCreatesAnOrderThenRefusesTheRow()
         Dim a = "O" & k & "1"
         StandIn.Scalar("INSERT INTO Rs_Produzione_Ixrolix (num_ordine, codice_articolo, linea_produzione, qta, stato, stato_produzione, data_ins) VALUES (@p0, 'ART', '35', 5, 1, 0, GETDATE())", a)
-        Dim prima = CInt(Q("SELECT Contatore FROM Contatori WHERE Tipo='ordine_produzione'"))
-        Dim f As frmMain = Nothing
+        Dim prima = CInt(StandIn.Testo("SELECT Contatore FROM Contatori WHERE Tipo='ordine_produzione'"))
         Gui.Run(Sub()
-                    Dim v = Vista(f)
+                    Dim v = Gui.ApriVista(Of ProduzioneView)("Ordini fornitore")
                     Dim g = Tutti(v.GridEX).OfType(Of DataGridView)().First(Function(x) x.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "stato_produzione"))
                     Dim seleziona = Sub()
                                         g.ClearSelection()
                                         g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = a).Selected = True
                                     End Sub
                     seleziona()
-                    Comando(f, "Produzione")
+                    Gui.Comando("Produzione")
                     seleziona()
-                    Comando(f, "Produzione")
-                    f.Close()
+                    Gui.Comando("Produzione")
+                    Gui.Chiudi()
                 End Sub)
-        Dim id = Q("SELECT id_ordine_produzione_rs FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a)
+        Dim id = StandIn.Testo("SELECT id_ordine_produzione_rs FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a)
         Assert.Equal(prima + 1, CInt(id))
-        Assert.Equal("1|1", Q("SELECT CAST(stato AS nvarchar) + '|' + CAST(ConAccessori AS nvarchar) FROM Rs_Ordine_Produzione WHERE id=@p0", CInt(id)))
-        Assert.EndsWith("/" & Now.Year, Q("SELECT Numeratore FROM Rs_Ordine_Produzione WHERE id=@p0", CInt(id)))
-        Assert.Equal("1", Q("SELECT stato_produzione FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("1|1", StandIn.Testo("SELECT CAST(stato AS nvarchar) + '|' + CAST(ConAccessori AS nvarchar) FROM Rs_Ordine_Produzione WHERE id=@p0", CInt(id)))
+        Assert.EndsWith("/" & Now.Year, StandIn.Testo("SELECT Numeratore FROM Rs_Ordine_Produzione WHERE id=@p0", CInt(id)))
+        Assert.Equal("1", StandIn.Testo("SELECT stato_produzione FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
         Assert.Contains("Attenzione il codice " & a & " non è da produrre", Gui.Messages)
-        Assert.Equal(prima + 1, CInt(Q("SELECT Contatore FROM Contatori WHERE Tipo='ordine_produzione'")))
+        Assert.Equal(prima + 1, CInt(StandIn.Testo("SELECT Contatore FROM Contatori WHERE Tipo='ordine_produzione'")))
     End Sub
     <Fact>
     Public Sub ADeletedRowIsRemovedBySalva()
         Dim a = "D" & k & "1"
         StandIn.Scalar("INSERT INTO Rs_Produzione_Ixrolix (num_ordine, qta, stato, stato_produzione, data_ins) VALUES (@p0, 5, 1, 0, GETDATE())", a)
-        Dim f As frmMain = Nothing
         Gui.Run(Sub()
-                    Dim v = Vista(f)
+                    Dim v = Gui.ApriVista(Of ProduzioneView)("Ordini fornitore")
                     Dim g = Tutti(v.GridEX).OfType(Of DataGridView)().First(Function(x) x.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "stato_produzione"))
                     Dim r = g.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(0).Value) = a)
                     g.CurrentCell = r.Cells(0)
                     ' What the Delete key does in the grid: the view's DeletingRecord only flags the row.
                     GetType(DataGridView).GetMethod("OnUserDeletingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewRowCancelEventArgs(r)})
-                    Assert.Equal("1", Q("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
-                    Comando(f, "Salva")
-                    f.Close()
+                    Assert.Equal("1", StandIn.Testo("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+                    Gui.Comando("Salva")
+                    Gui.Chiudi()
                 End Sub)
-        Assert.Equal("0", Q("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("0", StandIn.Testo("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
     End Sub
 End Class

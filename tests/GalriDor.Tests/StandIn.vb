@@ -49,4 +49,8 @@ Public Class StandIn
             Return cmd.ExecuteScalar()
         End Using
     End Function
+
+    Public Shared Function Testo(ByVal sql As String, ParamArray values() As Object) As String
+        Return Convert.ToString(Scalar(sql, values))
+    End Function
 End Class
