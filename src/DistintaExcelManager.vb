@@ -251,20 +251,24 @@ Partial Public Class DistintaExcelManager
 
     ''' <summary>
     ''' The text of the header (index 0) and of each data row that names a GruppoLibretto, one cell
-    ''' per column up to the header's last.
+    ''' per column up to the header's last; the sheet is read once for the three import steps.
     ''' </summary>
     Private Function righeKit() As List(Of String())
+        If righeLette IsNot Nothing Then Return righeLette
         Dim righe As New List(Of String())
         Dim n As Integer = Math.Max(If(sheet.GetRow(0)?.LastCellNum, 0), colGruppo + 1)
         For i As Integer = 0 To sheet.LastRowNum
+            Dim riga As IRow = sheet.GetRow(i)
             Dim v(n - 1) As String
             For c As Integer = 0 To n - 1
-                v(c) = ProduzioneManager.testoCella(sheet.GetRow(i), c)
+                v(c) = ProduzioneManager.testoCella(riga, c)
             Next
             If i = 0 Or v(colGruppo) <> "" Then righe.Add(v)
         Next
+        righeLette = righe
         Return righe
     End Function
+    Private righeLette As List(Of String())
 
     ''' <summary>
     ''' As DistintaManager.importAnagraficaArticoli: every code of GruppoLibretto and of the component

@@ -96,10 +96,11 @@ Public Class ProduzioneManager
 
         loadProduzioneTMPDataTableXLS = New Rs_TMP_Produzione_IxrolixDataTable()
         For n As Integer = 1 To foglio.LastRowNum
-            If testoCella(foglio.GetRow(n), 0) = "" Then Continue For
+            Dim riga As IRow = foglio.GetRow(n)
+            If testoCella(riga, 0) = "" Then Continue For
             Dim r As System.Data.DataRow = loadProduzioneTMPDataTableXLS.NewRow()
             For i As Integer = 0 To indiciFile.Length - 1
-                r.Item(i) = Mid(testoCella(foglio.GetRow(n), i), 1, indiciFile(i) - If(i > 0, indiciFile(i - 1), 1))
+                r.Item(i) = Mid(testoCella(riga, i), 1, indiciFile(i) - If(i > 0, indiciFile(i - 1), 1))
             Next
 
             r.Item("filename") = getXLSFileName(fi.Name)
