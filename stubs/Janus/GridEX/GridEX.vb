@@ -12,8 +12,7 @@ Namespace Janus.Windows.GridEX
 
         Private ReadOnly _split As New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Horizontal}
         Friend ReadOnly View As DataGridView = NewView()
-        Private ReadOnly _childView As DataGridView = NewView()
-        Private ReadOnly _moreViews As New List(Of DataGridView)
+        Private ReadOnly _childViews As New List(Of DataGridView)
         Private ReadOnly _newRow As New Button With {.Text = "+ nuova riga", .Dock = DockStyle.Bottom, .Height = 22, .FlatStyle = FlatStyle.Flat, .Visible = False, .TabStop = False}
         Private _dataSource As Object
         Private _dataMember As String = ""
@@ -45,11 +44,9 @@ Namespace Janus.Windows.GridEX
             _split.Panel1.Controls.Add(_newRow)
             AddHandler _newRow.Click, Sub(s, e) AddNewRow()
             CType(View, GridView).AddRow = AddressOf AddNewRow
-            _split.Panel2.Controls.Add(_childView)
             _split.Panel2Collapsed = True
             Controls.Add(_split)
             Hook(View)
-            Hook(_childView)
             AddHandler View.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then OnDoubleClick(e)
             AddHandler View.CurrentCellChanged, Sub(s, e) ShowChildRows()
             AddHandler View.UserDeletingRow, AddressOf View_UserDeletingRow
@@ -70,17 +67,18 @@ Namespace Janus.Windows.GridEX
 
         ''' <summary>The view that shows child table i: the first fills the lower pane, the others sit below it.</summary>
         Private Function ChildView(i As Integer) As DataGridView
-            If i = 0 Then Return _childView
-            While _moreViews.Count < i
+            While _childViews.Count <= i
                 Dim v As DataGridView = NewView()
-                v.Dock = DockStyle.Bottom
-                v.Height = Math.Max(60, _split.Panel2.Height \ 2)
+                If _childViews.Count > 0 Then
+                    v.Dock = DockStyle.Bottom
+                    v.Height = Math.Max(60, _split.Panel2.Height \ 2)
+                End If
                 v.ReadOnly = View.ReadOnly
                 Hook(v)
-                _moreViews.Add(v)
+                _childViews.Add(v)
                 _split.Panel2.Controls.Add(v)
             End While
-            Return _moreViews(i - 1)
+            Return _childViews(i)
         End Function
 
         Private Shared Function NewView() As DataGridView
@@ -153,8 +151,7 @@ Namespace Janus.Windows.GridEX
             _newRow.Visible = _allowAddNew = InheritableBoolean.True ' Mono's own new-row loses cells and throws: AddNewRow adds rows instead
             View.AllowUserToDeleteRows = _allowDelete = InheritableBoolean.True
             View.ReadOnly = _allowEdit = InheritableBoolean.False
-            _childView.ReadOnly = View.ReadOnly
-            _moreViews.ForEach(Sub(v) v.ReadOnly = View.ReadOnly)
+            _childViews.ForEach(Sub(v) v.ReadOnly = View.ReadOnly)
         End Sub
 
         Public Property AutoEdit As Boolean
@@ -476,8 +473,8 @@ Namespace Janus.Windows.GridEX
                 _root.ChildTables(i).View = ChildView(i)
                 BuildViewColumns(_root.ChildTables(i))
             Next
-            For i As Integer = 0 To _moreViews.Count - 1
-                _moreViews(i).Visible = _hierarchical AndAlso i + 1 < _root.ChildTables.Count
+            For i As Integer = 0 To _childViews.Count - 1
+                _childViews(i).Visible = _hierarchical AndAlso i < _root.ChildTables.Count
             Next
             _split.Panel2Collapsed = Not (_hierarchical AndAlso _root.ChildTables.Count > 0)
             If lay IsNot Nothing AndAlso lay.Element("Sort") IsNot Nothing Then SetSort(CStr(lay.Element("Sort")))
