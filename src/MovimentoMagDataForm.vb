@@ -73,10 +73,10 @@ Public Class MovimentoMagDataForm
             Dim dr As RSDataSetMagazzino.DocumentoRow = Me.dsTestata.Current.row
             Dim causale As RSDataSetMagazzino.CausaleMagazzinoRow = CausaleMagazzinoTableAdapter1.GetDataByCodice(dr.CausaleDocumento)(0)
 
-            ' For an outbound (SCARICO) reason every line in the table is sign-flipped before
-            ' saving, e.g. 5 becomes -5.
+            ' For an outbound (SCARICO) reason the lines added in this form are sign-flipped before
+            ' saving, e.g. 5 becomes -5; lines already stored keep their sign.
             For Each c As RSDataSetMagazzino.MovimentoRow In RSDataSetMagazzino.Movimento.Rows
-                If causale.TipoMovimento = "SCARICO" Then c.Qta = -c.Qta
+                If causale.TipoMovimento = "SCARICO" AndAlso c.RowState = DataRowState.Added Then c.Qta = -c.Qta
             Next
             MovimentoTableAdapter.Update(RSDataSetMagazzino.Movimento)
             Me.Close()

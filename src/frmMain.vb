@@ -5,6 +5,7 @@ Public Class frmMain
     Public MioUtente As New UtenteContact
     Private cv As CurrentView
     Private caricamentoViste As Boolean
+    Private Shared ReadOnly logger As log4net.ILog = log4net.LogManager.GetLogger(GetType(frmMain))
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim l As New Log()
@@ -23,13 +24,19 @@ Public Class frmMain
         If TypeOf e.Item Is MainExplorerBarItem Then
             Dim bbi As MainExplorerBarItem = CType(e.Item, MainExplorerBarItem)
             ' Il campo StartFilter del pulsante ("x,Campo,TypeCode;...") chiede il filtro iniziale prima di aprire la vista.
-            Using cn As New SqlClient.SqlConnection(My.Settings.CnnContact), cmd As New SqlClient.SqlCommand("SELECT StartFilter FROM dbo.MenuButtons WHERE ButtonName = @ButtonName AND ObjectName = @ObjectName", cn)
-                cmd.Parameters.AddWithValue("@ButtonName", bbi.Text)
-                cmd.Parameters.AddWithValue("@ObjectName", bbi.ObjectName)
-                cn.Open()
-                Dim sf As String = fendalia.common.DbUtil.noNull(cmd.ExecuteScalar(), "")
-                If sf <> "" Then Call New frmStartFilter().avvia(sf)
-            End Using
+            ' Se la lettura fallisce l'errore va nel log e la vista, caricandosi, segnala la connessione mancante.
+            Dim sf As String = ""
+            Try
+                Using cn As New SqlClient.SqlConnection(My.Settings.CnnContact), cmd As New SqlClient.SqlCommand("SELECT StartFilter FROM dbo.MenuButtons WHERE ButtonName = @ButtonName AND ObjectName = @ObjectName", cn)
+                    cmd.Parameters.AddWithValue("@ButtonName", bbi.Text)
+                    cmd.Parameters.AddWithValue("@ObjectName", bbi.ObjectName)
+                    cn.Open()
+                    sf = fendalia.common.DbUtil.noNull(cmd.ExecuteScalar(), "")
+                End Using
+            Catch ex As Exception
+                logger.Error(ex.Message)
+            End Try
+            If sf <> "" Then Call New frmStartFilter().avvia(sf)
             cv.LoadObjectView(bbi)
         End If
     End Sub

@@ -115,10 +115,12 @@ CREATE TABLE dbo.Rs_Previsione_Produzione_Ixrolix (
   flg_elaborato bit NOT NULL, flg_canc bit NOT NULL, id_progressivo bigint NOT NULL IDENTITY(1,1),
   CodicePresente nvarchar(50), CONSTRAINT PK_Rs_Previsione_Produzione_Ixrolix PRIMARY KEY (id_progressivo) );
 GO
-CREATE TABLE dbo.Rs_Previsione_Produzione_2 (
-  ID bigint NOT NULL IDENTITY(1,1), codice nvarchar(50) NOT NULL, descrizione nvarchar(50),
-  data datetime NOT NULL, qta int NOT NULL, dataIns datetime NOT NULL, CodicePresente nvarchar(50),
-  CONSTRAINT PK_Rs_Previsione_Produzione_2 PRIMARY KEY (ID) );
+-- View: the imported forecast rows by bill (codice joins Rs_Distinta.codice; CodicePresente is the bill of the article, NULL when it has none)
+CREATE VIEW dbo.Rs_Previsione_Produzione_2 AS
+SELECT P.id_progressivo AS ID, COALESCE(A.codice_libretto, P.codice_articolo) AS codice, P.des_articolo AS descrizione,
+  P.data_consegna_previsionale AS data, P.qta_previsionale_uma93 AS qta, P.data_ins AS dataIns, A.codice_libretto AS CodicePresente
+FROM dbo.Rs_Previsione_Produzione_Ixrolix P LEFT OUTER JOIN dbo.Rs_Articolo_Distinta A ON A.codice_articolo = P.codice_articolo
+WHERE P.flg_canc = 0;
 GO
 -- RSDataSetMagazzino: warehouses, causes, stock documents and movements
 CREATE TABLE dbo.Magazzino (

@@ -93,3 +93,6 @@ INSERT INTO dbo.Desvar (ID, Chiave, Sequenza, Descrizione, Tag, Codice, UserIns,
 GO
 INSERT INTO dbo.Desvar (ID, Chiave, Sequenza, Descrizione, Tag, Codice, UserIns, DtaIns) VALUES (NEWID(), 'SIMBOLO', 3, 'u', 'u', NULL, 'setup', GETDATE());
 GO
+-- The seal bag that both bill imports add to every kit (creaNodoBusta)
+INSERT INTO dbo.Rs_An_Distinta (id, codice, descrizione, flg_nuovo, flg_EscludiStampa) VALUES (0, '760690719', 'Busta sigillo', 0, 0);
+GO

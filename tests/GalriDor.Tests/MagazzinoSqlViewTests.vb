@@ -44,7 +44,7 @@ Public Class MagazzinoSqlViewTests
     End Sub
 
     <Fact>
-    Public Sub ANewScaricoDocumentStoresItsLineNegativeAndEditShowsIt()
+    Public Sub ANewScaricoDocumentStoresItsLineNegativeAndEditKeepsIt()
         Dim codice = "A13_" & Guid.NewGuid().ToString("N").Substring(0, 6)
         StandIn.Scalar("INSERT INTO Rs_An_Distinta (id, codice, descrizione, flg_EscludiStampa) VALUES (@p0, @p1, 'articolo di prova', 0)", New Random().Next(100000, 999999), codice)
         Gui.OnShown(Function(frm)
@@ -72,11 +72,45 @@ Public Class MagazzinoSqlViewTests
                             righe.Add(r("CodiceArticolo") & " " & r("Qta"))
                         Next
                         Gui.MessageAnswers.Enqueue("Yes")
-                        f.BeginInvoke(New MethodInvoker(AddressOf f.btnCancel.PerformClick))
+                        f.BeginInvoke(New MethodInvoker(AddressOf f.btnOK.PerformClick))
                         Return True
                     End Function)
         Gui.Run(Sub() Call New MovimentoMagDataForm().edit(id))
         Assert.Equal({codice & " -4"}, righe)
+        Assert.Equal(-4, CInt(StandIn.Scalar("SELECT Qta FROM Movimento WHERE Documento = @p0 AND CodiceArticolo = @p1", id, codice)))
+    End Sub
+
+    <Fact>
+    Public Sub TheValueListEditorMakesAListFromTheRowsAddedInIt()
+        Gui.OnShown(Function(frm)
+                        Dim f = TryCast(frm, frmShowFields)
+                        If f Is Nothing Then Return False
+                        f.lstVisibili.SelectedIndex = 0
+                        f.BeginInvoke(New MethodInvoker(Sub()
+                                                            f.btnHasValueList.PerformClick()
+                                                            f.Close()
+                                                        End Sub))
+                        Return True
+                    End Function)
+        Gui.OnShown(Function(frm)
+                        Dim f = TryCast(frm, frmValueList)
+                        If f Is Nothing Then Return False
+                        NuovaRiga(f.GridExValues)
+                        Dim cm = CType(f.BindingContext(f.GridExValues.DataSource), CurrencyManager)
+                        CType(cm.Current, DataRowView)("Value") = "A" : CType(cm.Current, DataRowView)("Text") = "Prima"
+                        cm.EndCurrentEdit()
+                        f.btnOK.PerformClick()
+                        Return True
+                    End Function)
+        Dim v = Gui.ApriVista(Of SQLQueryView2)("Valori tabellari")
+        Try
+            Gui.Comando("Campi")
+            Dim col = v.GridEX.RootTable.Columns.Cast(Of GridEXColumn)().First(Function(c) c.Visible)
+            Assert.True(col.HasValueList)
+            Assert.Equal({"A Prima"}, col.ValueList.Cast(Of GridEXValueListItem)().Select(Function(i) i.Value & " " & i.Text).ToArray())
+        Finally
+            Gui.Chiudi()
+        End Try
     End Sub
 
     <Fact>

@@ -105,6 +105,20 @@ Public Class OrdiniProduzioneTests
     End Sub
 
     <Fact>
+    Public Sub TheOrderFormShowsTheOrdersStateAndConfermaKeepsIt()
+        Dim num As String = Nothing
+        Dim id = NuovoOrdine(1, "12", 10, num)
+        Dim stato As Object = Nothing
+        Edita(id, Function(frm)
+                      stato = frm.OrdineDataControl1.cmbStato.SelectedValue
+                      frm.btnConferma.PerformClick()
+                      Return True
+                  End Function)
+        Assert.Equal("1", stato)
+        Assert.Equal("1", StandIn.Testo("SELECT stato FROM Rs_Ordine_Produzione WHERE id = @p0", id))
+    End Sub
+
+    <Fact>
     Public Sub SavingAnOrderInState3UnloadsItsComponents()
         Dim num As String = Nothing
         Dim id = NuovoOrdine(1, "12", 10, num)

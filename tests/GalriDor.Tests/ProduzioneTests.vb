@@ -129,14 +129,21 @@ Public Class ProduzioneTests
         Assert.Equal(ProduzioneManager.getXLSFileName("X" & k & ".XLS"), StandIn.Testo("SELECT filename FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
         Assert.Equal("30", StandIn.Testo("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
         Assert.Equal(lib1, StandIn.Testo("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo=@p0", art))
-        Assert.Equal("B" & k & ",V" & k, StandIn.Testo("SELECT MIN(N.id_articolo) + ',' + MAX(N.id_articolo) FROM Rs_Distinta D JOIN Rs_Nodi_Distinta N ON N.id_padre_fk=D.id_nodo_fk JOIN Rs_An_Distinta A ON A.codice=N.id_articolo WHERE D.codice=@p0 AND N.id<>N.id_padre_fk", lib1))
+        Assert.Equal("760690719,B" & k & ",V" & k, StandIn.Testo("SELECT group_concat(id_articolo, ',') FROM (SELECT N.id_articolo FROM Rs_Distinta D JOIN Rs_Nodi_Distinta N ON N.id_padre_fk=D.id_nodo_fk JOIN Rs_An_Distinta A ON A.codice=N.id_articolo WHERE D.codice=@p0 AND N.id<>N.id_padre_fk ORDER BY N.id_articolo)", lib1))
     End Sub
 
     <Fact>
-    Public Sub TheMainWindowImportsAForecastFile()
+    Public Sub TheMainWindowImportsAForecastFileAndTheMonitorListsItsComponents()
+        ' Article P.. is made with the kit L.. of two components, 2 and 3 pieces; 100 of the first in stock.
+        Dim n = 20000000 + Convert.ToInt32(k, 16) * 10
+        StandIn.Scalar("INSERT INTO Rs_An_Distinta (id, codice, descrizione, flg_EscludiStampa) VALUES (@p0, @p1, 'Vite', 0), (@p0, @p2, 'Dado', 0)", n, "C" & k & "1", "C" & k & "2")
+        StandIn.Scalar("INSERT INTO Rs_Distinta (id, codice, descrizione, id_nodo_fk) VALUES (@p0, @p1, 'Kit', @p0)", n, "L" & k)
+        StandIn.Scalar("INSERT INTO Rs_Nodi_Distinta (id, id_padre_fk, id_articolo, seq, qta) VALUES (@p0, @p0, @p1, 0, 1), (@p0 + 1, @p0, @p2, 1, 2), (@p0 + 2, @p0, @p3, 2, 3)", n, "L" & k, "C" & k & "1", "C" & k & "2")
+        StandIn.Scalar("INSERT INTO Rs_Articolo_Distinta (id, codice_articolo, codice_libretto) VALUES (@p0, @p1, @p2)", n, "P" & k, "L" & k)
+        StandIn.Scalar("INSERT INTO Movimento (DataDocumento, NumeroDocumento, CodiceArticolo, PXC, Qta, UserIns, DtaIns) VALUES (GETDATE(), 'T', @p0, 1, 100, 'test', GETDATE())", "C" & k & "1")
         Dim nome = "F" & k & ".TXT"
         Dim w = {1, 7, 8, 10, 15, 25, 8, 2, 8, 9, 2, 8, 9, 2, 9, 9, 8, 1, 9, 15, 8, 9, 2, 50}
-        Dim v = {"D", "F" & k & "1", "20261201", "utente", "KIT001", "Kit uno", "FOR001", "51", "20261221", "000120000", "PZ", "00000000", "000100000", "PZ", "000100000", "000000000", "00000000", "A", "001200000", "BOL1", "20261130", "000020000", "01", "nota"}
+        Dim v = {"D", "F" & k & "1", "20261201", "utente", "P" & k, "Kit uno", "FOR001", "51", "20261221", "000120000", "PZ", "00000000", "000100000", "PZ", "000100000", "000000000", "00000000", "A", "001200000", "BOL1", "20261130", "000020000", "01", "nota"}
         File.WriteAllText(Path.Combine(dir, nome), String.Concat(v.Select(Function(s, i) s.PadRight(w(i)))) & "AX" & vbCrLf)
         Gui.OnShown(Function(frm)
                         Dim d = TryCast(frm, ProduzioneImportFileDialog)
@@ -152,6 +159,21 @@ Public Class ProduzioneTests
         Assert.Contains("Inserite 1 righe di previsione produzione", Gui.Messages)
         Assert.Equal("120|100|51|", StandIn.Testo("SELECT CAST(qta_previsionale_uma93 AS nvarchar) + '|' + CAST(qta_da_consegnare_uma93 AS nvarchar) + '|' + CAST(settimana_prev AS nvarchar) + '|' + COALESCE(CAST(data_consegna AS nvarchar), '') FROM Rs_Previsione_Produzione_Ixrolix WHERE file_name=@p0", nome))
         Assert.Equal("1", StandIn.Testo("SELECT COUNT(*) FROM Rs_TMP_Previsione_Produzione WHERE file_name=@p0", nome))
+
+        Dim righe As New List(Of String)
+        Gui.OnShown(Function(frm)
+                        Dim m = TryCast(frm, MonitorQtaPrevisioneProduzione)
+                        If m Is Nothing Then Return False
+                        For Each r As DataRow In m.RSDataSetMagazzino.Tables("MonitorQtaPrevisioneP").Select("id_articolo LIKE 'C" & k & "%'", "id_articolo")
+                            righe.Add(String.Join(" ", r("id_articolo"), r("qta"), r("QtaMag"), r("QtaResidua"), CDate(r("primaConsegna")).ToString("yyyy-MM-dd")))
+                        Next
+                        m.BeginInvoke(New MethodInvoker(AddressOf m.btnConferma.PerformClick))
+                        Return True
+                    End Function)
+        Dim vista = Gui.ApriVista(Of SQLQueryView2)("Previsione produzione")
+        Gui.Run(AddressOf vista.Edit)
+        Gui.Chiudi()
+        Assert.Equal({"C" & k & "1 240 100 -140 2026-12-21", "C" & k & "2 360  -360 2026-12-21"}, righe)
     End Sub
 
     <Fact>
