@@ -115,7 +115,7 @@ Public Class OrdiniProduzioneTests
                       Return True
                   End Function)
         Assert.Equal("1", stato)
-        Assert.Equal("1", StandIn.Testo("SELECT stato FROM Rs_Ordine_Produzione WHERE id = @p0", id))
+        Assert.Equal("1 1", StandIn.Testo("SELECT stato || ' ' || (data_mod IS NOT NULL) FROM Rs_Ordine_Produzione WHERE id = @p0", id))
     End Sub
 
     <Fact>
