@@ -104,6 +104,22 @@ Public Class GridLayoutTests
     End Sub
 
     <Fact>
+    Public Sub ALayoutSavedAfterAHeaderSortComesBackSorted()
+        Dim f = Apri()
+        Try
+            Gui.Run(Sub()
+                        Dim dgv = Griglia(f).Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First(Function(d) d.Columns.Contains("Descrizione"))
+                        dgv.Sort(dgv.Columns("Descrizione"), ComponentModel.ListSortDirection.Descending) ' what a click on the header does
+                    End Sub)
+            Gui.Comando("Impostazioni", "Salva")
+            Gui.ApriVista(Of GridExView2)(voce)
+            Gui.Run(Sub() Assert.Equal("Voce 3", Griglia(f).CurrentRow.Cells("Descrizione").Value))
+        Finally
+            Gui.Chiudi()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NamedLayoutsAreListedSwitchedDeletedAndReloaded()
         Dim f = Apri()
         Try

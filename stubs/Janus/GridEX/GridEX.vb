@@ -99,6 +99,28 @@ Namespace Janus.Windows.GridEX
                 Return MyBase.ProcessCmdKey(msg, keyData)
             End Function
 
+            ''' <summary>A reset of the list while a cell is edited leaves Mono's grid on that cell, whose row is gone, with its editor shown; leaving
+            ''' the cell then fails, and so does every later reset (the grid stays blank): the editor is hidden and the cell left.</summary>
+            Protected Overrides Sub OnCellLeave(e As DataGridViewCellEventArgs)
+                If e.RowIndex < Rows.Count Then
+                    MyBase.OnCellLeave(e)
+                ElseIf EditingControl IsNot Nothing Then
+                    EditingControl.Visible = False
+                End If
+            End Sub
+
+            ''' <summary>Mono's grid keeps in its cell styles the font it was made with: the control's font (the GridEX's) goes to cells, headers and rows.</summary>
+            Protected Overrides Sub OnFontChanged(e As EventArgs)
+                MyBase.OnFontChanged(e)
+                DefaultCellStyle.Font = Font
+                ColumnHeadersDefaultCellStyle.Font = Font
+                RowTemplate.Height = Font.Height + 9
+                ColumnHeadersHeight = Font.Height + 10
+                For Each r As DataGridViewRow In Rows
+                    r.Height = RowTemplate.Height
+                Next
+            End Sub
+
             Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
                 If e.KeyData <> Keys.Delete OrElse Not AllowUserToDeleteRows OrElse IsCurrentCellInEditMode Then
                     MyBase.OnKeyDown(e)
@@ -179,6 +201,8 @@ Namespace Janus.Windows.GridEX
             End Get
             Set(value As Boolean)
                 View.AutoSizeColumnsMode = If(value, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+                View.ScrollBars = If(value, ScrollBars.Vertical, ScrollBars.Both) ' Mono's rounding of the fitted widths would leave a bar for a pixel or two
+                View.PerformLayout() ' Mono's grid fits its columns to the width only when laid out
             End Set
         End Property
 
@@ -657,6 +681,7 @@ Namespace Janus.Windows.GridEX
         Friend Function GetSort() As String
             Dim cm As CurrencyManager = Manager()
             Dim l As Object = If(cm Is Nothing, Nothing, cm.List)
+            If TypeOf l Is BindingSource AndAlso TypeOf CType(l, BindingSource).List Is DataView Then l = CType(l, BindingSource).List ' see SetSort
             If TypeOf l Is BindingSource Then Return CType(l, BindingSource).Sort
             If TypeOf l Is DataView Then Return CType(l, DataView).Sort
             Return Nothing
@@ -665,6 +690,8 @@ Namespace Janus.Windows.GridEX
         Friend Sub SetSort(s As String)
             Dim cm As CurrencyManager = Manager()
             Dim l As Object = If(cm Is Nothing, Nothing, cm.List)
+            ' Mono's BindingSource keeps no Sort after a header click sorts its list, and takes no [bracketed] name: its DataView does both.
+            If TypeOf l Is BindingSource AndAlso TypeOf CType(l, BindingSource).List Is DataView Then l = CType(l, BindingSource).List
             Try
                 If _root IsNot Nothing AndAlso _root.Groups.Count > 0 Then
                     Dim g = _root.Groups.Where(Function(c) c.DataMember <> "").Select(Function(c) "[" & c.DataMember & "] ASC").ToList()
@@ -962,6 +989,14 @@ Namespace Janus.Windows.GridEX
             CurrentLayout = If(cur, If(Layouts.Count > 0, Layouts(0), Nothing))
         End Sub
 #End Region
+
+        ''' <summary>The "+ nuova riga" bar and the bold font of format conditions follow the grid's font.</summary>
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            _newRow.Height = Font.Height + 9
+            If _bold IsNot Nothing Then _bold.Dispose()
+            _bold = Nothing
+        End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso _bold IsNot Nothing Then _bold.Dispose()
