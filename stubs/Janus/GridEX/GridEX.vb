@@ -678,20 +678,24 @@ Namespace Janus.Windows.GridEX
             If t Is _root Then RaiseEvent FilterChanged(Me, EventArgs.Empty)
         End Sub
 
-        Friend Function GetSort() As String
+        ''' <summary>The list the grid's sort is read from and set on. Mono's BindingSource keeps no Sort after a header click sorts its list,
+        ''' and takes no [bracketed] name: its DataView does both.</summary>
+        Private Function SortList() As Object
             Dim cm As CurrencyManager = Manager()
             Dim l As Object = If(cm Is Nothing, Nothing, cm.List)
-            If TypeOf l Is BindingSource AndAlso TypeOf CType(l, BindingSource).List Is DataView Then l = CType(l, BindingSource).List ' see SetSort
+            If TypeOf l Is BindingSource AndAlso TypeOf CType(l, BindingSource).List Is DataView Then Return CType(l, BindingSource).List
+            Return l
+        End Function
+
+        Friend Function GetSort() As String
+            Dim l As Object = SortList()
             If TypeOf l Is BindingSource Then Return CType(l, BindingSource).Sort
             If TypeOf l Is DataView Then Return CType(l, DataView).Sort
             Return Nothing
         End Function
 
         Friend Sub SetSort(s As String)
-            Dim cm As CurrencyManager = Manager()
-            Dim l As Object = If(cm Is Nothing, Nothing, cm.List)
-            ' Mono's BindingSource keeps no Sort after a header click sorts its list, and takes no [bracketed] name: its DataView does both.
-            If TypeOf l Is BindingSource AndAlso TypeOf CType(l, BindingSource).List Is DataView Then l = CType(l, BindingSource).List
+            Dim l As Object = SortList()
             Try
                 If _root IsNot Nothing AndAlso _root.Groups.Count > 0 Then
                     Dim g = _root.Groups.Where(Function(c) c.DataMember <> "").Select(Function(c) "[" & c.DataMember & "] ASC").ToList()
