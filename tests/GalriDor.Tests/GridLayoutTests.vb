@@ -36,6 +36,11 @@ Public Class GridLayoutTests
         Return f.uiPanelViewContainer.Controls.OfType(Of GridExView2)().Single().GridEX
     End Function
 
+    ' The grid's DataGridView of the rows (the one with the Descrizione column).
+    Private Shared Function Righe(ByVal f As frmMain) As DataGridView
+        Return Griglia(f).Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First(Function(d) d.Columns.Contains("Descrizione"))
+    End Function
+
     Private Shared Function Visibile(ByVal f As frmMain, ByVal colonna As String) As Boolean
         Dim v As Boolean
         Gui.Run(Sub() v = Griglia(f).RootTable.Columns(colonna).Visible)
@@ -108,7 +113,7 @@ Public Class GridLayoutTests
         Dim f = Apri()
         Try
             Gui.Run(Sub()
-                        Dim dgv = Griglia(f).Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First(Function(d) d.Columns.Contains("Descrizione"))
+                        Dim dgv = Righe(f)
                         dgv.Sort(dgv.Columns("Descrizione"), ComponentModel.ListSortDirection.Descending) ' what a click on the header does
                     End Sub)
             Gui.Comando("Impostazioni", "Salva")
@@ -169,8 +174,7 @@ Public Class GridLayoutTests
                         End Function)
             Gui.Comando("Formattazione", "Formatta Condizioni")
             Gui.Run(Sub()
-                        Dim g = Griglia(f)
-                        Dim dgv = g.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First(Function(d) d.Columns.Contains("Descrizione"))
+                        Dim dgv = Righe(f)
                         Dim grassetto As New Dictionary(Of Integer, Boolean)
                         AddHandler dgv.CellFormatting, Sub(s, e) grassetto(e.RowIndex) = e.CellStyle.Font IsNot Nothing AndAlso e.CellStyle.Font.Bold
                         For r = 0 To 2
