@@ -95,6 +95,34 @@ Public Class DistintaTests
         Assert.DoesNotContain("GB" & k, at)
     End Sub
 
+    ' Formatta griglia with the columns fitted to the width fits every pane of the bills view, the child tables' too.
+    <Fact>
+    Public Sub FittingTheColumnsFitsEveryPaneOfTheBillsView()
+        Dim v = Gui.ApriVista(Of DistintaView)("Distinte base")
+        Try
+            Gui.OnShown(Function(frm)
+                            Dim d = TryCast(frm, frmFormatView)
+                            If d Is Nothing Then Return False
+                            d.chkAdatta.Checked = True
+                            d.btnOk.PerformClick()
+                            Return True
+                        End Function)
+            Gui.Comando("Formattazione", "Formatta griglia")
+            Gui.Run(Sub()
+                        Dim sotto As Func(Of Control, IEnumerable(Of Control)) = Nothing
+                        sotto = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(sotto(x)))
+                        Dim riquadri = sotto(v.GridEX).OfType(Of DataGridView)().Where(Function(d) d.Visible).ToList()
+                        Assert.True(riquadri.Count > 1)
+                        For Each d In riquadri
+                            ' Mono rounds each fitted width: up to a pixel a column over.
+                            Assert.InRange(d.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Sum(Function(c) c.Width), 1, d.ClientSize.Width + d.ColumnCount)
+                        Next
+                    End Sub)
+        Finally
+            Gui.Chiudi()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DeletingABillMarksFlgCancSalvaStoresItAndThePriceIsComputed()
         Importa({"A1" & k, "Kit", "GA" & k, "L" & k, "P" & k})

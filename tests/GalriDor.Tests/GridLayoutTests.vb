@@ -36,9 +36,8 @@ Public Class GridLayoutTests
         Return f.uiPanelViewContainer.Controls.OfType(Of GridExView2)().Single().GridEX
     End Function
 
-    ' The grid's DataGridView of the rows (the one with the Descrizione column).
     Private Shared Function Righe(ByVal f As frmMain) As DataGridView
-        Return Griglia(f).Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First(Function(d) d.Columns.Contains("Descrizione"))
+        Return Gui.Righe(Griglia(f))
     End Function
 
     Private Shared Function Visibile(ByVal f As frmMain, ByVal colonna As String) As Boolean

@@ -58,6 +58,11 @@ Public Class Gui
         Return v
     End Function
 
+    ' The DataGridView that shows the grid's rows.
+    Public Shared Function Righe(ByVal g As Janus.Windows.GridEX.GridEX) As DataGridView
+        Return CType(GetType(Janus.Windows.GridEX.GridEX).GetField("View", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g), DataGridView)
+    End Function
+
     ' Clicks the main window's command found by its captions in the bar, e.g. "Impostazioni", "Salva".
     Public Shared Sub Comando(ByVal ParamArray testi() As String)
         Run(Sub()

@@ -113,6 +113,31 @@ Public Class MagazzinoSqlViewTests
         End Try
     End Sub
 
+    ' Componenti's "In stampa" column offers 0 Standard, 1 Lavoro a 0, 2 Prezzo e lavoro a 0.
+    <Fact>
+    Public Sub AChoiceFromTheInStampaListIsSavedAsItsValue()
+        Dim codice = "S21_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        StandIn.Scalar("INSERT INTO Rs_An_Distinta (id, codice, descrizione, flg_EscludiStampa) VALUES (@p0, @p1, 'scelta', 0)", New Random().Next(100000, 999999), codice)
+        Dim v = Gui.ApriVista(Of SQLQueryView2)("Componenti")
+        Try
+            Gui.Run(Sub()
+                        Dim dgv = Gui.Righe(v.GridEX)
+                        Dim r = dgv.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(CType(x.DataBoundItem, DataRowView)("codice")) = codice).Index
+                        dgv.CurrentCell = dgv.Rows(r).Cells("flg_EscludiStampa")
+                        dgv.BeginEdit(True)
+                        CType(dgv.EditingControl, ComboBox).SelectedIndex = 2
+                        Dim altra = If(r = 0, 1, 0)
+                        dgv.CurrentCell = dgv.Rows(altra).Cells("codice") ' a click on another row
+                        Assert.Equal(altra, dgv.CurrentCell.RowIndex)
+                        Assert.Equal("Prezzo e lavoro a 0", dgv.Rows(r).Cells("flg_EscludiStampa").FormattedValue)
+                    End Sub)
+            Gui.Comando("Salva")
+            Assert.Equal("2", StandIn.Testo("SELECT flg_EscludiStampa FROM Rs_An_Distinta WHERE codice = @p0", codice))
+        Finally
+            Gui.Chiudi()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub TheStartFilterTextJoinsTwoConditions()
         Gui.OnShown(Function(frm)

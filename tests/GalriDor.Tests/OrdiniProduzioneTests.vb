@@ -32,7 +32,7 @@ Public Class OrdiniProduzioneTests
     End Function
 
     Private Shared Function Vista(v As OrdineProduzioneView) As DataGridView
-        Return CType(GetType(Janus.Windows.GridEX.GridEX).GetField("View", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(v.GridEX), DataGridView)
+        Return Gui.Righe(v.GridEX)
     End Function
 
     ' Makes the order's row current in the grid, as a click on it does; returns its index.
@@ -90,12 +90,13 @@ Public Class OrdiniProduzioneTests
         End Try
     End Sub
 
-    ' Opens the order form with a double click on the order's row; act answers it.
-    Private Shared Sub Edita(id As Integer, act As Func(Of OrdineDataForm, Boolean))
+    ' Opens the order form with a double click on the order's row (after prima, if given, acts on the view); act answers it.
+    Private Shared Sub Edita(id As Integer, act As Func(Of OrdineDataForm, Boolean), Optional prima As Action(Of OrdineProduzioneView) = Nothing)
         Dim v = Gui.ApriVista(Of OrdineProduzioneView)("Ordini di produzione")
         Gui.OnShown(Function(frm) TypeOf frm Is OrdineDataForm AndAlso act(CType(frm, OrdineDataForm)))
         Try
             Gui.Run(Sub()
+                        If prima IsNot Nothing Then prima(v)
                         Seleziona(v, id)
                         GetType(OrdineProduzioneView).GetMethod("GridEX_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v, {v.GridEX, EventArgs.Empty})
                     End Sub)
@@ -116,6 +117,25 @@ Public Class OrdiniProduzioneTests
                   End Function)
         Assert.Equal("1", stato)
         Assert.Equal("1 1", StandIn.Testo("SELECT stato || ' ' || (data_mod IS NOT NULL) FROM Rs_Ordine_Produzione WHERE id = @p0", id))
+    End Sub
+
+    ' The grid sorts and filters what it shows; the form opens the order of the row clicked, not the one at that place in the data set.
+    <Fact>
+    Public Sub ADoubleClickOnASortedAndFilteredGridOpensTheClickedOrder()
+        Dim num As String = Nothing
+        Dim id1 = NuovoOrdine(1, "12", 10, num), id2 = NuovoOrdine(1, "12", 10, num)
+        Dim aperto As Object = Nothing
+        Edita(id2, Function(frm)
+                       aperto = frm.DataRow("id")
+                       frm.btnAnnulla.PerformClick()
+                       Return True
+                   End Function,
+              Sub(v)
+                  Dim dgv = Vista(v)
+                  dgv.Sort(dgv.Columns("id"), ComponentModel.ListSortDirection.Descending)
+                  v.GridEX.RootTable.FilterCondition = New Janus.Windows.GridEX.GridEXFilterCondition(v.GridEX.RootTable.Columns("id"), Janus.Windows.GridEX.ConditionOperator.Equal, id2)
+              End Sub)
+        Assert.Equal(id2, aperto)
     End Sub
 
     <Fact>

@@ -21,6 +21,8 @@ Namespace Janus.Windows.GridEX
         Private _layoutXml As XElement
         Private _initializing As Boolean
         Private _list As IBindingList
+        Private _shown As GridEXRowList
+        Private _adding As Boolean
         Private _bs, _parentBs As BindingSource
         Private _edited As Boolean
         Private _deleting As GridEXRow
@@ -48,7 +50,10 @@ Namespace Janus.Windows.GridEX
             Controls.Add(_split)
             Hook(View)
             AddHandler View.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then OnDoubleClick(e)
-            AddHandler View.CurrentCellChanged, Sub(s, e) ShowChildRows()
+            AddHandler View.CurrentCellChanged, Sub(s, e)
+                                                    SyncPosition()
+                                                    ShowChildRows()
+                                                End Sub
             AddHandler View.UserDeletingRow, AddressOf View_UserDeletingRow
             AddHandler View.UserDeletedRow, Sub(s, e) RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
             UpdateFlags()
@@ -74,6 +79,7 @@ Namespace Janus.Windows.GridEX
                     v.Height = Math.Max(60, _split.Panel2.Height \ 2)
                 End If
                 v.ReadOnly = View.ReadOnly
+                FitColumns(v, ColumnAutoResize)
                 Hook(v)
                 _childViews.Add(v)
                 _split.Panel2.Controls.Add(v)
@@ -138,6 +144,27 @@ Namespace Janus.Windows.GridEX
             End Sub
         End Class
 
+        ''' <summary>Mono's combo cell takes the text chosen as the cell's value, and its editor opens on the first choice, which leaving
+        ''' the cell stores: the editor opens on the cell's choice, a choice's text gives the value of its item, and no choice (a value
+        ''' not in the list) keeps the value.</summary>
+        Private Class ChoiceCell
+            Inherits DataGridViewComboBoxCell
+
+            Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
+                MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+                Dim cb As ComboBox = CType(DataGridView.EditingControl, ComboBox)
+                cb.SelectedIndex = cb.FindStringExact(Convert.ToString(initialFormattedValue))
+            End Sub
+
+            Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+                Dim items As DataTable = TryCast(DataSource, DataTable)
+                Dim hit As DataRow = If(items Is Nothing, Nothing, items.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) Equals(r("Text"), Convert.ToString(formattedValue))))
+                If hit IsNot Nothing Then Return hit("Value")
+                If items IsNot Nothing AndAlso Convert.ToString(formattedValue) = "" Then Return Value
+                Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+            End Function
+        End Class
+
 #Region "Properties"
         Public Property AllowAddNew As InheritableBoolean
             Get
@@ -200,11 +227,16 @@ Namespace Janus.Windows.GridEX
                 Return View.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             End Get
             Set(value As Boolean)
-                View.AutoSizeColumnsMode = If(value, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
-                View.ScrollBars = If(value, ScrollBars.Vertical, ScrollBars.Both) ' Mono's rounding of the fitted widths would leave a bar for a pixel or two
-                View.PerformLayout() ' Mono's grid fits its columns to the width only when laid out
+                FitColumns(View, value)
+                _childViews.ForEach(Sub(v) FitColumns(v, value))
             End Set
         End Property
+
+        Private Shared Sub FitColumns(v As DataGridView, fit As Boolean)
+            v.AutoSizeColumnsMode = If(fit, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            v.ScrollBars = If(fit, ScrollBars.Vertical, ScrollBars.Both) ' Mono's rounding of the fitted widths would leave a bar for a pixel or two
+            v.PerformLayout() ' Mono's grid fits its columns to the width only when laid out
+        End Sub
 
         Public Property GridLineStyle As GridLineStyle
             Get
@@ -369,8 +401,6 @@ Namespace Janus.Windows.GridEX
             End If
             If _parentBs IsNot Nothing Then AddHandler _parentBs.ListChanged, AddressOf Parent_ListChanged
             View.DataSource = Nothing
-            View.DataSource = _dataSource
-            View.DataMember = _dataMember ' after DataSource: Mono's grid drops a member set before its source
             HookList()
             EnsureStructure(False)
             If DropDownOwner IsNot Nothing AndAlso DropDownOwner._root IsNot Nothing Then DropDownOwner.BuildViewColumns(DropDownOwner._root)
@@ -390,11 +420,37 @@ Namespace Janus.Windows.GridEX
             End Try
         End Function
 
+        ''' <summary>Binds the view to a GridEXRowList of the bound list's items when the list is of data rows (a BindingSource or a DataView):
+        ''' the grid sorts and filters those itself, leaving the list and its position to the data source. Other lists are shown as they are.</summary>
         Private Sub HookList()
-            If _list IsNot Nothing Then RemoveHandler _list.ListChanged, AddressOf List_Changed
             Dim cm As CurrencyManager = Manager()
-            _list = If(cm Is Nothing, Nothing, TryCast(cm.List, IBindingList))
+            Dim l As IBindingList = If(cm Is Nothing, Nothing, TryCast(cm.List, IBindingList))
+            Dim rows As IBindingList = If(TypeOf l Is ITypedList, l, Nothing)
+            If rows IsNot Nothing AndAlso _shown IsNot Nothing AndAlso _shown.Source Is rows AndAlso View.DataSource Is _shown Then Return
+            If _list IsNot Nothing Then RemoveHandler _list.ListChanged, AddressOf List_Changed
+            Dim sort As String = If(_shown Is Nothing, "", _shown.Sort)
+            If _shown IsNot Nothing Then _shown.Detach()
+            _shown = If(rows Is Nothing, Nothing, New GridEXRowList(rows, AddressOf Schema))
+            If _shown IsNot Nothing Then
+                View.DataSource = _shown
+            ElseIf View.DataSource IsNot _dataSource OrElse View.DataMember <> _dataMember Then
+                View.DataSource = _dataSource
+                View.DataMember = _dataMember ' after DataSource: Mono's grid drops a member set before its source
+            End If
+            _list = If(_shown, l)
             If _list IsNot Nothing Then AddHandler _list.ListChanged, AddressOf List_Changed
+            If _shown IsNot Nothing Then
+                SetSort(sort)
+                ApplyFilter(_root)
+            End If
+        End Sub
+
+        ''' <summary>The bound list's position follows the row the grid shows as current.</summary>
+        Private Sub SyncPosition()
+            Dim cm As CurrencyManager = Manager()
+            If _adding OrElse _shown Is Nothing OrElse cm Is Nothing OrElse View.CurrentRow Is Nothing OrElse View.CurrentRow.Index >= _shown.Count Then Return
+            Dim i As Integer = cm.List.IndexOf(_shown(View.CurrentRow.Index))
+            If i >= 0 AndAlso i <> cm.Position Then cm.Position = i
         End Sub
 
         ''' <summary>Mono's BindingSource on a relation of a parent BindingSource that was empty keeps an empty list when the parent
@@ -414,6 +470,7 @@ Namespace Janus.Windows.GridEX
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse
                e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
                 EnsureStructure(False)
+                SyncPosition()
                 ShowChildRows()
             End If
             ' Mono's DataView tells of a new row committed by one more ItemAdded, after which the view shows a row too many.
@@ -423,7 +480,7 @@ Namespace Janus.Windows.GridEX
 
         Private Sub SyncRows()
             Dim cm As CurrencyManager = Manager()
-            If cm Is Nothing OrElse View.Rows.Count = cm.Count Then Return
+            If cm Is Nothing OrElse View.Rows.Count = If(_shown Is Nothing, cm.Count, _shown.Count) Then Return
             Dim cell As Point = View.CurrentCellAddress
             Dim scroll As Integer = View.HorizontalScrollingOffset
             Refetch()
@@ -565,6 +622,8 @@ Namespace Janus.Windows.GridEX
             EnsureStructure(False)
             If _bs IsNot Nothing Then
                 _bs.ResetBindings(False)
+            ElseIf _shown IsNot Nothing Then
+                _shown.Rebuild()
             Else
                 Dim cm As CurrencyManager = Manager()
                 If cm IsNot Nothing Then cm.Refresh()
@@ -591,15 +650,19 @@ Namespace Janus.Windows.GridEX
             If cm Is Nothing OrElse _root Is Nothing OrElse _allowAddNew <> InheritableBoolean.True OrElse View.ReadOnly Then Return False
             UpdateData()
             Dim n As Integer = cm.Count
+            _adding = True
             Try
                 If _bs IsNot Nothing Then _bs.AddNew() Else cm.AddNew()
             Catch ex As ArgumentException When cm.Count > n
                 ' Mono's BindingSource adds a second time the row that an AddingNew handler already added to the list
+            Finally
+                _adding = False
             End Try
             If cm.Count <= n Then Return False
             cm.Position = cm.Count - 1
+            Dim r As Integer = If(_shown Is Nothing, cm.Position, _shown.IndexOf(cm.Current))
             Dim c As DataGridViewColumn = View.Columns.Cast(Of DataGridViewColumn).Where(Function(x) x.Visible AndAlso Not x.ReadOnly).OrderBy(Function(x) x.DisplayIndex).FirstOrDefault()
-            If c IsNot Nothing AndAlso cm.Position < View.Rows.Count Then View.CurrentCell = View.Rows(cm.Position).Cells(c.Index)
+            If c IsNot Nothing AndAlso r >= 0 AndAlso r < View.Rows.Count Then View.CurrentCell = View.Rows(r).Cells(c.Index)
             View.Focus()
             Return True
         End Function
@@ -662,13 +725,7 @@ Namespace Janus.Windows.GridEX
             If t.FilterCondition IsNot Nothing Then expr = t.FilterCondition.ToExpression(t.Schema)
             Try
                 If t Is _root Then
-                    Dim cm As CurrencyManager = Manager()
-                    Dim l As Object = If(cm Is Nothing, Nothing, cm.List)
-                    If TypeOf l Is BindingSource Then
-                        CType(l, BindingSource).Filter = If(expr = "", Nothing, expr)
-                    ElseIf TypeOf l Is DataView Then
-                        CType(l, DataView).RowFilter = expr
-                    End If
+                    If _shown IsNot Nothing Then _shown.Filter = expr
                 ElseIf t.View IsNot Nothing AndAlso TypeOf t.View.DataSource Is DataView Then
                     CType(t.View.DataSource, DataView).RowFilter = expr
                 End If
@@ -678,24 +735,12 @@ Namespace Janus.Windows.GridEX
             If t Is _root Then RaiseEvent FilterChanged(Me, EventArgs.Empty)
         End Sub
 
-        ''' <summary>The list the grid's sort is read from and set on. Mono's BindingSource keeps no Sort after a header click sorts its list,
-        ''' and takes no [bracketed] name: its DataView does both.</summary>
-        Private Function SortList() As Object
-            Dim cm As CurrencyManager = Manager()
-            Dim l As Object = If(cm Is Nothing, Nothing, cm.List)
-            If TypeOf l Is BindingSource AndAlso TypeOf CType(l, BindingSource).List Is DataView Then Return CType(l, BindingSource).List
-            Return l
-        End Function
-
+        ''' <summary>The sort of the rows shown, as a DataView sort string.</summary>
         Friend Function GetSort() As String
-            Dim l As Object = SortList()
-            If TypeOf l Is BindingSource Then Return CType(l, BindingSource).Sort
-            If TypeOf l Is DataView Then Return CType(l, DataView).Sort
-            Return Nothing
+            Return If(_shown Is Nothing, Nothing, _shown.Sort)
         End Function
 
         Friend Sub SetSort(s As String)
-            Dim l As Object = SortList()
             Try
                 If _root IsNot Nothing AndAlso _root.Groups.Count > 0 Then
                     Dim g = _root.Groups.Where(Function(c) c.DataMember <> "").Select(Function(c) "[" & c.DataMember & "] ASC").ToList()
@@ -704,11 +749,7 @@ Namespace Janus.Windows.GridEX
                     Next
                     s = String.Join(", ", g)
                 End If
-                If TypeOf l Is BindingSource Then
-                    CType(l, BindingSource).Sort = If(s = "", Nothing, s)
-                ElseIf TypeOf l Is DataView Then
-                    CType(l, DataView).Sort = s
-                End If
+                If _shown IsNot Nothing Then _shown.Sort = s
             Catch
             End Try
         End Sub
@@ -726,7 +767,7 @@ Namespace Janus.Windows.GridEX
                 If IsCheck(col) Then
                     dc = New DataGridViewTextBoxColumn With {.ReadOnly = True}
                 ElseIf items IsNot Nothing Then
-                    dc = New DataGridViewComboBoxColumn With {.DataSource = items, .ValueMember = "Value", .DisplayMember = "Text",
+                    dc = New DataGridViewComboBoxColumn With {.CellTemplate = New ChoiceCell, .DataSource = items, .ValueMember = "Value", .DisplayMember = "Text",
                         .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
                 Else
                     dc = New DataGridViewTextBoxColumn
@@ -1004,6 +1045,7 @@ Namespace Janus.Windows.GridEX
 
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso _bold IsNot Nothing Then _bold.Dispose()
+            If disposing AndAlso _shown IsNot Nothing Then _shown.Detach()
             MyBase.Dispose(disposing)
         End Sub
     End Class
