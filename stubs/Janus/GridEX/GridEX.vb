@@ -473,19 +473,7 @@ Namespace Janus.Windows.GridEX
                 SyncPosition()
                 ShowChildRows()
             End If
-            ' Mono's DataView tells of a new row committed by one more ItemAdded, after which the view shows a row too many.
-            If e.ListChangedType = ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf SyncRows))
             InvalidateAll()
-        End Sub
-
-        Private Sub SyncRows()
-            Dim cm As CurrencyManager = Manager()
-            If cm Is Nothing OrElse View.Rows.Count = If(_shown Is Nothing, cm.Count, _shown.Count) Then Return
-            Dim cell As Point = View.CurrentCellAddress
-            Dim scroll As Integer = View.HorizontalScrollingOffset
-            Refetch()
-            If cell.X >= 0 AndAlso cell.Y >= 0 AndAlso cell.Y < View.Rows.Count Then View.CurrentCell = View.Rows(cell.Y).Cells(cell.X)
-            View.HorizontalScrollingOffset = scroll
         End Sub
 
         Private Sub InvalidateAll()
