@@ -107,17 +107,17 @@ Namespace Janus.Windows.GridEX
         Private Sub Source_ListChanged(sender As Object, e As ListChangedEventArgs)
             Dim i As Integer = e.NewIndex
             Dim item As Object = If(i >= 0 AndAlso i < Source.Count, Source(i), Nothing)
-            Dim here As Integer = If(item Is Nothing, -1, IndexOf(item))
+            Dim asIs As Boolean = _sort = "" AndAlso _filter = ""
             _following = True
             Try
-                If (e.ListChangedType = ListChangedType.ItemChanged OrElse e.ListChangedType = ListChangedType.ItemAdded) AndAlso here >= 0 Then
-                    Me(here) = item
-                ElseIf _sort = "" AndAlso _filter = "" AndAlso e.ListChangedType = ListChangedType.ItemAdded AndAlso Count + 1 = Source.Count Then
+                If asIs AndAlso e.ListChangedType = ListChangedType.ItemAdded AndAlso Count + 1 = Source.Count Then
                     InsertItem(i, item)
-                ElseIf _sort = "" AndAlso _filter = "" AndAlso e.ListChangedType = ListChangedType.ItemDeleted AndAlso Count = Source.Count + 1 Then
+                ElseIf asIs AndAlso e.ListChangedType = ListChangedType.ItemDeleted AndAlso Count = Source.Count + 1 Then
                     MyBase.RemoveItem(i)
                 Else
-                    Rebuild()
+                    Dim changed As Boolean = item IsNot Nothing AndAlso (e.ListChangedType = ListChangedType.ItemChanged OrElse e.ListChangedType = ListChangedType.ItemAdded)
+                    Dim here As Integer = If(Not changed, -1, If(i < Count AndAlso Me(i) Is item, i, IndexOf(item)))
+                    If here >= 0 Then Me(here) = item Else Rebuild()
                 End If
             Finally
                 _following = False
