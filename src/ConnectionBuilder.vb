@@ -51,7 +51,7 @@ Public Class ConnectionBuilder
             dr.Close()
             cmd.Dispose()
         Catch ex As Exception
-            Return
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Finally
             cnn.Close()
         End Try
