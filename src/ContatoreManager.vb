@@ -68,6 +68,7 @@ Public Class ContatoreManager
             If trans IsNot Nothing Then
                 trans.Rollback()
             End If
+            Throw
         Finally
             cmd.Dispose()
             cmdInsert.Dispose()
