@@ -29,7 +29,7 @@ Public Class CurrentView
         Try
 
 
-            For Each c As Control In myFrmMain.uiPanelViewContainer.Controls
+            For Each c As Control In New ArrayList(CType(myFrmMain.uiPanelViewContainer.Controls, ICollection))
                 c.Dispose()
             Next
 
@@ -82,6 +82,8 @@ Public Class CurrentView
             logger.Debug("Ho caricato --> " & BBI.ObjectName)
             Return True
         Catch ex As Exception
+            frmW.Close()
+            myFrmMain.uiPanelViewContainer.visible = True
             MsgBox("Errore nel caricamento dell'oggetto! : " & ex.Message)
             logger.Error(ex.Message)
             Return False
