@@ -56,7 +56,7 @@ Public Class DataControl
         control.ValueMember = value
         ' Runs after ValueMember is set, so that SelectedValue maps to the value column instead of
         ' the whole row item.
-        AddBinding(control, "SelectedValue", dataMember)
+        AddBinding(control, propertyName, dataMember)
         ' Mono's ComboBox matches SelectedValue with Equals: the bound value is shown as text, the type of the value column (Desvar.Tag).
         If control.DataBindings.Count > 0 Then
             AddHandler control.DataBindings(0).Format, Sub(sender As Object, e As ConvertEventArgs) e.Value = Convert.ToString(e.Value)
