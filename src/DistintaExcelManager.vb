@@ -35,6 +35,7 @@ Partial Public Class DistintaExcelManager
             importArticoloDistinta(trn, dataOra)
 
             trn.Commit()
+            Return True
         Catch ex As Exception
             ' trn is still Nothing if Open or BeginTransaction failed, and then there is nothing
             ' to roll back.
@@ -215,7 +216,7 @@ Partial Public Class DistintaExcelManager
                 Return creaNodo(idPadre, codice, qta, trn)
             End If
         Catch ex As Exception
-
+            Throw
         End Try
 
 
