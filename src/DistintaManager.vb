@@ -36,6 +36,7 @@ Public Class DistintaManager
             importAnagraficaDistinte(trn, dataStorico)
             importArticoloDistinta(trn, dataStorico)
             trn.Commit()
+            Return True
         Catch ex As Exception
             If trn IsNot Nothing Then
                 trn.Rollback()
@@ -323,7 +324,7 @@ Public Class DistintaManager
                 Return creaNodo(idPadre, codice, qta, trn)
             End If
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Function
