@@ -43,7 +43,7 @@ Public Class DistintaView
             DataProvider.Fill()
             GridEX.Refetch()
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message)
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -57,8 +57,8 @@ Public Class DistintaView
 
         ' Deleting only flags the row with flgCanc and cancels the removal, so the record stays
         ' and the flag goes out with UpdateChanges.
-        idNodo = GridEX.CurrentRow.Cells("id_nodo_fk").Value
-        GridEX.CurrentRow.Cells("flgCanc").Value = True
+        idNodo = e.Row.Cells("id_nodo_fk").Value
+        e.Row.Cells("flgCanc").Value = True
         e.Cancel = True
     End Sub
 
@@ -85,7 +85,9 @@ Public Class DistintaView
 
     Private Sub exportExcel()
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            GridEXExporter1.Export(SaveFileDialog1.OpenFile())
+            Using stream As System.IO.Stream = SaveFileDialog1.OpenFile()
+                GridEXExporter1.Export(stream)
+            End Using
         End If
     End Sub
 
