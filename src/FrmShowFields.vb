@@ -31,14 +31,14 @@ Public Class frmShowFields
 
     ''' <summary>
     ''' Each column goes into exactly one of the two lists, by its current Visible flag, in the
-    ''' order of the column collection.
+    ''' order of the column positions.
     ''' </summary>
     Private Sub caricaCampiDaGriglia()
 
         If Not campiDisponibili Is Nothing Then campiDisponibili.Clear()
         If Not campiVisibili Is Nothing Then campiVisibili.Clear()
 
-        For Each c As GridEXColumn In grid.RootTable.Columns
+        For Each c As GridEXColumn In grid.RootTable.Columns.Cast(Of GridEXColumn)().OrderBy(Function(col) col.Position)
 
             If c.Visible Then
                 AggiungiCampoVisibile(c, False)
@@ -239,7 +239,7 @@ Public Class frmShowFields
         If index = -1 Then Return
         Dim column As GridEXColumn = campiVisibili.Item(index)
         Dim _frmValueList As New frmValueList
-        frmValueList.ShowDialog(column, Me)
-        frmValueList.Dispose()
+        _frmValueList.ShowDialog(column, Me)
+        _frmValueList.Dispose()
     End Sub
 End Class

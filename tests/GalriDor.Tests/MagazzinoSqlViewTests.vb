@@ -113,6 +113,28 @@ Public Class MagazzinoSqlViewTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub OkInTheFieldChooserKeepsAColumnOrderDraggedInTheGrid()
+        Gui.OnShown(Function(frm)
+                        Dim f = TryCast(frm, frmShowFields)
+                        If f Is Nothing Then Return False
+                        f.BeginInvoke(New MethodInvoker(AddressOf f.btnOk.PerformClick))
+                        Return True
+                    End Function)
+        Dim v = Gui.ApriVista(Of SQLQueryView2)("Valori tabellari")
+        Try
+            Dim visibili = Function() v.GridEX.RootTable.Columns.Cast(Of GridEXColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.Position).Select(Function(c) c.Key).ToArray()
+            Dim ultima = visibili().Last()
+            Gui.Run(Sub() Gui.Righe(v.GridEX).Columns(ultima).DisplayIndex = 1) ' a header dragged forward
+            Dim ordine = visibili()
+            Assert.NotEqual(ultima, ordine.Last())
+            Gui.Comando("Campi")
+            Assert.Equal(ordine, visibili())
+        Finally
+            Gui.Chiudi()
+        End Try
+    End Sub
+
     ' Componenti's "In stampa" column offers 0 Standard, 1 Lavoro a 0, 2 Prezzo e lavoro a 0.
     <Fact>
     Public Sub AChoiceFromTheInStampaListIsSavedAsItsValue()
