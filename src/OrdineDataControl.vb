@@ -55,6 +55,7 @@ Public Class OrdineDataControl
         Dim adpNodi As New RSDataSetTableAdapters.Rs_Nodi_DistintaTableAdapter()
 
         Try
+            dsDistinta.RsDistintaBaseByOrdine.Clear()
             If IdTextBox.Text <> "" Then
                 ' The bill of materials is filled only when the order number is not empty.
                 adp.Fill(dsDistinta.RsDistintaBaseByOrdine, IdTextBox.Text)
