@@ -31,44 +31,57 @@ Public Class OrdineDataForm
                 ' The document is saved before the movements are built because each movement takes
                 ' rowDoc.ID as its Documento.
                 DocumentoTableAdapter1.Update(tblDocumento)
-                Dim distintaArticoli As RSDataSet.Rs_Nodi_DistintaDataTable
-                distintaArticoli = Rs_Nodi_DistintaTableAdapter1.GetDataByOrdineProduzione(rowOrdine.id)
                 Dim movimenti As New RSDataSetMagazzino.MovimentoDataTable
-                Dim qtOrdine
-                ' The quantity is read from the grid's current row, not from rowOrdine. Every
-                ' bill-of-materials item gets the full order quantity. For example, an order of 10
-                ' with three items of seq above 0 gives three movements of 10 each.
-                qtOrdine = OrdineDataControl1.GridEX1.CurrentRow.Cells("qta").Value
-                Dim causale As RSDataSetMagazzino.CausaleMagazzinoRow
-                ' Takes the first cause matching the code. If no cause has that code, this throws,
-                ' after the document has already been saved.
-                causale = MG_CausaleMagazzinoTableAdapter1.GetDataByCodice(rowDoc.CausaleDocumento)(0)
-                For Each rowDistinta As RSDataSet.Rs_Nodi_DistintaRow In distintaArticoli.Rows
-                    ' Rows with seq 0 or below get no movement.
-                    If rowDistinta.seq > 0 Then
-                        Dim movimento As RSDataSetMagazzino.MovimentoRow
-                        movimento = movimenti.NewMovimentoRow
-                        movimento.Documento = rowDoc.ID
-                        movimento.DataDocumento = rowDoc.Data
-                        movimento.DataMovimento = rowDoc.Data
-                        movimento.CausaleMovimento = rowDoc.CausaleDocumento
-                        movimento.Magazzino = rowDoc.Magazzino
-                        movimento.NumeroDocumento = rowDoc.NumeroRiferimento
-                        movimento.CodiceArticolo = rowDistinta.id_articolo
-                        movimento.DescrizioneArticolo = MG_Rs_An_DistintaTableAdapter1.GetDescrizioneByCodice(rowDistinta.id_articolo)
-                        movimento.Qta = qtOrdine
-                        ' With a SCARICO cause the quantity turns negative, so the same 10 becomes
-                        ' -10.
-                        If causale.TipoMovimento = "SCARICO" Then movimento.Qta = -movimento.Qta
-                        movimento.PXC = 1
-                        movimento.UM = "PZ"
-                        movimento.UserIns = frmMain.MioUtente.CurrentUserName
-                        movimento.DtaIns = Now
-                        movimenti.Rows.Add(movimento)
-                    End If
+                Try
+                    Dim distintaArticoli As RSDataSet.Rs_Nodi_DistintaDataTable
+                    distintaArticoli = Rs_Nodi_DistintaTableAdapter1.GetDataByOrdineProduzione(rowOrdine.id)
+                    Dim qtOrdine
+                    ' The quantity is read from the grid's current row, not from rowOrdine. Every
+                    ' bill-of-materials item gets the full order quantity. For example, an order of 10
+                    ' with three items of seq above 0 gives three movements of 10 each.
+                    qtOrdine = OrdineDataControl1.GridEX1.CurrentRow.Cells("qta").Value
+                    Dim causale As RSDataSetMagazzino.CausaleMagazzinoRow
+                    ' Takes the first cause matching the code. If no cause has that code, this throws,
+                    ' and the Catch below removes the document already saved.
+                    causale = MG_CausaleMagazzinoTableAdapter1.GetDataByCodice(rowDoc.CausaleDocumento)(0)
+                    For Each rowDistinta As RSDataSet.Rs_Nodi_DistintaRow In distintaArticoli.Rows
+                        ' Rows with seq 0 or below get no movement.
+                        If rowDistinta.seq > 0 Then
+                            Dim movimento As RSDataSetMagazzino.MovimentoRow
+                            movimento = movimenti.NewMovimentoRow
+                            movimento.Documento = rowDoc.ID
+                            movimento.DataDocumento = rowDoc.Data
+                            movimento.DataMovimento = rowDoc.Data
+                            movimento.CausaleMovimento = rowDoc.CausaleDocumento
+                            movimento.Magazzino = rowDoc.Magazzino
+                            movimento.NumeroDocumento = rowDoc.NumeroRiferimento
+                            movimento.CodiceArticolo = rowDistinta.id_articolo
+                            movimento.DescrizioneArticolo = MG_Rs_An_DistintaTableAdapter1.GetDescrizioneByCodice(rowDistinta.id_articolo)
+                            movimento.Qta = qtOrdine
+                            ' With a SCARICO cause the quantity turns negative, so the same 10 becomes
+                            ' -10.
+                            If causale.TipoMovimento = "SCARICO" Then movimento.Qta = -movimento.Qta
+                            movimento.PXC = 1
+                            movimento.UM = "PZ"
+                            movimento.UserIns = frmMain.MioUtente.CurrentUserName
+                            movimento.DtaIns = Now
+                            movimenti.Rows.Add(movimento)
+                        End If
 
-                Next
-                MG_MovimentoTableAdapter1.Update(movimenti)
+                    Next
+                    MG_MovimentoTableAdapter1.Update(movimenti)
+                Catch
+                    ' Removes the movements already written and the document, so a later save
+                    ' creates them again.
+                    movimenti.RejectChanges()
+                    For Each movimentoSalvato As DataRow In movimenti.Select()
+                        movimentoSalvato.Delete()
+                    Next
+                    MG_MovimentoTableAdapter1.Update(movimenti)
+                    rowDoc.Delete()
+                    DocumentoTableAdapter1.Update(tblDocumento)
+                    Throw
+                End Try
 
             End If
         End If
