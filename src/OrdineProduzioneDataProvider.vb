@@ -122,10 +122,10 @@ Public Class OrdineProduzioneDataProvider
         Catch ex As Exception
             ' Any failure undoes both the order and its records and returns False without a
             ' message, so UpdateDataRow shows nothing.
-            localTransaction.Rollback()
+            If localTransaction IsNot Nothing Then localTransaction.Rollback()
             Return False
         Finally
-            localTransaction.Dispose()
+            If localTransaction IsNot Nothing Then localTransaction.Dispose()
             ' The connection is always closed, so the next call can Open it again.
             cnn.Close()
         End Try
