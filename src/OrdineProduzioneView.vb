@@ -117,7 +117,7 @@ Public Class OrdineProduzioneView
             cmdUpdate.Parameters("@Id").Value = GridEX.CurrentRow.Cells("ID").Value
             cmdUpdate.ExecuteNonQuery()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         Finally
             ' The same connection field is reused for every edit, so it must be closed here or the
             ' next Open fails.
