@@ -22,7 +22,7 @@ Public Class ProduzioneImportFileDialog
     End Sub
 
     Public Sub importFile(ByVal pd As ProduzioneDataProvider)
-
+        Me.importPrevisione = False
         Me.pd = pd
         Me.txtFile.Text = ""
         Me.txtSize.Text = 0
@@ -125,8 +125,8 @@ Public Class ProduzioneImportFileDialog
     End Sub
 
     Private Sub txtSize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSize.TextChanged
-        ' EndsWith is case-sensitive, so only paths ending exactly in "XLS" skip the size warning.
-        If IsNumeric(Me.txtSize.Text) And Not importPrevisione And Not Me.txtFile.Text.EndsWith("XLS") Then
+        ' EndsWith ignores case here, so paths ending in "XLS" in any case skip the size warning.
+        If IsNumeric(Me.txtSize.Text) And Not importPrevisione And Not Me.txtFile.Text.EndsWith("XLS", StringComparison.OrdinalIgnoreCase) Then
             ' The text is converted to a number for this comparison, so 30000 warns and 25000 does
             ' not.
             If Me.txtSize.Text > 25000 Then
