@@ -45,40 +45,43 @@ Public Class ProduzioneManager
         first = 1
         a = 1
         FileOpen(fileNo, file, OpenMode.Input, OpenAccess.Read, OpenShare.LockWrite)
+        Try
 
-        fi = My.Computer.FileSystem.GetFileInfo(file)
+            fi = My.Computer.FileSystem.GetFileInfo(file)
 
-        Do While Not EOF(fileNo)
-            riga = LineInput(fileNo)
-            r = loadProduzioneTMPDataTable.NewRow()
+            Do While Not EOF(fileNo)
+                riga = LineInput(fileNo)
+                r = loadProduzioneTMPDataTable.NewRow()
 
-            first = 1
+                first = 1
 
-            For i = 0 To indiciFile.Length - 1
-                If i > 0 Then
-                    first = indiciFile(i - 1)
+                For i = 0 To indiciFile.Length - 1
+                    If i > 0 Then
+                        first = indiciFile(i - 1)
+                    End If
+                    a = indiciFile(i)
+
+                    ' Mid returns a shorter or empty string when the line ends before the field, so
+                    ' short lines do not throw here.
+                    r.Item(i) = Mid(riga, first, a - first)
+                Next
+
+                r.Item("filename") = fi.Name
+                r.Item("data_file") = fi.LastWriteTime
+                r.Item("dimensione_file") = fi.Length
+                r.Item("data_ins") = Now
+
+                If r.Item("num_ordine").ToString <> "9999999" Then
+                    loadProduzioneTMPDataTable.Rows.Add(r)
                 End If
-                a = indiciFile(i)
 
-                ' Mid returns a shorter or empty string when the line ends before the field, so
-                ' short lines do not throw here.
-                r.Item(i) = Mid(riga, first, a - first)
-            Next
+            Loop
 
-            r.Item("filename") = fi.Name
-            r.Item("data_file") = fi.LastWriteTime
-            r.Item("dimensione_file") = fi.Length
-            r.Item("data_ins") = Now
+        Finally
+            Dim c() As Integer = {fileNo}
 
-            If r.Item("num_ordine").ToString <> "9999999" Then
-                loadProduzioneTMPDataTable.Rows.Add(r)
-            End If
-
-        Loop
-
-        Dim c() As Integer = {fileNo}
-
-        FileClose(c)
+            FileClose(c)
+        End Try
     End Function
 
     ''' <summary>
@@ -230,13 +233,16 @@ Public Class ProduzioneManager
         dp.Rs_Produzione_IxrolixTableAdapter1.ClearBeforeFill = True
 
         Dim c As New SqlConnection()
+        Dim trans As SqlTransaction = Nothing
 
         Try
             c.ConnectionString = My.Settings.CnnContact
             c.Open()
+            trans = c.BeginTransaction()
 
             Dim cmd As New SqlCommand()
             cmd.Connection = c
+            cmd.Transaction = trans
             cmd.CommandType = CommandType.Text
             ' These table-wide updates run before the adapters save the imported rows, so the
             ' saved rows land on top of the reset values.
@@ -252,6 +258,7 @@ Public Class ProduzioneManager
             If azzeraFlagNuovo Then
                 Dim cmd1 As New SqlCommand()
                 cmd1.Connection = c
+                cmd1.Transaction = trans
                 cmd1.CommandType = CommandType.Text
                 cmd1.CommandText = "Update Rs_Produzione_Ixrolix set flag_nuovo=@nuovo"
                 cmd1.Parameters.Add(New SqlParameter("nuovo", SqlDbType.Bit, 1))
@@ -264,6 +271,7 @@ Public Class ProduzioneManager
             If fileProduzioneMensile Then
                 Dim cmd2 As New SqlCommand()
                 cmd2.Connection = c
+                cmd2.Transaction = trans
                 cmd2.CommandType = CommandType.Text
                 cmd2.CommandText = "Update Rs_Produzione_Ixrolix set flag_eliminato=@eliminato"
                 cmd2.Parameters.Add(New SqlParameter("eliminato", SqlDbType.Bit, 1))
@@ -277,10 +285,13 @@ Public Class ProduzioneManager
             Dim ordAdp As New RSDataSetTableAdapters.Rs_Produzione_IxrolixTableAdapter
             tempAdp.Connection = c
             ordAdp.Connection = c
+            TableAdapterHelper.SetTransaction(tempAdp, trans)
+            TableAdapterHelper.SetTransaction(ordAdp, trans)
 
             tempAdp.Update(ds)
             Dim z As Integer = ordAdp.Update(dtProd)
 
+            trans.Commit()
             dtProd.AcceptChanges()
             If newOrdini.Count > 0 Then
                 Dim strOrdini As String = ""
@@ -294,6 +305,9 @@ Public Class ProduzioneManager
 
 
         Catch ex As Exception
+            If trans IsNot Nothing AndAlso trans.Connection IsNot Nothing Then
+                trans.Rollback()
+            End If
             MsgBox(ex.Message)
             _log.Error("Errore import file...", ex)
         Finally
@@ -332,43 +346,46 @@ Public Class ProduzioneManager
         first = 1
         a = 1
         FileOpen(fileNo, file, OpenMode.Input, OpenAccess.Read, OpenShare.LockWrite)
+        Try
 
-        fi = My.Computer.FileSystem.GetFileInfo(file)
-        ' ID numbers only the kept rows, 1, 2, 3..., because it advances only when a row is added.
-        Dim nfile As Integer = 1
+            fi = My.Computer.FileSystem.GetFileInfo(file)
+            ' ID numbers only the kept rows, 1, 2, 3..., because it advances only when a row is added.
+            Dim nfile As Integer = 1
 
 
-        Do While Not EOF(fileNo)
-            riga = LineInput(fileNo)
-            r = tmpPrev.NewRow()
+            Do While Not EOF(fileNo)
+                riga = LineInput(fileNo)
+                r = tmpPrev.NewRow()
 
-            first = 1
+                first = 1
 
-            For i = 0 To indiciFilePrevisionale.Length - 1
-                If i > 0 Then
-                    first = indiciFilePrevisionale(i - 1)
+                For i = 0 To indiciFilePrevisionale.Length - 1
+                    If i > 0 Then
+                        first = indiciFilePrevisionale(i - 1)
+                    End If
+                    a = indiciFilePrevisionale(i)
+
+                    r.Item(i) = Mid(riga, first, a - first)
+                Next
+
+                r.Item("file_name") = fi.Name
+                r.Item("data_file") = fi.LastWriteTime
+                r.Item("dimensioni_file") = fi.Length
+                r.Item("data_ins") = Now
+                r.Item("ID") = nfile
+
+                If r.Item("numero_ordine") <> "9999999" Then
+                    tmpPrev.Rows.Add(r)
+                    nfile += 1
                 End If
-                a = indiciFilePrevisionale(i)
 
-                r.Item(i) = Mid(riga, first, a - first)
-            Next
+            Loop
 
-            r.Item("file_name") = fi.Name
-            r.Item("data_file") = fi.LastWriteTime
-            r.Item("dimensioni_file") = fi.Length
-            r.Item("data_ins") = Now
-            r.Item("ID") = nfile
+        Finally
+            Dim c1() As Integer = {fileNo}
 
-            If r.Item("numero_ordine") <> "9999999" Then
-                tmpPrev.Rows.Add(r)
-                nfile += 1
-            End If
-
-        Loop
-
-        Dim c1() As Integer = {fileNo}
-
-        FileClose(c1)
+            FileClose(c1)
+        End Try
 
         Try
             c.ConnectionString = My.Settings.CnnContact
@@ -519,11 +536,25 @@ Public Class ProduzioneManager
             Next
 
             ' The header is saved before the linked orders, which reference its id.
-            odpAdp.Update(odp)
+            ' Copies are saved so that the cached rows keep their pending changes until the commit.
+            Try
+                odpAdp.Update(CType(odp.GetChanges(), RSDataSet.Rs_Ordine_ProduzioneDataTable))
+                Dim prodChanges As RSDataSet.Rs_Produzione_IxrolixDataTable = CType(prod.GetChanges(), RSDataSet.Rs_Produzione_IxrolixDataTable)
+                If prodChanges IsNot Nothing Then
+                    prodAdp.Update(prodChanges)
+                End If
+                trans.Commit()
+            Catch
+                ' Only this order's own changes are undone; other pending edits stay for a later save.
+                For i As Integer = 0 To numOrdimeIxrolix.Length - 1
+                    Dim pr As Rs_Produzione_IxrolixRow = prod.FindBynum_ordine(numOrdimeIxrolix(i))
+                    If Not pr Is Nothing Then pr.RejectChanges()
+                Next
+                odr.RejectChanges()
+                Throw
+            End Try
             odp.AcceptChanges()
-            prodAdp.Update(prod)
             prod.AcceptChanges()
-            trans.Commit()
 
             idOrdine = odr.id
         Catch ex As Exception
