@@ -314,7 +314,7 @@ Partial Public Class RSDataSet
                 End If
                 If row.data_ordine <> "" Then
                     dataLetta = New Date(CInt(Mid(row.data_ordine, 1, 4)), CInt(Mid(row.data_ordine, 5, 2)), CInt(Mid(row.data_ordine, 7)))
-                    If ris.data_ordine <> dataLetta Then
+                    If ris.IsNull("data_ordine") OrElse ris.data_ordine <> dataLetta Then
                         ris.data_ordine = dataLetta
                         modificato = True
                     End If

@@ -106,26 +106,33 @@ Public Class ProduzioneTests
     <Fact>
     Public Sub AnXlsFileImportsOrdersAndBillsOfMaterials()
         Dim a = "X" & k & "1", art = "X" & k, lib1 = "L" & k
-        Dim p = Path.Combine(dir, "X" & k & ".XLS")
-        Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook()
-        Dim sh = wb.CreateSheet("F")
-        Dim righe = {"num;data;sc;art;inizio;stab;linea;qta;des;ean;ver;blocco;stato;GruppoLibretto;Busta;Vite",
-                     a & ";20241201;1;" & art & ";20241215;01;35;30;Kit;8001234567890;A;;A;" & lib1 & ";B" & k & ";V" & k}
-        For i = 0 To righe.Length - 1
-            Dim r = sh.CreateRow(i), v = righe(i).Split(";"c)
-            For c = 0 To v.Length - 1
-                If v(c) <> "" Then r.CreateCell(c).SetCellValue(v(c))
-            Next
-        Next
-        Using fs As New FileStream(p, FileMode.Create)
-            wb.Write(fs)
-        End Using
+        ' The first file leaves the order date empty; the second one gives it.
+        Dim xls = Function(nome As String, data As String)
+                      Dim p = Path.Combine(dir, nome)
+                      Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook()
+                      Dim sh = wb.CreateSheet("F")
+                      Dim righe = {"num;data;sc;art;inizio;stab;linea;qta;des;ean;ver;blocco;stato;GruppoLibretto;Busta;Vite",
+                                   a & ";" & data & ";1;" & art & ";20241215;01;35;30;Kit;8001234567890;A;;A;" & lib1 & ";B" & k & ";V" & k}
+                      For i = 0 To righe.Length - 1
+                          Dim r = sh.CreateRow(i), v = righe(i).Split(";"c)
+                          For c = 0 To v.Length - 1
+                              If v(c) <> "" Then r.CreateCell(c).SetCellValue(v(c))
+                          Next
+                      Next
+                      Using fs As New FileStream(p, FileMode.Create)
+                          wb.Write(fs)
+                      End Using
+                      Return p
+                  End Function
         Gui.Run(Sub()
                     Gui.ApriVista(Of ProduzioneView)("Ordini fornitore")
-                    Importa(p, True)
+                    Importa(xls("X" & k & ".XLS", ""), True)
+                    Gui.Comando("Nuovo")
+                    Importa(xls("X" & k & "D.XLS", "20241201"), True)
                     Gui.Comando("Nuovo")
                     Gui.Chiudi()
                 End Sub)
+        Assert.Equal("2024-12-01", StandIn.Testo("SELECT substr(data_ordine, 1, 10) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
         Assert.Equal(ProduzioneManager.getXLSFileName("X" & k & ".XLS"), StandIn.Testo("SELECT filename FROM Rs_TMP_Produzione_Ixrolix WHERE num_ordine=@p0", a))
         Assert.Equal("30", StandIn.Testo("SELECT qta FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
         Assert.Equal(lib1, StandIn.Testo("SELECT codice_libretto FROM Rs_Articolo_Distinta WHERE codice_articolo=@p0", art))
