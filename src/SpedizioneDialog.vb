@@ -95,7 +95,7 @@ Public Class SpedizioneDialog
         For Each item As Contact.DesvarRow In dtDesvar.Rows
             cmbSimbolo.Items.Add(item.Descrizione)
         Next
-        cmbSimbolo.SelectedIndex = 0
+        If cmbSimbolo.Items.Count > 0 Then cmbSimbolo.SelectedIndex = 0
         Me.Text = "Stampa etichette qta ordine produzione:" & qtaTot
         bLoaded = True
         ricalcolaQta()
