@@ -26,10 +26,9 @@ Public Class StartFilter
     End Sub
     Private Sub leggiAlberoCondizioni(ByVal nodo As GridEXFilterCondition, ByVal isroot As Boolean)
         If Not nodo Is Nothing Then
-            ' Each node appends its operators by enum name and nests its children before its
-            ' closing parenthesis, e.g. " And ( Nome Contains x  )".
-            Me.strSQL = Me.strSQL & " " & nodo.LogicalOperator.ToString() & " ( " & nodo.Column.Key & " " & nodo.ConditionOperator.ToString() & " " & nodo.Value1 & " "
-            stampaNodo(nodo)
+            ' Each node appends its translated clause and nests its children before its
+            ' closing parenthesis, e.g. " AND  ( Nome LIKE '%x%'  )".
+            Me.strSQL = Me.strSQL & stampaNodo(nodo)
             For Each f As GridEXFilterCondition In nodo.Conditions
                 leggiAlberoCondizioni(f, False)
             Next
@@ -48,21 +47,37 @@ Public Class StartFilter
         ' Single quotes are doubled to keep the value inside the quoted literal, e.g. O'Neil
         ' becomes O''Neil.
         Dim valore As String = Replace(Convert.ToString(nodo.Value1), "'", "''")
+        Dim colonna As String = ""
+        If nodo.Column IsNot Nothing Then colonna = nodo.Column.Key
 
         Select Case nodo.LogicalOperator
             Case LogicalOperator.And
                 link = " AND "
             Case LogicalOperator.AndNot
                 p = True
+                link = " AND NOT "
             Case LogicalOperator.Or
                 link = " OR "
             Case LogicalOperator.OrNot
                 p = True
+                link = " OR NOT "
         End Select
 
         Select Case nodo.ConditionOperator
             Case ConditionOperator.BeginsWith
                 op = " LIKE '" & valore & "%' "
+            Case ConditionOperator.Equal
+                op = " = '" & valore & "' "
+            Case ConditionOperator.NotEqual
+                op = " <> '" & valore & "' "
+            Case ConditionOperator.GreaterThan
+                op = " > '" & valore & "' "
+            Case ConditionOperator.GreaterThanOrEqualTo
+                op = " >= '" & valore & "' "
+            Case ConditionOperator.LessThan
+                op = " < '" & valore & "' "
+            Case ConditionOperator.LessThanOrEqualTo
+                op = " <= '" & valore & "' "
             Case ConditionOperator.Between
             Case ConditionOperator.Contains
                 op = " LIKE '%" & valore & "%' "
@@ -70,7 +85,7 @@ Public Class StartFilter
                 op = " LIKE '%" & valore & "' "
 
         End Select
-        s = s & link & op
+        s = s & link & " ( " & colonna & op
         Return s
     End Function
 End Class

@@ -173,6 +173,6 @@ Public Class MagazzinoSqlViewTests
                         Return True
                     End Function)
         Gui.Run(Sub() Call New frmStartFilter().avvia("x,NumeroRiferimento,18;x,Qta,9"))
-        Assert.Contains(" And ( NumeroRiferimento Contains PR  Or ( Qta Equal 5  ) )", Gui.Messages)
+        Assert.Contains(" AND  ( NumeroRiferimento LIKE '%PR%'  OR  ( Qta = '5'  ) )", Gui.Messages)
     End Sub
 End Class
