@@ -18,8 +18,10 @@ Public Class frmLogin
     End Sub
 
     Private Sub frmLogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Load runs inside ShowDialog, so this replaces the name that avvia set.
-        UsernameTextBox.Text = My.User.CurrentPrincipal.Identity.Name
+        ' Load runs inside ShowDialog, so only fill in a name when avvia did not set one.
+        If String.IsNullOrEmpty(UsernameTextBox.Text) Then
+            UsernameTextBox.Text = My.User.CurrentPrincipal.Identity.Name
+        End If
         PasswordTextBox.Focus()
     End Sub
 End Class
