@@ -178,6 +178,7 @@ Public Class frmProduzione
             CrystalReportViewer1.RefreshReport()
 
           Catch ex As Exception
+            MsgBox("Errore report ordine di produzione:" & ex.Message)
           Finally
             Try
               reader1.Close()
@@ -312,16 +313,22 @@ Public Class frmProduzione
             If MsgBox("Si vuole impostare il numero DDT " & numBolla & " agli ordini con stato 'DA CONSEGNARE' " & vbCrLf & _
               "e segnarli come 'CONSEGNATI' ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Imposta numero DDT") = MsgBoxResult.Yes Then
 
+              reader1.Close()
+              Dim trBolla As SqlTransaction = cnnCont1.BeginTransaction()
               cmdUP.Connection = cnnCont1
+              cmdUP.Transaction = trBolla
               cmdUP.ExecuteNonQuery()
 
               cmdUP2.Connection = cnnCont1
+              cmdUP2.Transaction = trBolla
               cmdUP2.ExecuteNonQuery()
+              trBolla.Commit()
 
             End If
 
 
           Catch ex As Exception
+            MsgBox("Errore DDT ordini:" & ex.Message)
           Finally
             Try
               reader1.Close()
