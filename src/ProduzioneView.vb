@@ -91,7 +91,7 @@ Public Class ProduzioneView
     Private Sub GridEX_DeletingRecord(sender As Object, e As RowActionCancelEventArgs) Handles GridEX.DeletingRecord
         ' The grid row is kept and only flagged. The real delete happens in UpdateChanges.
         e.Cancel = True
-        GridEX.CurrentRow.Cells("flgCanc").Value = True
+        e.Row.Cells("flgCanc").Value = True
     End Sub
 
     Public Overrides Function UpdateChanges() As Boolean
