@@ -7,10 +7,10 @@ Public Class FolderView
 	''' The constructor leaves this alone, so every new view starts with the reading pane off.
 	''' </summary>
 	Private mReadingPaneLocation As ReadingPaneLocation = ReadingPaneLocation.Off
-	Public Sub New(viewName_Renamed As String, contentViewType_Renamed As ContentViewType, layoutName_Renamed As String)
-		Me.mViewName = viewName_Renamed
-		Me.mContentViewType = contentViewType_Renamed
-		Me.mLayoutName = layoutName_Renamed
+	Public Sub New(viewName As String, contentViewType As ContentViewType, layoutName As String)
+		Me.mViewName = viewName
+		Me.mContentViewType = contentViewType
+		Me.mLayoutName = layoutName
 	End Sub
     Public Property Selected() As Boolean
         Get
