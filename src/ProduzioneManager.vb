@@ -182,16 +182,16 @@ Public Class ProduzioneManager
             If ord Is Nothing Then
                 ord = dtProd.NewRow()
                 ord.flag_nuovo = True
-                ord.stato = 1
+                ord.stato = Rs_Produzione_IxrolixDataTable.STATO.NON_MODIFICATO
                 ord.data_ins = Now
                 ord.user_ins = frmMain.MioUtente.CurrentUserName
-                ord.stato_produzione = 0
+                ord.stato_produzione = Rs_Produzione_IxrolixDataTable.STATOPRODUZIONE.NUOVO
 
                 Dim vAggiornamento() As Boolean = dtProd.importaDaTmp(o, ord)
 
                 dtProd.Rows.Add(ord)
                 If vAggiornamento(1) Then
-                    ord.stato = 3
+                    ord.stato = Rs_Produzione_IxrolixDataTable.STATO.BLOCCATO
                 End If
             Else
 
@@ -203,15 +203,15 @@ Public Class ProduzioneManager
                     ord.user_mod = frmMain.MioUtente.CurrentUserName
 
                     If vAggiornamento(0) And vAggiornamento(1) Then 'Se è variato sia il tipo materiale che le qta
-                        ord.stato = 4
+                        ord.stato = Rs_Produzione_IxrolixDataTable.STATO.MODIFICATO_BLOCCATO
                     ElseIf vAggiornamento(0) And vAggiornamento(1) = False Then 'variato solo il tipo materiale
-                        ord.stato = 2
+                        ord.stato = Rs_Produzione_IxrolixDataTable.STATO.MODIFICATO
                     Else
-                        ord.stato = 3
+                        ord.stato = Rs_Produzione_IxrolixDataTable.STATO.BLOCCATO
                     End If
 
                     If vAggiornamento(2) And Not ord.Isid_ordine_produzione_rsNull Then
-                        ord.stato = 5
+                        ord.stato = Rs_Produzione_IxrolixDataTable.STATO.MODIFICATO_STATO_C_PRODOTTO
                         s = 1
                     End If
                 End If
@@ -222,7 +222,7 @@ Public Class ProduzioneManager
                     newOrdini.Add(ord.num_ordine)
                 End If
                 If Not vAggiornamento(0) And Not vAggiornamento(1) And Not vAggiornamento(2) And Not vAggiornamento(3) Then
-                    ord.stato = 1
+                    ord.stato = Rs_Produzione_IxrolixDataTable.STATO.NON_MODIFICATO
                 End If
 
             End If
@@ -531,7 +531,7 @@ Public Class ProduzioneManager
                 Dim pr As Rs_Produzione_IxrolixRow = prod.FindBynum_ordine((numOrdimeIxrolix(i)))
                 If Not pr Is Nothing Then
                     pr.id_ordine_produzione_rs = odr.id
-                    pr.stato_produzione = 1
+                    pr.stato_produzione = Rs_Produzione_IxrolixDataTable.STATOPRODUZIONE.DA_PRODURRE
                 End If
             Next
 
