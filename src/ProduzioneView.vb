@@ -95,9 +95,9 @@ Public Class ProduzioneView
     End Sub
 
     Public Overrides Function UpdateChanges() As Boolean
-        For Each oRow As DataRow In CType(DataProvider.DataSet, RSDataSet).Rs_Produzione_Ixrolix.Rows
+        For Each oRow As DataRow In CType(DataProvider.DataSet, RSDataSet).Rs_Produzione_Ixrolix.Select()
             ' Rows flagged by GridEX_DeletingRecord are deleted here, before DataProvider.Update
-            ' writes the changes.
+            ' writes the changes. Select() gives a copy: deleting an added row removes it from Rows.
             If oRow("flgCanc") = True Then
                 oRow.Delete()
             End If

@@ -221,9 +221,15 @@ Public Class ProduzioneTests
                     ' What the Delete key does in the grid: the view's DeletingRecord only flags the row.
                     GetType(DataGridView).GetMethod("OnUserDeletingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewRowCancelEventArgs(r)})
                     Assert.Equal("1", StandIn.Testo("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+                    ' A row added and flagged before it was ever stored goes too, and the flagged stored row with it.
+                    Dim t = v.DataProvider.DataSet.Tables("Rs_Produzione_Ixrolix")
+                    Dim n = t.NewRow()
+                    n("num_ordine") = "N" & k & "1"
+                    n("flgCanc") = True
+                    t.Rows.Add(n)
                     Gui.Comando("Salva")
                     Gui.Chiudi()
                 End Sub)
-        Assert.Equal("0", StandIn.Testo("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine=@p0", a))
+        Assert.Equal("0", StandIn.Testo("SELECT COUNT(*) FROM Rs_Produzione_Ixrolix WHERE num_ordine IN (@p0, @p1)", a, "N" & k & "1"))
     End Sub
 End Class
