@@ -36,6 +36,7 @@ Public Class UtenteContact
                     frmLogin.Dispose()
                     Dim s As String
                     s = frmLogin.avvia(CurrentUserName)
+                    If s Is Nothing Then Return False 'Annulla o chiusura della finestra
                     If pwdEsatta(s, dt.Rows(0)("password")) Then
                         Return True
                     End If

@@ -1,15 +1,16 @@
 Public Class frmLogin
     ''' <summary>
-    ''' Returns the password text whether OK or Cancel closed the dialog.
+    ''' Returns the password text when OK closed the dialog, Nothing when it was cancelled or closed.
     ''' </summary>
     Public Function avvia(ByVal nome As String) As String
         UsernameTextBox.Text = nome
         PasswordTextBox.Text = ""
-        ShowDialog()
+        If ShowDialog() <> DialogResult.OK Then Return Nothing
         Return PasswordTextBox.Text
     End Function
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
+        Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
 

@@ -74,4 +74,26 @@ Public Class MainWindowTests
             StandIn.Scalar("UPDATE Utenti SET Password = NULL WHERE Nome = @p0", Environment.UserName)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TheRightPasswordLogsInWithOkButNotWithAnnulla()
+        StandIn.Scalar("UPDATE Utenti SET Password = @p1 WHERE Nome = @p0", Environment.UserName, "segreta")
+        Try
+            For Each ok In {False, True}
+                Gui.OnShown(Function(frm)
+                                Dim login = TryCast(frm, frmLogin)
+                                If login Is Nothing Then Return False
+                                login.PasswordTextBox.Text = "segreta"
+                                If ok Then login.OK.PerformClick() Else login.Cancel.PerformClick()
+                                Return True
+                            End Function)
+                Dim f = Avvia()
+                Assert.Equal(ok, Not f.IsDisposed)
+                If ok Then Gui.Run(AddressOf f.Close)
+            Next
+            Assert.Empty(Gui.Messages)
+        Finally
+            StandIn.Scalar("UPDATE Utenti SET Password = NULL WHERE Nome = @p0", Environment.UserName)
+        End Try
+    End Sub
 End Class
